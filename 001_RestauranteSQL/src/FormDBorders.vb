@@ -1,0 +1,92 @@
+Public Class FormDBorders
+    Dim Oid As Integer = 1
+    Private Sub OrdersBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrdersBindingNavigatorSaveItem.Click
+        Me.Validate()
+        Me.OrdersBindingSource.EndEdit()
+        ' Only Orders is written back; line item edits are not saved here.
+        Me.OrdersTableAdapter.Update(Me.Res_dataDataSet.Orders)
+
+    End Sub
+
+    Private Sub FormDBorders_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Me.Order_DetailsTableAdapter.Fill(Me.Res_dataDataSet.Order_Details)
+        Me.OrdersTableAdapter.Fill(Me.Res_dataDataSet.Orders)
+        Try
+            ' The renumber prompt offers the history's highest OrderID minus one; on any failure
+            ' it falls back to 1 and shows the error.
+            Oid = Me.Orders_hitoryTableAdapter.ScalarQueryMaxOrderID()
+            Oid = Oid - 1
+        Catch ex As Exception
+            Oid = 1
+            MsgBox(ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub 测试数据ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 测试数据ToolStripMenuItem.Click
+        Me.ProgressBar1.Maximum = 10000
+        GroupBox2.Visible = True
+        For I As Integer = 1 To 10000
+            Try
+                ' A failed insert is skipped, so the bar still reaches 10000.
+                Me.OrdersTableAdapter.InsertQuery2(I, I, I)
+                Application.DoEvents()
+            Catch ex As Exception
+
+            End Try
+
+
+            Me.ProgressBar1.Value = I
+        Next
+
+
+    End Sub
+
+    Private Sub ToolStripButtonDEL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonDEL.Click
+        ' Cancel or non-numeric input throws on the implicit conversion.
+        Dim Pencent As Integer = InputBox("百分比%", , "30")
+        Dim DateS, DateE As Date
+        DateS = InputBox("开始日期", , "2008-4-1")
+        DateE = InputBox("结束日期", , "2008-4-30")
+        ' Only loads the matching share into the grid; nothing is deleted.
+        Me.OrdersTableAdapter.FillByPencent(Me.Res_dataDataSet.Orders, Pencent, DateS, DateE)
+    End Sub
+
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        Dim Pencent As Integer = InputBox("百分比%", , "30")
+        Dim DateS, DateE As Date
+        DateS = InputBox("开始日期", , "2008-4-1")
+        DateE = InputBox("结束日期", , "2008-4-30")
+        Dim SD As Integer = CInt(DateS.Day)
+        Dim ED As Integer = CInt(DateE.Day)
+        Dim DF As Date
+        ' One delete per day number from start day to end day, in the start date's year and month.
+        ' Days 5 to 7 give three calls. The end month is ignored, and an end day below the start
+        ' day deletes nothing.
+        For i As Integer = SD To ED
+            DF = DateS.Year & "-" & DateS.Month & "-" & i
+            Me.OrdersTableAdapter.DeleteQueryPercent(Pencent, DF, DF)
+        Next
+        MsgBox("Done")
+    End Sub
+
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+        FormHistorial.Show()
+
+    End Sub
+
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+        Me.Order_DetailsTableAdapter.DeleteQuery()
+        MsgBox("完成")
+        Me.Order_DetailsTableAdapter.Fill(Me.Res_dataDataSet.Order_Details)
+        Me.OrdersTableAdapter.Fill(Me.Res_dataDataSet.Orders)
+    End Sub
+
+    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
+        Me.OrdersTableAdapter.UpdateQueryNewOID(InputBox("请输入新的OID，目前日报表的OID是", "重设OID", Oid))
+        MsgBox("完成")
+        Me.Order_DetailsTableAdapter.Fill(Me.Res_dataDataSet.Order_Details)
+        Me.OrdersTableAdapter.Fill(Me.Res_dataDataSet.Orders)
+    End Sub
+End Class

@@ -1,0 +1,54 @@
+Partial Class FormMainMenu
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents 库存ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 管理ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 查询ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 商品列表ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 类别列表ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 设置ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 日报表ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 月报表ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 客户ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 客户列表ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OrderingMainBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents res_dataDataSet As RestauranteSQL.res_dataDataSet
+    Friend WithEvents CustomersBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents OrderingMainDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents LoginToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 帮助ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 帮助ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 关于ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 身份管理ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 销售排行榜ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TxtBoxInput As System.Windows.Forms.TextBox
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 网络数据库ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 主界面ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 快捷菜单ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 挂单列表ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 日报表ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 登录系统ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 商品列表ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 显示ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 退出系统ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 背景ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents BottomToolStripPanel As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents TopToolStripPanel As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents RightToolStripPanel As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents LeftToolStripPanel As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents ContentPanel As System.Windows.Forms.ToolStripContentPanel
+    Friend WithEvents 库存报警采购计划ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 锁定系统ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 访问主页ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,4 @@
+Partial Class FormTouchMain
+    Inherits System.Windows.Forms.Form
+
+End Class

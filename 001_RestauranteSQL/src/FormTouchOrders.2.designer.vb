@@ -1,0 +1,49 @@
+Partial Class FormTouchOrders
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ButtonCook As System.Windows.Forms.Button
+    Friend WithEvents TextBoxVISA As System.Windows.Forms.TextBox
+    Friend WithEvents OrdersBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Res_dataDataSet As RestauranteSQL.res_dataDataSet
+    Friend WithEvents TextBoxOthers As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxPay As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonFacInfo As System.Windows.Forms.Button
+    Friend WithEvents TextBoxPayMode As System.Windows.Forms.TextBox
+    Friend WithEvents PanelFuncion As System.Windows.Forms.Panel
+    Friend WithEvents CheckBoxAttach As System.Windows.Forms.CheckBox
+    Friend WithEvents ButtonRemove As System.Windows.Forms.Button
+    Friend WithEvents ButtonPrintF As System.Windows.Forms.Button
+    Friend WithEvents ButtonSave As System.Windows.Forms.Button
+    Friend WithEvents ButtonPrintAuto As System.Windows.Forms.Button
+    Friend WithEvents ButtonReturn As System.Windows.Forms.Button
+    Friend WithEvents ButtonCustomer As System.Windows.Forms.Button
+    Friend WithEvents ButtonPAY As System.Windows.Forms.Button
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxSerchAll As System.Windows.Forms.CheckBox
+    Friend WithEvents ButtonCloseMenu As System.Windows.Forms.Button
+    Friend WithEvents PanelSerch As System.Windows.Forms.Panel
+    Friend WithEvents ListViewTable As System.Windows.Forms.ListView
+    Friend WithEvents CategoriesDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents CategoriesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ProductsDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents ProductsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxSerch As System.Windows.Forms.TextBox
+    Friend WithEvents LabelPrintRow As System.Windows.Forms.Label
+    Friend WithEvents BindingNavigator1 As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Order_DetailsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ToolStripButtonDEL As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigator2 As System.Windows.Forms.BindingNavigator
+    Friend WithEvents TextBoxRemark As System.Windows.Forms.TextBox
+    Friend WithEvents LabelTotalBig As System.Windows.Forms.Label
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ProductID_Q As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents OrdersBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Order_DetailsDataGridView As System.Windows.Forms.DataGridView
+End Class

@@ -1,0 +1,61 @@
+Partial Class FormTouchOrders
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents OrdersBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents PanelTakeAway As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxAdress1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxAdress As System.Windows.Forms.ComboBox
+    Friend WithEvents CustomersBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TextBoxAddressNumber As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxEmploye As System.Windows.Forms.ComboBox
+    Friend WithEvents ConfigBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents BodyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CompanyNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Discunt_totalLabel As System.Windows.Forms.Label
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QuantityTotal_Q As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Order_Qry_TotalDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents Order_Qry_TotalBindingSource As System.Windows.Forms.BindingSource
+
+    Friend WithEvents ComboBoxDiscunt As System.Windows.Forms.ComboBox
+    Friend WithEvents ConsumerOnOrderTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxDiscunt As System.Windows.Forms.TextBox
+    Friend WithEvents RequiredDateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents StatusComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents CustomerIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents QuantityTotalLabel1 As System.Windows.Forms.Label
+    Friend WithEvents SubtotalLabel1 As System.Windows.Forms.Label
+    Friend WithEvents PanelTitle As System.Windows.Forms.Panel
+    Friend WithEvents OrderIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AlbaranIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FacturaIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxOrderDate As System.Windows.Forms.TextBox
+    Friend WithEvents LabelShipCity As System.Windows.Forms.Label
+    Private WithEvents ConfigTableAdapter As RestauranteSQL.res_dataDataSetTableAdapters.ConfigTableAdapter
+    Private WithEvents ProductsTableAdapter As RestauranteSQL.res_dataDataSetTableAdapters.ProductsTableAdapter
+    Private WithEvents CustomersTableAdapter As RestauranteSQL.res_dataDataSetTableAdapters.CustomersTableAdapter
+    Private WithEvents Order_DetailsTableAdapter As RestauranteSQL.res_dataDataSetTableAdapters.Order_DetailsTableAdapter
+    Private WithEvents OrdersTableAdapter As RestauranteSQL.res_dataDataSetTableAdapters.OrdersTableAdapter
+    Private WithEvents OrderingMainTableAdapter As RestauranteSQL.res_dataDataSetTableAdapters.OrderingMainTableAdapter
+    Private WithEvents Order_Qry_TotalTableAdapter As RestauranteSQL.res_dataDataSetTableAdapters.Order_Qry_TotalTableAdapter
+    Private WithEvents Order_Subtotals_DayTableAdapter As RestauranteSQL.res_dataDataSetTableAdapters.Order_Subtotals_DayTableAdapter
+    Friend WithEvents StreeNameBindingSource As System.Windows.Forms.BindingSource
+    Private WithEvents StreeNameTableAdapter As RestauranteSQL.res_dataDataSetTableAdapters.StreeNameTableAdapter
+    Public WithEvents Timer_MenuID As System.Windows.Forms.Timer
+    Public WithEvents TimerClose As System.Windows.Forms.Timer
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Public WithEvents TimerIMP As System.Windows.Forms.Timer
+    Private WithEvents CategoriesTableAdapter As RestauranteSQL.res_dataDataSetTableAdapters.CategoriesTableAdapter
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Public WithEvents TimerUserCodeFromProduct As System.Windows.Forms.Timer
+    Friend WithEvents TimerBak As System.Windows.Forms.Timer
+    Friend WithEvents TimerFindCustomer As System.Windows.Forms.Timer
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonPad_Num0 As System.Windows.Forms.Button
+    Friend WithEvents ButtonPad_Jia As System.Windows.Forms.Button
+    Friend WithEvents ButtonPad_Num1 As System.Windows.Forms.Button
+End Class

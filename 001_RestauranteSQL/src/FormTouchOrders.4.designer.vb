@@ -1,0 +1,54 @@
+Partial Class FormTouchOrders
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ButtonPad_Num6 As System.Windows.Forms.Button
+    Friend WithEvents ButtonPad_Num2 As System.Windows.Forms.Button
+    Friend WithEvents ButtonPad_Num5 As System.Windows.Forms.Button
+    Friend WithEvents ButtonPad_Num3 As System.Windows.Forms.Button
+    Friend WithEvents ButtonPad_Num7 As System.Windows.Forms.Button
+    Friend WithEvents ButtonPad_Num4 As System.Windows.Forms.Button
+    Friend WithEvents ButtonPad_Enter As System.Windows.Forms.Button
+    Friend WithEvents ButtonPad_Num8 As System.Windows.Forms.Button
+    Friend WithEvents ButtonPad_Jian As System.Windows.Forms.Button
+    Friend WithEvents ButtonPad_Point As System.Windows.Forms.Button
+    Friend WithEvents ButtonPad_Num9 As System.Windows.Forms.Button
+    Friend WithEvents TextBoxCantidad As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_PPrice As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Pcantidad As System.Windows.Forms.Label
+    Friend WithEvents Label_PPrice As System.Windows.Forms.Label
+    Friend WithEvents Label_Pname As System.Windows.Forms.Label
+    Friend WithEvents ButtonEnter As System.Windows.Forms.Button
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CategoryID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabControl_Categories As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxPCODE As System.Windows.Forms.TextBox
+    Friend WithEvents HScrollBar1 As System.Windows.Forms.HScrollBar
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonPayMode4 As System.Windows.Forms.Button
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSerchMenu As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents PanelInput1 As System.Windows.Forms.Panel
+    Friend WithEvents PanelInput1_ButtonOK As System.Windows.Forms.Button
+    Friend WithEvents PanelInput1_TextBoxQuinty As System.Windows.Forms.TextBox
+    Friend WithEvents PanelInput1_ButtonADD As System.Windows.Forms.Button
+    Friend WithEvents PanelInput1_ButtonMenos As System.Windows.Forms.Button
+    Friend WithEvents ImageListTable As System.Windows.Forms.ImageList
+    Friend WithEvents PanelInput2 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonMore As System.Windows.Forms.Button
+    Friend WithEvents ProductID_p As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UserCode_p As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ProductName_p As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CategoryID_p As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Discount_p As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UnitPrice_p As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UnitPrice2_p As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UnitsInStock_p As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ProductName2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CategoryIDD As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+End Class
