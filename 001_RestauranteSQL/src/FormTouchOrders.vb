@@ -63,8 +63,6 @@ Partial Public Class FormTouchOrders
     ''' False keeps the process alive after the form closes.
     ''' </summary>
     Dim mythread1 As Thread
-    Dim RecordHistory As Boolean
-    Dim CloseForm As Boolean
     ''' <summary>
     ''' The Public fields in this list are readable and writable by any code holding the form. The
     ''' Dim fields around them are Private.
@@ -72,33 +70,22 @@ Partial Public Class FormTouchOrders
     Public id_from_nemu As String
     Public Rowid_from_nemu As Integer
 
-    Dim payok As Boolean
 
     ''' <summary>
     ''' String fields start as Nothing, not as an empty string. In Visual Basic, Nothing = ""
     ''' compares True, but calling .Length or .Trim on Nothing throws NullReferenceException.
     ''' </summary>
     Dim Cook_ticket1 As String
-    Dim row_Error As Boolean
     ''' <summary>
     ''' Every Boolean flag starts False and keeps its value for the life of the instance. Showing
     ''' the same instance again does not reset any of them.
     ''' </summary>
-    Dim printed As Boolean
     Dim prn_stringHEAD As String
     Dim prn_string As String
     Dim prn_stringFOOT As String
     Dim prn_stringB As String
-    Dim Loadok As Boolean
     Dim debug_alex As Boolean
 
-    Dim NewLine As Boolean
-    Dim MakeVouchers As Single
-    Dim SubTotal As Single
-    Dim PayMode As String
-    Dim VISA As Single
-    Dim PayOthers As String
-    Dim VouchersID As Integer
     ''' <summary>
     ''' LimitDate holds Date.MinValue (1 January 0001) until it is assigned. Before then, a test
     ''' such as LimitDate &lt; Today is already True.
@@ -112,24 +99,15 @@ Partial Public Class FormTouchOrders
     ''' </summary>
     Dim FacturaID As Integer
     Dim AlbaranID As Integer
-    Dim OrderID As Integer
 
-    Dim TotalTax As Single
-    Dim CRLF As String
-    Dim AppPath As String
     Public remark As String
 
-    Dim imp_cook As Boolean
 
 
-    Dim IsEdit As Boolean
-
-    Dim NoSave As Boolean
-
-    Dim Chg_Price As Boolean
 
 
-    Dim Str_percent_now As String
+
+
 
 
 End Class

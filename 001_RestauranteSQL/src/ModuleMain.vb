@@ -82,11 +82,10 @@ Module ModuleMain
     Public Stopwatch1 As New Stopwatch()
     Public Authority_LevelUp As Boolean = False
     ''' <summary>
-    ''' Must stay below AppPath, because module fields initialise in declaration order and this call
-    ''' reads AppPath. It runs when the module is first used, so a missing or altered DLL stops the
-    ''' application at that point.
+    ''' Set by getHWFingerPrinter as the first step of the program's start (MyApplication_Startup),
+    ''' so a missing or altered DLL stops the application before anything else runs.
     ''' </summary>
-    Public HWFingerPrinterKey As String = getHWFingerPrinter()
+    Public HWFingerPrinterKey As String
     Public multi_leng_str As New ClassTicketStr(IIf(My.Settings.PrintTicketLang1 = 0, 0, My.Settings.PrintTicketLang1))
     ''' <summary>
     ''' Target schema version. The upgrade loop keeps calling ChkDbVer until SysInfo.DBver is
