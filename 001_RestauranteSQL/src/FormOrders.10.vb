@@ -434,7 +434,11 @@ Partial Public Class FormOrders
         ' FormPayMode4 is the reused default instance, so the amount is reset to 0 before each
         ' display. The sale log entry records the subtotal as it is when the button is pressed.
         FormPayMode4.NumericUpDown1.Value = 0
-        FormPayMode4.ShowDialog()
+        If FormPayMode4.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            ' The vouchers taken are kept in the order's Vouchers column and saved with it.
+            Vouchers = FormPayMode4.NumericUpDown1.Value
+            CType(OrdersBindingSource.Current, DataRowView)("Vouchers") = Vouchers
+        End If
     End Sub
 
     Private Sub ListViewTable_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewTable.SelectedIndexChanged

@@ -66,7 +66,7 @@ Partial Public Class FormOrders
     End Sub
 
 
-    Private Sub StatusComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StatusComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusComboBox.SelectedIndexChanged
         Try
             LabelStatus.Text = StatusTxtFromComboBoxTEXT(StatusComboBox.Text)
         Catch ex As Exception

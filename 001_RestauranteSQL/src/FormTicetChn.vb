@@ -58,9 +58,22 @@ Public Class FormTicetChn
 
 
         e.Graphics.DrawString(prn_stringHEAD, New Font("Chinese2312_2x1", 10), Brushes.Black, rectPrintingArea, bFormat)
+        ' The body starts below the head rather than over it.
+        rectPrintingArea.Y += e.Graphics.MeasureString(prn_stringHEAD, New Font("Chinese2312_2x1", 10), PageWidth).Height
 
         e.Graphics.DrawString(prn_string, New Font("Chinese2312_2x1", 9.5), Brushes.Black, rectPrintingArea, bFormat)
 
+    End Sub
+
+    ''' <summary>
+    ''' Prints Head in the larger type and Body below it on the receipt printer
+    ''' (My.Settings.PrinterName, or the default printer when none is set).
+    ''' </summary>
+    Public Sub PrintTicket(ByVal Head As String, ByVal Body As String)
+        prn_stringHEAD = Head
+        prn_string = Body
+        If My.Settings.PrinterName <> "" Then PrintDocument1.PrinterSettings.PrinterName = My.Settings.PrinterName
+        PrintDocument1.Print()
     End Sub
 
 End Class

@@ -2,6 +2,14 @@ Partial Public Class FormTouchOrders
     Inherits System.Windows.Forms.Form
 
     Private Sub PrintTicketChn()
+        PrintTicketChn(RequiredDateTextBox, FacturaIDTextBox, PanelTakeAway, TextBoxAdress, TextBoxAddressNumber, CompanyNameTextBox, BodyTextBox, OrderIDTextBox, Order_DetailsDataGridView, CheckBoxAttach, SubtotalLabel1, Discunt_totalLabel, CustomerIDTextBox, Base, TotalTax, total_price, Me)
+    End Sub
+
+    ''' <summary>
+    ''' The customer ticket in the TicketChn layout, built from the controls of an order form:
+    ''' FormTouchOrders and FormOrders, which has the same ones, print it here.
+    ''' </summary>
+    Friend Shared Sub PrintTicketChn(ByVal RequiredDateTextBox As TextBox, ByVal FacturaIDTextBox As TextBox, ByVal PanelTakeAway As Panel, ByVal TextBoxAdress As ComboBox, ByVal TextBoxAddressNumber As TextBox, ByVal CompanyNameTextBox As TextBox, ByVal BodyTextBox As TextBox, ByVal OrderIDTextBox As TextBox, ByVal Order_DetailsDataGridView As DataGridView, ByVal CheckBoxAttach As CheckBox, ByVal SubtotalLabel1 As Label, ByVal Discunt_totalLabel As Label, ByVal CustomerIDTextBox As TextBox, ByVal Base As Single, ByVal TotalTax As Single, ByVal total_price As Single, ByVal OrderForm As Form)
 
         ' The sub returns before anything is built, so there is no preview either when PrintTicket
         ' is false.
@@ -513,7 +521,7 @@ ENDPrint:
         Catch ex As Exception
             ' Any error not caught above closes the order screen itself.
             MsgBox("Ticket ERR" & ex.Message)
-            Me.Close()
+            OrderForm.Close()
         End Try
     End Sub
 

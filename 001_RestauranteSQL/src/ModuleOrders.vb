@@ -1,0 +1,52 @@
+''' <summary>
+''' What the order screens share: the pause between two UI steps, the ticket date formats and
+''' finding a product by the code typed for an order line.
+''' </summary>
+Module ModuleOrders
+
+    ''' <summary>
+    ''' The values of My.Settings.DateFormat: 0 prints d/M/yyyy, 1 the culture's general date and
+    ''' time ("g"), 2 its full date and time ("f").
+    ''' </summary>
+    Public Enum ComBoDateFormat
+        Spanish_DateFormat = 0
+        numericShortDateLongTime = 1
+        numericShortDate = 2
+    End Enum
+
+    ''' <summary>
+    ''' Blocks the calling thread for ms milliseconds.
+    ''' </summary>
+    Public Sub Sleep(ByVal ms As Integer)
+        System.Threading.Thread.Sleep(ms)
+    End Sub
+
+    ''' <summary>
+    ''' The product whose UserCode or BarCode is code, with its category's kitchen flags, or Nothing
+    ''' when no product has that code.
+    ''' </summary>
+    Public Function ProductByCode(ByVal code As String) As DataRow
+        Dim t As New DataTable
+        Using da As New SqlClient.SqlDataAdapter("SELECT Products.ProductID, Products.UserCode, Products.ProductName, Products.ProductName2, Products.UnitPrice, Products.Discount, Products.Tax, Categories.PrintCookTicket, Categories.PrintCookTicket2 FROM Products LEFT JOIN Categories ON Products.CategoryID = Categories.CategoryID WHERE (Products.UserCode = @Code) OR (Products.BarCode = @Code)", My.Settings.ConnectionString)
+            da.SelectCommand.Parameters.AddWithValue("@Code", code)
+            da.Fill(t)
+        End Using
+        If t.Rows.Count = 0 Then Return Nothing
+        Return t.Rows(0)
+    End Function
+
+    ''' <summary>
+    ''' Makes line (an Order Details row) a line of product p: its code, name, price, discount and
+    ''' tax. A line without a quantity, or with 0, gets 1.
+    ''' </summary>
+    Public Sub FillOrderLine(ByVal line As DataRow, ByVal p As DataRow)
+        line("ProductID") = p("ProductID")
+        line("UserCode") = p("UserCode")
+        line("ProductName") = p("ProductName")
+        line("UnitPrice") = p("UnitPrice")
+        line("Discount") = IIf(IsDBNull(p("Discount")), 0, p("Discount"))
+        line("Tax") = IIf(IsDBNull(p("Tax")), 0, p("Tax"))
+        If IsDBNull(line("Quantity")) OrElse CDbl(line("Quantity")) = 0 Then line("Quantity") = 1
+    End Sub
+
+End Module
