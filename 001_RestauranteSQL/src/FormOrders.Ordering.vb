@@ -228,7 +228,9 @@ Partial Public Class FormOrders
                 FillOrderLine(line, p)
                 CookLines(line) = p
             Else
-                If code <> "" Then MsgBox("[" & code & "] ?", MsgBoxStyle.Exclamation, Text)
+                ' Told in the status bar with a beep, so that scanning can go on.
+                Beep()
+                MsgToolStripStatusLabel.Text = code & IIf(My.Settings.Language = "es-ES", ": no existe", IIf(My.Settings.Language = "en", ": unknown code", ": 没有这个编码"))
                 If IsDBNull(UserCodeOld) OrElse UserCodeOld Is Nothing Then
                     For Each item As DataRowView In Order_DetailsBindingSource.List
                         If item.Row Is line Then item.Delete() : Exit For
@@ -333,6 +335,12 @@ Partial Public Class FormOrders
         If r >= 0 And r < ProductsDataGridView.RowCount Then ProductsDataGridView.CurrentCell = ProductsDataGridView.Rows(r).Cells("ProductName_p")
     End Sub
 #End Region
+
+    Private Sub FormOrders_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        ' A form kept hidden between orders (TouchOrderingStayMem) takes the next order when it is
+        ' shown again; the first order comes through init.
+        If Visible And Loadok Then init_Categories()
+    End Sub
 
     Private Sub BodyTextBox_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BodyTextBox.KeyUp
         If e.KeyCode = Keys.Enter Then Order_DetailsDataGridView.Focus()
