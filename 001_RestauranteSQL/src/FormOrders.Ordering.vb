@@ -177,7 +177,7 @@ Partial Public Class FormOrders
             If item IsNot Nothing AndAlso CookLines.ContainsKey(item.Row) Then
                 Dim p As DataRow = CookLines(item.Row)
                 Dim name As String = IIf(My.Settings.CookChnName AndAlso p("ProductName2").ToString <> "", p("ProductName2").ToString, p("ProductName").ToString)
-                Dim cook As String = item("Quantity").ToString.Replace(".00", "") & " x " & name
+                Dim cook As String = CDbl(item("Quantity")).ToString("0.##") & " x " & name
                 If p("PrintCookTicket") IsNot DBNull.Value AndAlso p("PrintCookTicket") Then Order_DetailsDataGridView.Rows(i).Cells("CookStr").Value = cook
                 If p("PrintCookTicket2") IsNot DBNull.Value AndAlso p("PrintCookTicket2") Then Order_DetailsDataGridView.Rows(i).Cells("CookStr2").Value = cook
             End If
