@@ -4,6 +4,7 @@ Option Explicit On
 Partial Public Class res_dataDataSet
     Inherits System.Data.DataSet
     
+#If False Then ' the 27 table properties repeated in res_dataDataSet.Designer.vb: that fuller copy builds
     Public ReadOnly Property AccountPayableMaster() As AccountPayableMasterDataTable
         Get
             Return Me.tableAccountPayableMaster
@@ -165,6 +166,7 @@ Partial Public Class res_dataDataSet
             Return Me.tableExpenseIncomeTotal
         End Get
     End Property
+#End If
     
     <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Content),  _

@@ -2,7 +2,7 @@ Partial Public Class res_dataDataSet
     Inherits Global.System.Data.DataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableAccountPayableMaster = CType(MyBase.Tables("AccountPayableMaster"),AccountPayableMasterDataTable)
         If (initTable = true) Then
             If (Not (Me.tableAccountPayableMaster) Is Nothing) Then
