@@ -109,13 +109,12 @@ Namespace res_dataDataSetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(1) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT OrderDate, Status, SUM(SubTotal) AS SubTotal FROM Orders GROUP BY OrderDa"& _ 
-                "te, Status"
+            Me._commandCollection(0).CommandText = "SELECT OrderDate, Status, SubTotal FROM Order_DayMoney"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT OrderDate, Status, SUM(SubTotal) AS SubTotal FROM Orders WHERE (OrderDate"& _ 
-                " BETWEEN @OrderDate AND @OrderDate2) GROUP BY OrderDate, Status"
+            Me._commandCollection(1).CommandText = "SELECT OrderDate, Status, SubTotal FROM Order_DayMoney WHERE (OrderDate BETWEEN "& _ 
+                "@OrderDate AND @OrderDate2)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@OrderDate", Global.System.Data.SqlDbType.SmallDateTime, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "OrderDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@OrderDate2", Global.System.Data.SqlDbType.SmallDateTime, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "OrderDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

@@ -110,14 +110,12 @@ Namespace res_dataDataSetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(1) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT OrderDate, SUM(Cash) AS CashTotal, SUM(VISA) AS VisaTotal, SUM(PayOthers)"& _ 
-                " AS PayOthersTotal FROM Orders GROUP BY OrderDate"
+            Me._commandCollection(0).CommandText = "SELECT OrderDate, CashTotal, VisaTotal, PayOthersTotal FROM Order_PayMode"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT OrderDate, SUM(Cash) AS CashTotal, SUM(VISA) AS VisaTotal, SUM(PayOthers)"& _ 
-                " AS PayOthersTotal FROM Orders WHERE (OrderDate BETWEEN @OrderDate AND @OrderDat"& _ 
-                "e2) GROUP BY OrderDate"
+            Me._commandCollection(1).CommandText = "SELECT OrderDate, CashTotal, VisaTotal, PayOthersTotal FROM Order_PayMode WHERE "& _ 
+                "(OrderDate BETWEEN @OrderDate AND @OrderDate2)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@OrderDate", Global.System.Data.SqlDbType.SmallDateTime, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "OrderDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@OrderDate2", Global.System.Data.SqlDbType.SmallDateTime, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "OrderDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

@@ -111,11 +111,8 @@ Namespace res_dataDataSetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT [Order Details].OrderID, [Order Details].ProductID, SUM([Order Details].Q"& _ 
-                "uantity) AS QuantityTotal, SUM([Order Details].UnitPrice * [Order Details].Quant"& _ 
-                "ity * (1 - [Order Details].Discount / 100)) AS Subtotal, Orders.Status FROM [Ord"& _ 
-                "er Details] INNER JOIN Orders ON [Order Details].OrderID = Orders.OrderID GROUP "& _ 
-                "BY [Order Details].OrderID, [Order Details].ProductID, Orders.Status"
+            Me._commandCollection(0).CommandText = "SELECT OrderID, ProductID, QuantityTotal, Subtotal, Status FROM [Order Qry Total"& _ 
+                "]"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
     End Class
