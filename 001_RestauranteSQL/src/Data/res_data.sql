@@ -115,3 +115,27 @@ VALUES (N'admin', N'1234', 1, 1, 1, 1, 1, 1, 1, 1)
 GO
 INSERT INTO SysInfo (DBver) VALUES (N'20160204')
 GO
+GO
+-- Tables 1-20: a table is a Customers row whose CustomerID and Phone are its number.
+INSERT INTO Customers (CustomerID, CompanyName, Phone) VALUES
+  (N'1', N'Mesa 1', N'1'),
+  (N'2', N'Mesa 2', N'2'),
+  (N'3', N'Mesa 3', N'3'),
+  (N'4', N'Mesa 4', N'4'),
+  (N'5', N'Mesa 5', N'5'),
+  (N'6', N'Mesa 6', N'6'),
+  (N'7', N'Mesa 7', N'7'),
+  (N'8', N'Mesa 8', N'8'),
+  (N'9', N'Mesa 9', N'9'),
+  (N'10', N'Mesa 10', N'10'),
+  (N'11', N'Mesa 11', N'11'),
+  (N'12', N'Mesa 12', N'12'),
+  (N'13', N'Mesa 13', N'13'),
+  (N'14', N'Mesa 14', N'14'),
+  (N'15', N'Mesa 15', N'15'),
+  (N'16', N'Mesa 16', N'16'),
+  (N'17', N'Mesa 17', N'17'),
+  (N'18', N'Mesa 18', N'18'),
+  (N'19', N'Mesa 19', N'19'),
+  (N'20', N'Mesa 20', N'20')
+GO
