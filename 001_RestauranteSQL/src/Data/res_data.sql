@@ -115,7 +115,6 @@ VALUES (N'admin', N'1234', 1, 1, 1, 1, 1, 1, 1, 1)
 GO
 INSERT INTO SysInfo (DBver) VALUES (N'20160204')
 GO
-GO
 -- Tables 1-20: a table is a Customers row whose CustomerID and Phone are its number.
 INSERT INTO Customers (CustomerID, CompanyName, Phone) VALUES
   (N'1', N'Mesa 1', N'1'),
