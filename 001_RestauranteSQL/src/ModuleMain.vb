@@ -404,7 +404,7 @@ Module ModuleMain
         With sms
             .DeliveryMethod = SmtpDeliveryMethod.Network
             ' Blank mail settings fall back to the built-in account, password and host.
-            .Credentials = New NetworkCredential(IIf(My.Settings.mailID.Length = 0, "notify@mail.example", My.Settings.mailID), IIf(My.Settings.mailPW.Length = 0, "YOUR_MAIL_PASSWORD", My.Settings.mailPW))
+            .Credentials = New NetworkCredential(CStr(IIf(My.Settings.mailID.Length = 0, "notify@mail.example", My.Settings.mailID)), CStr(IIf(My.Settings.mailPW.Length = 0, "YOUR_MAIL_PASSWORD", My.Settings.mailPW)))
             .Host = IIf(My.Settings.mailSmtp.Length = 0, "smtp.gmail.com", My.Settings.mailSmtp)
             ' Port 587 with EnableSsl uses STARTTLS on the submission port.
             .Port = 587
