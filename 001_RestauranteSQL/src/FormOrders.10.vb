@@ -490,14 +490,14 @@ Partial Public Class FormOrders
                         TextBoxDiscunt.Enabled = True
                         ' Gold background signals that edits are unlocked; the timer restores
                         ' LightCyan.
-                        Me.BackColor = Color.Gold
+                        Me.BackColor = System.Drawing.Color.Gold
                         Try
                             If My.Settings.PrintedNoChgOrdersDetails And IsNumeric(LabelPrintRow.Text) Then
                                 ' The bound is inclusive: LabelPrintRow "5" unlocks rows 0 through
                                 ' 5, six rows in all.
                                 For i As Integer = 0 To LabelPrintRow.Text
                                     Order_DetailsDataGridView.Rows(i).ReadOnly = False
-                                    Order_DetailsDataGridView.Rows(i).DefaultCellStyle.BackColor = Color.SandyBrown
+                                    Order_DetailsDataGridView.Rows(i).DefaultCellStyle.BackColor = System.Drawing.Color.SandyBrown
                                 Next
                             End If
 
@@ -529,7 +529,7 @@ Partial Public Class FormOrders
             Order_DetailsDataGridView.Columns("UnitPrice_Orders").ReadOnly = My.Settings.OrderDtoAndDelLock
             Order_DetailsDataGridView.Columns("ProductName_Orders").ReadOnly = My.Settings.OrderDtoAndDelLock
             Order_DetailsDataGridView.Columns("Discount_Orders").ReadOnly = My.Settings.OrderDtoAndDelLock
-            Me.BackColor = Color.LightCyan
+            Me.BackColor = System.Drawing.Color.LightCyan
             Try
                 If IsNumeric(LabelPrintRow.Text) Then
                     ' The printed-row marker is cleared when the grid has fewer than marker + 2
@@ -548,7 +548,7 @@ Partial Public Class FormOrders
                         Else
                             Order_DetailsDataGridView.Rows(i).ReadOnly = True
                         End If
-                        Order_DetailsDataGridView.Rows(i).DefaultCellStyle.BackColor = Color.Yellow
+                        Order_DetailsDataGridView.Rows(i).DefaultCellStyle.BackColor = System.Drawing.Color.Yellow
                     Next
                 End If
 

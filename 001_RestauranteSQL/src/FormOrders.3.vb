@@ -89,7 +89,7 @@ Partial Public Class FormOrders
             End Try
             Try
                 If My.Settings.PrintedNoChgOrdersDetails And IsNumeric(LabelPrintRow.Text) Then
-                    For i = 0 To LabelPrintRow.Text
+                    For i As Integer = 0 To LabelPrintRow.Text
                         If i >= Order_DetailsDataGridView.RowCount - 1 Then Exit For
                         If ButtonAdmin.Visible Then
 
