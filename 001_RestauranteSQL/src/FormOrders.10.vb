@@ -155,7 +155,7 @@ Partial Public Class FormOrders
             ' Orders is written before Order_Details, which keeps the parent order ahead of its
             ' detail lines.
             Me.Validate()
-            Me.OrdersBindingSource.EndEdit()
+            EndOrderEdit()
             Me.OrdersTableAdapter.Update(Res_dataDataSet.Orders)
             Me.Order_DetailsBindingSource.EndEdit()
             Me.Order_DetailsTableAdapter.Update(Res_dataDataSet.Order_Details)

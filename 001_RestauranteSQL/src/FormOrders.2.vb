@@ -357,8 +357,8 @@ Partial Public Class FormOrders
 
     Private Sub FormMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        ' The thread only marshals init back to the UI thread. Invoke waits until the UI thread
-        ' runs init, which happens after Load returns and messages are pumped again.
+        ' The thread only hands init to the UI thread, which runs it after Load returns and messages
+        ' are pumped again (BeginInvoke: under Mono, Invoke from another thread runs init there).
         Dim Thread_Init As New Thread(AddressOf Startinit)
         Thread_Init.Start()
 
@@ -366,6 +366,6 @@ Partial Public Class FormOrders
 
     Private Sub Startinit()
 
-        Me.Invoke(New initDelegate(AddressOf init))
+        Me.BeginInvoke(New initDelegate(AddressOf init))
     End Sub
 End Class

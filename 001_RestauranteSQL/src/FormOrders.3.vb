@@ -220,6 +220,7 @@ Partial Public Class FormOrders
         End If
 
 
+        EndOrderEdit()
         set_log_sale(OrderIDTextBox.Text, "T:" & CustomerIDTextBox.Text & "(" & My.Computer.Name & ")" & TextBoxEmploye.Text & "  初始化单据结束,使用时间 " & Stopwatch1.Elapsed.Milliseconds & " 微秒", 0)
         '===========================================================
 

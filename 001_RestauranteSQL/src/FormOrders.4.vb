@@ -15,7 +15,7 @@ Partial Public Class FormOrders
             ' Validate and EndEdit commit values still held in controls, so GetChanges below sees
             ' them.
             Me.Validate()
-            OrdersBindingSource.EndEdit()
+            EndOrderEdit()
             Try
                 Order_DetailsBindingSource.EndEdit()
             Catch E As Exception

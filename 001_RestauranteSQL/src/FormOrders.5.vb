@@ -60,7 +60,7 @@ Partial Public Class FormOrders
         ' Validate and EndEdit push in-progress cell and row edits into the dataset. GetChanges
         ' below would miss them otherwise.
         Me.Validate()
-        Me.OrdersBindingSource.EndEdit()
+        EndOrderEdit()
         Try
             Me.Order_DetailsBindingSource.EndEdit()
         Catch ex As Exception

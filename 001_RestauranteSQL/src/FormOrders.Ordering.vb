@@ -41,6 +41,21 @@ Partial Public Class FormOrders
     End Sub
 
     ''' <summary>
+    ''' Ends the edit of the order's row as .NET does, reading the boxes into it first. Mono ends it
+    ''' without reading them, and a new row without its OrderID would then be dropped.
+    ''' </summary>
+    Private Sub EndOrderEdit()
+        For Each b As Binding In OrdersBindingSource.CurrencyManager.Bindings
+            Try
+                b.WriteValue()
+            Catch ex As Exception
+                ' An empty box over a number keeps the row's value, as .NET does.
+            End Try
+        Next
+        OrdersBindingSource.EndEdit()
+    End Sub
+
+    ''' <summary>
     ''' Writes the open order straight to the database: its Orders row (inserted when the database
     ''' does not hold it yet) and its lines, which replace the stored ones. The data set's changes
     ''' are then accepted, so the table adapters do not send them again.
@@ -48,7 +63,7 @@ Partial Public Class FormOrders
     Private Sub saveSQL()
         Me.Validate()
         Try
-            OrdersBindingSource.EndEdit()
+            EndOrderEdit()
             Order_DetailsBindingSource.EndEdit()
         Catch ex As Exception
             Order_DetailsDataGridView.CancelEdit()

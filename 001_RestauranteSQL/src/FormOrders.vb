@@ -162,5 +162,8 @@ Partial Public Class FormOrders
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        ' The designer's DataMember, which Mono drops while InitializeComponent runs: without it
+        ' the lines grid would list the orders.
+        Order_DetailsBindingSource.DataMember = "FK_Order Details_Orders"
     End Sub
 End Class
