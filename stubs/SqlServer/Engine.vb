@@ -23,7 +23,7 @@ Public Class Engine
     Implements IDisposable
     Private Const RI As RegexOptions = RegexOptions.IgnoreCase Or RegexOptions.Singleline
     Private ReadOnly srv As Server, cn As SqliteConnection
-    Private prm As Dictionary(Of String, Object), ts As TSql
+    Private prm As Dictionary(Of String, Object), ts As TSql, fmtOnly As Boolean
     Public ReadOnly Db As String
 
     Public Sub New(srv As Server, db As String)
@@ -62,7 +62,10 @@ Public Class Engine
         End If
         m = Rx(t, "^(BEGIN|COMMIT|ROLLBACK)\s+TRAN(SACTION)?\b")
         If m.Success Then Raw(m.Groups(1).Value) : res.Add(New Result) : Return
-        If Rx(t, "^(SET|USE|PRINT)\b").Success Then res.Add(New Result) : Return   ' session options: nothing to keep
+        m = Rx(t, "^SET\s+FMTONLY\s+(ON|OFF)")
+        If m.Success Then fmtOnly = m.Groups(1).Value.ToUpper() = "ON"
+        If Rx(t, "^(SET|USE|PRINT)\b").Success Then res.Add(New Result) : Return   ' other session options: nothing to keep
+        If fmtOnly AndAlso Not Rx(t, "^SELECT\b").Success Then res.Add(New Result) : Return   ' FMTONLY: metadata only
         m = Rx(t, "^BACKUP\s+DATABASE\s+(\S+)\s+TO\s+DISK\s*=\s*(\x01\d+\x02)")
         If m.Success Then
             Dim dest = ts.Str(m.Groups(2).Value)
@@ -174,6 +177,7 @@ Public Class Engine
             Next
             Using rd = cmd.ExecuteReader()
                 If rd.FieldCount > 0 Then r = Rows(rd, t)
+                If fmtOnly Then r.Rows.Clear() : r.Count = -1
                 If Rx(t, "^(INSERT|UPDATE|DELETE)\b").Success Then r.Count = rd.RecordsAffected
             End Using
         End Using

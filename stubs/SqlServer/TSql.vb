@@ -84,10 +84,11 @@ Public Class TSql
     Public Function Split(s As String) As List(Of String)
         Dim out As New List(Of String), start = 0
         Dim kw As New Regex("\G[ \t\r]*(INSERT|UPDATE|DELETE|CREATE|DROP|ALTER|TRUNCATE|IF|EXEC|EXECUTE|BACKUP|SELECT|SET|PRINT|USE)\b", RegexOptions.IgnoreCase)
-        Dim add = Sub(e As Integer)
+        Dim opt As New Regex("\GSET\s+((FMTONLY|NO_BROWSETABLE|NOCOUNT|ANSI_\w+|QUOTED_IDENTIFIER|XACT_ABORT|ARITHABORT)\s+(ON|OFF)\b|IDENTITY_INSERT\b|TRANSACTION\s+ISOLATION\b)", RegexOptions.IgnoreCase)
+        Dim add = Sub(e As Integer, nx As Integer)
                       Dim t = s.Substring(start, e - start).Trim()
                       If t <> "" Then out.Add(t)
-                      start = e + 1
+                      start = nx
                   End Sub
         Dim depth = 0, i = 0
         While i < s.Length
@@ -95,14 +96,16 @@ Public Class TSql
                 Case "["c, """"c : i = s.IndexOf(If(s(i) = "["c, "]"c, """"c), i + 1) : If i < 0 Then i = s.Length
                 Case "("c : depth += 1
                 Case ")"c : depth -= 1
-                Case ";"c : If depth = 0 Then add(i)
+                Case ";"c : If depth = 0 Then add(i, i + 1)
                 Case ControlChars.Lf
                     Dim m = kw.Match(s, i + 1)
-                    If depth = 0 AndAlso m.Success AndAlso NewStatement(s.Substring(start, i - start).Trim(), m.Groups(1).Value.ToUpper()) Then add(i)
+                    If depth = 0 AndAlso m.Success AndAlso NewStatement(s.Substring(start, i - start).Trim(), m.Groups(1).Value.ToUpper()) Then add(i, i + 1)
+                Case "S"c, "s"c   ' a session option starts a statement anywhere
+                    If depth = 0 AndAlso (i = 0 OrElse Not Char.IsLetterOrDigit(s(i - 1))) AndAlso opt.IsMatch(s, i) Then add(i, i)
             End Select
             i += 1
         End While
-        If start < s.Length Then add(s.Length)
+        If start < s.Length Then add(s.Length, s.Length)
         Return out
     End Function
 
