@@ -18,6 +18,8 @@ Public Class SqlServerFixture
         server = New SqlServer.Server(0, Folder, Path.Combine(root.FullName, "001_RestauranteSQL", "src", "Data", "res_data.sql"), "res_data")
         server.Start()
         ConnectionString = "Data Source=.\SQLEXPRESS," & server.Port & ";Initial Catalog=res_data;User ID=sa;Password=sa"
+        ' The program's connection setting points at the stand-in, as the start would find it configured.
+        RestauranteSQL.My.MySettings.Default.Item("ConnectionString") = ConnectionString
     End Sub
 
     Public Function Open() As SqlConnection
