@@ -346,7 +346,7 @@ Public Class Engine
         Dim r As New Result
         If name.ToLower() = "sp_databases" Then
             r.Cols = New List(Of Col) From {New Col With {.Name = "DATABASE_NAME", .Kind = "nvarchar", .Size = 128}, New Col With {.Name = "DATABASE_SIZE", .Kind = "int", .Size = 4}, New Col With {.Name = "REMARKS", .Kind = "nvarchar", .Size = 254}}
-            For Each f In Directory.GetFiles(srv.Folder, "*.db")
+            For Each f In Directory.GetFiles(srv.Folder, "*.mdf")
                 r.Rows.Add({Path.GetFileNameWithoutExtension(f), CLng(New FileInfo(f).Length \ 1024), DBNull.Value})
             Next
             r.Count = r.Rows.Count

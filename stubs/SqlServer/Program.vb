@@ -1,5 +1,5 @@
 ' Stands for Microsoft SQL Server (the SQLEXPRESS instance the programs connect to): a TDS listener on
-' 127.0.0.1 that keeps each database in a SQLite file (<name>.db) in a data folder.
+' 127.0.0.1 that keeps each database in a SQLite file (<name>.mdf, as SQL Server names its data files) in a data folder.
 ' Usage: mono SqlServer.exe [port=1433] [dataFolder=data] [schema.sql] [database=res_data]
 ' The database named at the start is created from the schema script (T-SQL, batches split by GO lines)
 ' when its file doesn't exist yet; master always exists (empty).
@@ -28,9 +28,9 @@ Public Class Server
 
     ' Database names compare case-insensitively, as on SQL Server.
     Public Function DbFile(name As String) As String
-        Dim f = Path.Combine(Folder, name & ".db")
+        Dim f = Path.Combine(Folder, name & ".mdf")
         If File.Exists(f) OrElse Not Directory.Exists(Folder) Then Return f
-        Return If(Directory.GetFiles(Folder, "*.db").FirstOrDefault(Function(x) String.Equals(Path.GetFileNameWithoutExtension(x), name, StringComparison.OrdinalIgnoreCase)), f)
+        Return If(Directory.GetFiles(Folder, "*.mdf").FirstOrDefault(Function(x) String.Equals(Path.GetFileNameWithoutExtension(x), name, StringComparison.OrdinalIgnoreCase)), f)
     End Function
 
     ' A database this server holds: its file exists, or it is master.
