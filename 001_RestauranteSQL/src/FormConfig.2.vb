@@ -58,7 +58,7 @@ Partial Public Class FormConfig
     End Sub
 
     ''' <summary>Folder of the database backups that ButtonBackup asks the server to write.</summary>
-    Private BakPath As String = IO.Path.Combine(AppPath, "Backup")
+    Friend BakPath As String = IO.Path.Combine(AppPath, "Backup")
     ''' <summary>Set by TimerInit once Load and the data bindings have settled; change handlers act only after it.</summary>
     Private InitDone As Boolean = False
 

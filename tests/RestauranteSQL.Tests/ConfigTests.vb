@@ -34,6 +34,7 @@ Public Class ConfigTests
         Dim before As Boolean = S.Cut
         Dim f As New FormConfig
         f.Show()
+        f.TabControl1.SelectedTab = f.TabPagePrint
         f.CheckBox3.Checked = Not before
         Assert.Equal(Not before, S.Cut)
         f.ButtonCancel.PerformClick()
@@ -53,7 +54,9 @@ Public Class ConfigTests
     <Fact>
     Public Sub BackupIsMadeAndListed()
         Dim f As New FormConfig
+        f.BakPath = IO.Path.Combine(Db.Folder, "Backup")
         f.Show()
+        f.TabControl1.SelectedTab = f.TabPageDBAdmin
         Dim n As Integer = f.ComboBoxDBbakList.Items.Count
         f.ButtonBackup.PerformClick()
         Assert.Equal(n + 1, f.ComboBoxDBbakList.Items.Count)
