@@ -7,13 +7,13 @@ Partial Public Class FormMainMenu
     Private WithEvents OrderingMain1TableAdapter As RestauranteSQL.res_dataDataSetTableAdapters.OrderingMain1TableAdapter
     Private WithEvents CompanyName As System.Windows.Forms.DataGridViewTextBoxColumn
 
-    Private Sub FormMainMenu_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormMainMenu_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
         ' The table refresh timer stops when the menu loses focus unless MainAlwaysRefesh is set.
         ' FormMenu_Activated turns it back on.
         If My.Settings.MainAlwaysRefesh = False Then TimerRefresh_table.Enabled = False
     End Sub
 
-    Private Sub FormMainMenu_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub FormMainMenu_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         My.Settings.OrdersWindowSizeMainW = Me.Width
         My.Settings.OrdersWindowSizeMainH = Me.Height
         My.Settings.Save()
@@ -34,7 +34,7 @@ Partial Public Class FormMainMenu
         End If
     End Sub
 
-    Private Sub FormMainMenu_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub FormMainMenu_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         Select Case e.KeyCode
             Case Keys.Escape
                 Try
@@ -65,6 +65,7 @@ Partial Public Class FormMainMenu
             End
         End If
         ContextMenuStrip1.Enabled = True
+        ToolStripStatusLabelEmployee.Text = EmployeName
         管理ToolStripMenuItem.Visible = Authority_Config
         ToolStripButtonConfig.Visible = Authority_Config
 
@@ -113,7 +114,7 @@ Partial Public Class FormMainMenu
     End Sub
 
 
-    Private Sub FormMenu_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormMenu_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' TransLabel receives the button's current text on each activation, so the result depends
         ' on what the previous call left there.
         ToolStripButtonCajon.Text = TransLabel(ToolStripButtonCajon.Text, "AvPag")
@@ -121,6 +122,103 @@ Partial Public Class FormMainMenu
         ' deactivation.
         refresh_table()
         If TimerRefresh_table.Enabled = False Then TimerRefresh_table.Enabled = True
+    End Sub
+
+    Private Sub FormMainMenu_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Title = Me.Text
+        ToolStripStatusLabelDVver.Text = DBver
+        Me.Width = My.Settings.OrdersWindowSizeMainW
+        Me.Height = My.Settings.OrdersWindowSizeMainH
+        For Each s As ToolStrip In New ToolStrip() {MenuStrip1, ToolStrip1, ContextMenuStrip1, ContextMenuStrip2}
+            HookItems(AddressOf Menu_Click, s.Items)
+        Next
+        TableLayout(ListViewTable, ComboBox1.Text)
+        TimerDatetime.Enabled = True
+    End Sub
+
+    Private Sub Menu_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        MenuClick(sender, Me, res_dataDataSet, ListViewTable, False)
+    End Sub
+
+    ''' <summary>
+    ''' Reads the open orders into the tables list and both grids; a failure shows in the title.
+    ''' </summary>
+    Public Sub refresh_table()
+        Try
+            FillTables(res_dataDataSet, OrderingMainTableAdapter, OrderingMain1TableAdapter, ListViewTable)
+            If Title IsNot Nothing Then Me.Text = Title
+        Catch ex As Exception
+            Me.Text = Title & "  " & ex.Message
+        End Try
+    End Sub
+
+    Private Sub TimerRefresh_table_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimerRefresh_table.Tick
+        refresh_table()
+    End Sub
+
+    ' Timer2 ticks once, when the window is up.
+    Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        Timer2.Enabled = False
+        refresh_table()
+        TimerRefresh_table.Enabled = True
+        TxtBoxInput.Focus()
+    End Sub
+
+    Private Sub TxtBoxInput_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtBoxInput.KeyDown
+        If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Escape Then e.SuppressKeyPress = True
+    End Sub
+
+    Private Sub TxtBoxInput_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtBoxInput.KeyPress
+        If Not Char.IsLetterOrDigit(e.KeyChar) And Not Char.IsControl(e.KeyChar) Then e.Handled = True
+    End Sub
+
+    ' The order opens on KeyUp so that the key's release does not land in the order window.
+    Private Sub TxtBoxInput_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TxtBoxInput.KeyUp
+        InputKeyUp(TxtBoxInput, e, res_dataDataSet, False)
+    End Sub
+
+    Private Sub TxtBoxInput_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtBoxInput.TextChanged
+        InputChanged(TxtBoxInput, ListViewTable)
+    End Sub
+
+    Private Sub ListViewTable_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewTable.GotFocus
+        refresh_table()
+    End Sub
+
+    Private Sub ListViewTable_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ListViewTable.KeyPress
+        ListKeyPress(ListViewTable, TxtBoxInput, e, res_dataDataSet, False)
+    End Sub
+
+    Private Sub ListViewTable_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListViewTable.MouseClick
+        ListMouseClick(ListViewTable, e, res_dataDataSet, False)
+    End Sub
+
+    Private Sub DataGridView1_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseClick
+        If e.RowIndex >= 0 Then OpenGridRow(DataGridView1, res_dataDataSet, False)
+    End Sub
+
+    Private Sub OrderingMainDataGridView_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles OrderingMainDataGridView.KeyDown
+        If e.KeyCode = Keys.Enter Then e.Handled = True
+    End Sub
+
+    Private Sub OrderingMainDataGridView_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles OrderingMainDataGridView.KeyUp
+        If e.KeyCode = Keys.Enter Then OpenGridRow(OrderingMainDataGridView, res_dataDataSet, False)
+    End Sub
+
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        TableLayout(ListViewTable, ComboBox1.Text)
+    End Sub
+
+    Private Sub Label2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label2.Click, ToolStripStatusLabelNav.Click
+        TxtBoxInput.Focus()
+    End Sub
+
+    Private Sub PictureBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+        关于ToolStripMenuItem.PerformClick()
+    End Sub
+
+    Private Sub ToolStripStatusLabelMenu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripStatusLabelMenu.Click
+        ContextMenuStrip1.Show(Cursor.Position)
     End Sub
 
 End Class
