@@ -1,0 +1,72 @@
+Imports System.Data.SqlClient
+Imports RestauranteSQL
+
+''' <summary>The login against the Config table and the main window's list of open tables.</summary>
+<Collection("db")>
+Public Class LoginMainTests
+    Private ReadOnly db As SqlServerFixture
+
+    Public Sub New(ByVal fixture As SqlServerFixture)
+        db = fixture
+        Global.RestauranteSQL.My.MySettings.Default.Item("ConnectionString") = fixture.ConnectionString
+    End Sub
+
+    Private Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
+        Using c As New SqlConnection(db.ConnectionString), cmd As New SqlCommand(sql, c)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            c.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Function TryLogin(ByVal user As String, ByVal pw As String, Optional ByRef f As FormTouchLogin = Nothing) As Boolean
+        f = New FormTouchLogin()
+        f.UserID.Text = user
+        f.UserPW.Text = pw
+        Return f.Login()
+    End Function
+
+    <Fact>
+    Public Sub LoginAcceptedSetsUserAndRights()
+        Assert.True(TryLogin("admin", "1234"))
+        Assert.True(LoginOK)
+        Assert.Equal("admin", EmployeName)
+        Assert.True(Authority_Config)
+    End Sub
+
+    <Fact>
+    Public Sub RightsComeFromTheUsersRow()
+        Exec("INSERT INTO Config (UserID, UserPW, OrderList, Config, ReportDay, ReportMonth, ReportHide, DelDB, EditProduct, EditCustomer) VALUES (@p0, @p1, 1, 0, 1, 0, 0, 0, 1, 1)", "waiter", "77")
+        Assert.True(TryLogin("waiter", "77"))
+        Assert.False(Authority_Config)
+        Assert.False(Authority_ReportMonth)
+        Assert.True(Authority_ReportDay)
+        Assert.False(Global.RestauranteSQL.My.MyProject.Forms.FormMainMenu.ToolStripButtonConfig.Available)
+    End Sub
+
+    <Fact>
+    Public Sub WrongOrEmptyPasswordIsRefused()
+        EmployeName = "before"
+        Dim f As FormTouchLogin = Nothing
+        Assert.False(TryLogin("admin", "4321", f))
+        Assert.NotEqual("", f.LabelMsg.Text)
+        Assert.False(TryLogin("admin", ""))
+        Assert.Equal("before", EmployeName)
+    End Sub
+
+    <Fact>
+    Public Sub RefreshTableListsAnOpenOrder()
+        Const sql As String = "INSERT INTO Orders (OrderID, CustomerID, Status, TaxInclude) VALUES (@p0, @p1, @p2, 0)"
+        Exec(sql, 9701, "97", "服务中")
+        Exec(sql, 9702, "98", "已结账")
+        Dim f As New FormMainMenu()
+        f.refresh_table()
+        Assert.Equal(Global.RestauranteSQL.My.MySettings.Default.Table, f.ListViewTable.Items.Count)
+        Assert.Equal(1, f.ListViewTable.Items("97").ImageIndex)
+        Assert.Equal(9701, f.ListViewTable.Items("97").Tag)
+        Assert.Equal(0, f.ListViewTable.Items("98").ImageIndex)
+    End Sub
+
+End Class
