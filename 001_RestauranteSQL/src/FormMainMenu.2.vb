@@ -20,7 +20,11 @@ Partial Public Class FormMainMenu
         ' The window size is written and saved before the closing animation and Application.Exit,
         ' so the size persists even when closing continues into shutting down the whole
         ' application.
-        AnimateWindow(Me.Handle, 500, 589824)
+        ' user32 does not exist under Mono: there the call throws and the window closes unanimated.
+        Try
+            AnimateWindow(Me.Handle, 500, 589824)
+        Catch ex As Exception
+        End Try
         ' Application.Exit raises FormClosing again on every open form, this one included. Setting
         ' cange_leng first lets only the first pass close the order forms and call Exit.
         If cange_leng = False Then

@@ -44,6 +44,7 @@ Public Class LoginMainTests
         Assert.False(Authority_ReportMonth)
         Assert.True(Authority_ReportDay)
         Assert.False(Global.RestauranteSQL.My.MyProject.Forms.FormMainMenu.ToolStripButtonConfig.Available)
+        TryLogin("admin", "1234")
     End Sub
 
     <Fact>
