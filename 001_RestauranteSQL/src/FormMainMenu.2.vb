@@ -149,7 +149,7 @@ Partial Public Class FormMainMenu
     ''' </summary>
     Public Sub refresh_table()
         Try
-            FillTables(res_dataDataSet, OrderingMainTableAdapter, OrderingMain1TableAdapter, ListViewTable)
+            FillTables(res_dataDataSet, CustomersTableAdapter, OrderingMainTableAdapter, OrderingMain1TableAdapter, ListViewTable)
             If Title IsNot Nothing Then Me.Text = Title
         Catch ex As Exception
             Me.Text = Title & "  " & ex.Message

@@ -6,19 +6,26 @@
 Module ModuleMainWindow
 
     ''' <summary>
-    ''' Reads the open orders and shows the tables 1 to My.Settings.Table in list: image 0 free, 1
-    ''' busy, 2 while its bill is being paid (结账中). An item's Tag holds the OrderID of its open
-    ''' order. Orders of higher numbers (phone numbers) show only in the grids.
+    ''' Reads the open orders and marks them in list, which holds the tables: the Customers rows
+    ''' numbered 1 to My.Settings.Table, read once. Image 0 is a free table, 1 a busy one, 2 one
+    ''' whose bill is being paid (结账中); an item's Tag holds the OrderID of its open order. Higher
+    ''' numbers (phone numbers) show only in the grids.
     ''' </summary>
-    Public Sub FillTables(ByVal ds As res_dataDataSet, ByVal ta As res_dataDataSetTableAdapters.OrderingMainTableAdapter, ByVal ta1 As res_dataDataSetTableAdapters.OrderingMain1TableAdapter, ByVal list As ListView)
-        ta.Fill(ds.OrderingMain)
-        ta1.Fill(ds.OrderingMain1)
-        If list.Items.Count <> My.Settings.Table Then
-            list.Items.Clear()
-            For t As Integer = 1 To My.Settings.Table
+    Public Sub FillTables(ByVal ds As res_dataDataSet, ByVal ca As res_dataDataSetTableAdapters.CustomersTableAdapter, ByVal ta As res_dataDataSetTableAdapters.OrderingMainTableAdapter, ByVal ta1 As res_dataDataSetTableAdapters.OrderingMain1TableAdapter, ByVal list As ListView)
+        If list.Items.Count = 0 Then
+            ca.Fill(ds.Customers)
+            Dim tables As New List(Of Integer)
+            For Each r As DataRow In ds.Customers.Rows
+                Dim id As String = r("CustomerID").ToString
+                If IsNumeric(id) AndAlso CStr(Val(id)) = id AndAlso Val(id) >= 1 AndAlso Val(id) <= My.Settings.Table Then tables.Add(Val(id))
+            Next
+            tables.Sort()
+            For Each t As Integer In tables
                 list.Items.Add(CStr(t), CStr(t), 0)
             Next
         End If
+        ta.Fill(ds.OrderingMain)
+        ta1.Fill(ds.OrderingMain1)
         For Each it As ListViewItem In list.Items
             it.ImageIndex = 0
             it.Tag = Nothing

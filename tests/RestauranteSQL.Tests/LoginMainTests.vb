@@ -60,14 +60,13 @@ Public Class LoginMainTests
     <Fact>
     Public Sub RefreshTableListsAnOpenOrder()
         Const sql As String = "INSERT INTO Orders (OrderID, CustomerID, Status, TaxInclude) VALUES (@p0, @p1, @p2, 0)"
-        Exec(sql, 9701, "97", "服务中")
-        Exec(sql, 9702, "98", "已结账")
+        Exec(sql, 9701, "19", "服务中")
+        Exec(sql, 9702, "20", "已结账")
         Dim f As New FormMainMenu()
         f.refresh_table()
-        Assert.Equal(Global.RestauranteSQL.My.MySettings.Default.Table, f.ListViewTable.Items.Count)
-        Assert.Equal(1, f.ListViewTable.Items("97").ImageIndex)
-        Assert.Equal(9701, f.ListViewTable.Items("97").Tag)
-        Assert.Equal(0, f.ListViewTable.Items("98").ImageIndex)
+        Assert.Equal(1, f.ListViewTable.Items("19").ImageIndex)
+        Assert.Equal(9701, f.ListViewTable.Items("19").Tag)
+        Assert.Equal(0, f.ListViewTable.Items("20").ImageIndex)
     End Sub
 
 End Class
