@@ -8,15 +8,13 @@ Public Class LoginMainTests
 
     Public Sub New(ByVal fixture As SqlServerFixture)
         db = fixture
-        Global.RestauranteSQL.My.MySettings.Default.Item("ConnectionString") = fixture.ConnectionString
     End Sub
 
     Private Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
-        Using c As New SqlConnection(db.ConnectionString), cmd As New SqlCommand(sql, c)
+        Using c As SqlConnection = db.Open(), cmd As New SqlCommand(sql, c)
             For i As Integer = 0 To values.Length - 1
                 cmd.Parameters.AddWithValue("@p" & i, values(i))
             Next
-            c.Open()
             cmd.ExecuteNonQuery()
         End Using
     End Sub
