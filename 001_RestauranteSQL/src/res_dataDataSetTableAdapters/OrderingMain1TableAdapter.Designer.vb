@@ -113,5 +113,15 @@ Namespace res_dataDataSetTableAdapters
             Me._commandCollection(0).CommandText = "SELECT Phone, CustomerID, Status, Body FROM OrderingMain"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As res_dataDataSet.OrderingMain1DataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
     End Class
 End Namespace

@@ -150,5 +150,15 @@ Namespace res_dataDataSetTableAdapters
                 Return CType(returnValue,String)
             End If
         End Function
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As res_dataDataSet.OrderingMainDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
     End Class
 End Namespace
