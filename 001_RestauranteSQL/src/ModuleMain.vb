@@ -10,7 +10,7 @@ Imports System.Net.Mail
 
 Module ModuleMain
 
-    Public TlfNumber As Integer
+    Public TlfNumber As Integer = 9 ' digits of a phone number (Spain, +34)
     Public Purchasing_customer_id As Integer
     Public Focus_Ctrl As System.Windows.Forms.Control
     Public EmployePW As String
