@@ -434,7 +434,11 @@ Partial Public Class FormOrders
         ' FormPayMode4 is the reused default instance, so the amount is reset to 0 before each
         ' display. The sale log entry records the subtotal as it is when the button is pressed.
         FormPayMode4.NumericUpDown1.Value = 0
-        FormPayMode4.ShowDialog()
+        If FormPayMode4.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            ' The vouchers taken are kept in the order's Vouchers column and saved with it.
+            Vouchers = FormPayMode4.NumericUpDown1.Value
+            CType(OrdersBindingSource.Current, DataRowView)("Vouchers") = Vouchers
+        End If
     End Sub
 
     Private Sub ListViewTable_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewTable.SelectedIndexChanged
@@ -486,14 +490,14 @@ Partial Public Class FormOrders
                         TextBoxDiscunt.Enabled = True
                         ' Gold background signals that edits are unlocked; the timer restores
                         ' LightCyan.
-                        Me.BackColor = Color.Gold
+                        Me.BackColor = System.Drawing.Color.Gold
                         Try
                             If My.Settings.PrintedNoChgOrdersDetails And IsNumeric(LabelPrintRow.Text) Then
                                 ' The bound is inclusive: LabelPrintRow "5" unlocks rows 0 through
                                 ' 5, six rows in all.
                                 For i As Integer = 0 To LabelPrintRow.Text
                                     Order_DetailsDataGridView.Rows(i).ReadOnly = False
-                                    Order_DetailsDataGridView.Rows(i).DefaultCellStyle.BackColor = Color.SandyBrown
+                                    Order_DetailsDataGridView.Rows(i).DefaultCellStyle.BackColor = System.Drawing.Color.SandyBrown
                                 Next
                             End If
 
@@ -525,7 +529,7 @@ Partial Public Class FormOrders
             Order_DetailsDataGridView.Columns("UnitPrice_Orders").ReadOnly = My.Settings.OrderDtoAndDelLock
             Order_DetailsDataGridView.Columns("ProductName_Orders").ReadOnly = My.Settings.OrderDtoAndDelLock
             Order_DetailsDataGridView.Columns("Discount_Orders").ReadOnly = My.Settings.OrderDtoAndDelLock
-            Me.BackColor = Color.LightCyan
+            Me.BackColor = System.Drawing.Color.LightCyan
             Try
                 If IsNumeric(LabelPrintRow.Text) Then
                     ' The printed-row marker is cleared when the grid has fewer than marker + 2
@@ -544,7 +548,7 @@ Partial Public Class FormOrders
                         Else
                             Order_DetailsDataGridView.Rows(i).ReadOnly = True
                         End If
-                        Order_DetailsDataGridView.Rows(i).DefaultCellStyle.BackColor = Color.Yellow
+                        Order_DetailsDataGridView.Rows(i).DefaultCellStyle.BackColor = System.Drawing.Color.Yellow
                     Next
                 End If
 
