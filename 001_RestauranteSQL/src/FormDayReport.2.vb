@@ -205,4 +205,161 @@ Partial Public Class FormDayReport
         multi_leng_str.Trans_DataGridHeaderText(DataGridView1, My.Settings.Language)
     End Sub
 
+#Region "day report data"
+
+    ''' <summary>
+    ''' Back to the business day: today, or from yesterday before DelayHour; then refills.
+    ''' </summary>
+    Public Sub refresh_day()
+        date1 = Now.Date
+        date2 = Now.Date
+        ToolStripButtonday_Click(Nothing, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Refills the three grids for date1 - date2 as they stand, then the totals.
+    ''' </summary>
+    Public Sub find_fle()
+        Me.Order_PayModeTableAdapter.FillByOrderDate(Me.Res_dataDataSet.Order_PayMode, date1, date2)
+        Me.Order_DayMoneyTableAdapter.FillByOrderDate(Me.Res_dataDataSet.Order_DayMoney, date1, date2)
+        If My.Settings.day_report_fill_FID Then
+            Me.Order_Subtotals_DayTableAdapter.FillBy2DatesFid(Me.Res_dataDataSet.Order_Subtotals_Day, date1, date2)
+        Else
+            Me.Order_Subtotals_DayTableAdapter.FillByOrderDate(Me.Res_dataDataSet.Order_Subtotals_Day, date1, date2)
+        End If
+        ToolStripLabel1.Text = Format(date1, "d/M/yyyy")
+        If date1 <> date2 Then ToolStripLabel1.Text = "[ " & ToolStripLabel1.Text & " ] - [ " & Format(date2, "d/M/yyyy") & " ]"
+        total()
+    End Sub
+
+    ''' <summary>
+    ''' LabelTotal: the listed orders' sum without the cancelled ones (as ScalarQueryTotalyDate
+    ''' counts); LabelPer: their persons (Body). The status is read as stored, before any
+    ''' translation in the grid.
+    ''' </summary>
+    Public Sub total()
+        Dim sum As Double = 0
+        Dim per As Integer = 0
+        For Each r As DataRow In Res_dataDataSet.Order_Subtotals_Day.Rows
+            If r.RowState = DataRowState.Deleted Then Continue For
+            If r("Status", If(r.HasVersion(DataRowVersion.Original), DataRowVersion.Original, DataRowVersion.Current)).ToString = "被注销" Then Continue For
+            If Not r.IsNull("SubTotal") Then sum += r("SubTotal")
+            If Not r.IsNull("Body") Then per += r("Body")
+        Next
+        LabelTotal.Text = FormatNumber2(sum)
+        LabelPer.Text = per
+    End Sub
+
+    ''' <summary>
+    ''' Shows the selected order's lines in GroupBoxDetails while it is visible.
+    ''' </summary>
+    Private Sub view()
+        If Not GroupBoxDetails.Visible Then Exit Sub
+        Try
+            With Order_Subtotals_DayDataGridView.CurrentRow
+                TextBox1.Text = .Cells("OrderID").Value.ToString
+                RequiredDateTextBox.Text = .Cells("OrderDate").FormattedValue.ToString
+                StatusTextBox.Text = .Cells("Status").Value.ToString
+                Me.Order_DetailsTableAdapter.FillByOrderID(Me.Res_dataDataSet.Order_Details, .Cells("OrderID").Value)
+            End With
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Save()
+        Me.Validate()
+        Me.OrdersBindingSource.EndEdit()
+        Me.OrdersTableAdapter.Update(Me.Res_dataDataSet.Orders)
+    End Sub
+
+#End Region
+
+#Region "buttons"
+
+    Private Sub ButtonMReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMReport.Click
+        FormHistory.Show()
+    End Sub
+
+    Private Sub ButtonPrintDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPrintDetails.Click
+        ' The day report with each order's lines; nothing is archived.
+        Dim prnDetalles As Boolean = My.Settings.DayReportPrnDetalles
+        My.Settings.DayReportPrnDetalles = True
+        total()
+        PrintTicket()
+        My.Settings.DayReportPrnDetalles = prnDetalles
+    End Sub
+
+    Private Sub ButtonSelectDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSelectDate.Click
+        If FormSelectDate.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        date1 = FormSelectDate.DateTimePicker1.Value.Date
+        date2 = FormSelectDate.DateTimePicker2.Value.Date
+        find_fle()
+    End Sub
+
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        ' Item n is day n + 1 of this month.
+        If ComboBox1.SelectedIndex < 0 OrElse ComboBox1.SelectedIndex >= Date.DaysInMonth(Now.Year, Now.Month) Then Exit Sub
+        date1 = New Date(Now.Year, Now.Month, ComboBox1.SelectedIndex + 1)
+        date2 = date1
+        find_fle()
+    End Sub
+
+    Private Sub Order_Subtotals_DayDataGridView_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Order_Subtotals_DayDataGridView.CellClick
+        view()
+    End Sub
+
+    Private Sub Order_Subtotals_DayDataGridView_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Order_Subtotals_DayDataGridView.KeyUp
+        Select Case e.KeyCode
+            Case Keys.Up, Keys.Down, Keys.PageUp, Keys.PageDown, Keys.Home, Keys.End
+                view()
+            Case Keys.Enter
+                GroupBoxDetails.Visible = Not GroupBoxDetails.Visible
+                view()
+            Case Keys.Delete
+                ToolStripButtonDel.PerformClick()
+        End Select
+    End Sub
+
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+        FinancialForm.Show()
+    End Sub
+
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+        FormDBorders.Show()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        FormDebugA.Show()
+    End Sub
+
+    Private Sub ToolStripButtonDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonDel.Click
+        ToolStripButton4_Click(sender, e)
+    End Sub
+
+    Private Sub ToolStripButtonFAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonFAll.Click
+        Me.Order_PayModeTableAdapter.Fill(Me.Res_dataDataSet.Order_PayMode)
+        Me.Order_DayMoneyTableAdapter.Fill(Me.Res_dataDataSet.Order_DayMoney)
+        Me.Order_Subtotals_DayTableAdapter.Fill(Me.Res_dataDataSet.Order_Subtotals_Day)
+        ToolStripLabel1.Text = ToolStripButtonFAll.Text
+        total()
+    End Sub
+
+    Private Sub ToolStripExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripExit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Order_PayModeDataGridView_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Order_PayModeDataGridView.CellDoubleClick
+        FormOrder_PayMode.Show()
+    End Sub
+
+    Private Sub Order_DayMoneyDataGridView_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Order_DayMoneyDataGridView.CellDoubleClick
+        FormOrder_DayMoney.Show()
+    End Sub
+
+    Private Sub LabelTotal_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles LabelTotal.DoubleClick
+        FormDayTable.Show()
+    End Sub
+
+#End Region
+
 End Class

@@ -144,7 +144,7 @@ Partial Public Class FormDayReport
             End If
         End With
     End Sub
-    Private Sub ToolStripButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         FormHistory.Show()
         Me.Close()
     End Sub

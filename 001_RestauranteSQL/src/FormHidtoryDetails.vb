@@ -24,6 +24,6 @@ Public Class FormHidtoryDetails
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        FormDBHidtoryDetails.Show()
+        FormHistorial.Show()
     End Sub
 End Class

@@ -577,7 +577,7 @@ Public Class FormHistory
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
-        FormHistoriaDay.Show()
+        FormHistorial.Show()
     End Sub
 
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
@@ -610,7 +610,8 @@ Public Class FormHistory
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        ' Opens the monthly history and closes this form.
+        ' Opens a new month report on the current month and closes this form.
+        Dim FormHistoryMounth As New FormHistory
         FormHistoryMounth.Show()
         Me.Close()
     End Sub
