@@ -66,9 +66,9 @@ Public Class Engine
         If m.Success Then fmtOnly = m.Groups(1).Value.ToUpper() = "ON"
         If Rx(t, "^(SET|USE|PRINT)\b").Success Then res.Add(New Result) : Return   ' other session options: nothing to keep
         If fmtOnly AndAlso Not Rx(t, "^SELECT\b").Success Then res.Add(New Result) : Return   ' FMTONLY: metadata only
-        m = Rx(t, "^BACKUP\s+DATABASE\s+(\S+)\s+TO\s+DISK\s*=\s*(\x01\d+\x02)")
+        m = Rx(t, "^BACKUP\s+DATABASE\s+(\S+)\s+TO\s+DISK\s*=\s*(\x01\d+\x02|@\w+)")
         If m.Success Then
-            Dim dest = ts.Str(m.Groups(2).Value)
+            Dim dest As String = If(m.Groups(2).Value.StartsWith("@"), CStr(prm(m.Groups(2).Value)), ts.Str(m.Groups(2).Value))
             If dest.Contains("\") Then dest = Regex.Replace(dest, "^[A-Za-z]:", "").Replace("\"c, "/"c)   ' a Windows path names the same place here
             Try
                 File.Copy(srv.DbFile(TSql.Bare(m.Groups(1).Value)), dest, True)

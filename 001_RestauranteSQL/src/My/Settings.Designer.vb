@@ -1074,7 +1074,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("99999")>  _
         Public Property NoPrnCookTable() As Decimal
             Get
                 Return CType(Me("NoPrnCookTable"),Decimal)
@@ -1842,7 +1842,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("1")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("4")>  _
         Public Property Punto_1() As Decimal
             Get
                 Return CType(Me("Punto_1"),Decimal)
@@ -2034,7 +2034,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("4")>  _
         Public Property StockAlert() As Decimal
             Get
                 Return CType(Me("StockAlert"),Decimal)
