@@ -67,6 +67,11 @@ Public Class FormOrderPayDelayPay
         Timer1.Enabled = True
     End Sub
 
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        Timer1.Enabled = False
+        total2()
+    End Sub
+
     Private Sub CustomerPayDelayDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles CustomerPayDelayDataGridView.CellContentClick
         ' Column 0 is Column1, the check column. It is toggled here directly so the total updates
         ' on the click itself.
@@ -83,6 +88,8 @@ Public Class FormOrderPayDelayPay
 
         Dim pay As Decimal = CDec(Me.TextBoxPay.Text)
         Dim maxpay As Decimal = CDec(Me.Label6.Text)
+        ' Label6 holds the ticked total, so 0 means no ticket is ticked: the payment is refused.
+        If maxpay = 0 Then MsgBox("请选择单据！", MsgBoxStyle.Exclamation) : Exit Sub
 
         If pay > maxpay Then
             If MsgBox("付款金额大于选择单据金额，是否使用智能付款？", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then

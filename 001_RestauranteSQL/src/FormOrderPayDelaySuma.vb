@@ -73,6 +73,11 @@ Public Class FormOrderPayDelaySuma
 
         End Try
 
+        ' The detail grid shows every customer's unpaid tickets from the first day to the end of the
+        ' last; the filter stays while a customer's row is clicked.
+        Me.CustomerPayDelayTableAdapter.Fill(Me.Res_dataDataSet.CustomerPayDelay)
+        Me.CustomerPayDelayBindingSource.Filter = String.Format(Globalization.CultureInfo.InvariantCulture, "RequiredDate >= #{0:MM/dd/yyyy}# AND RequiredDate < #{1:MM/dd/yyyy}#", date1, date2.AddDays(1))
+        Timer1.Enabled = True
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
@@ -104,6 +109,10 @@ Public Class FormOrderPayDelaySuma
             MsgBox(ex.Message)
         End Try
 
+    End Sub
+
+    Private Sub ToolStripButtonExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonExit.Click
+        Me.Close()
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click

@@ -28,6 +28,12 @@ Public Class FormOrderPayDelaySumaV2
         End Try
     End Sub
 
+    Private Sub ToolStripButtonClient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonClient.Click
+        ' Debts are kept by phone, so the chosen customer's phone filters the list.
+        My.Forms.FormSelectCustomer2.ShowDialog()
+        Me.Orders_pay_delay_sumaBindingSource.Filter = "Phone = '" & My.Forms.FormSelectCustomer2.CompanyNameComboBox.Text.Replace("'", "''") & "'"
+    End Sub
+
     Private Sub ToolStripButtonFinancial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonFinancial.Click
     End Sub
 

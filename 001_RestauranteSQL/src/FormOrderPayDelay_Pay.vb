@@ -49,6 +49,11 @@ Public Class FormOrderPayDelay_Pay
         Timer1.Enabled = True
     End Sub
 
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        Timer1.Enabled = False
+        total2()
+    End Sub
+
     Private Sub CustomerPayDelayDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles CustomerPayDelayDataGridView.CellContentClick
         ' Column 0 is the selection checkbox. Its value is flipped here and the total is
         ' recomputed at once.
@@ -63,6 +68,8 @@ Public Class FormOrderPayDelay_Pay
         ' Non-numeric text in either field makes these conversions throw.
         Dim Pagado As Decimal = CType(TextBoxPay.Text, Decimal)
         Dim PagadoNO As Decimal = CType(Label6.Text, Decimal)
+        ' Label6 holds the ticked total, so 0 means no order is ticked: the payment is refused.
+        If PagadoNO = 0 Then MsgBox("请选择单据！", MsgBoxStyle.Exclamation, "输入") : Exit Sub
         Dim SubTotal As Decimal
         Dim myCommand As SqlClient.SqlCommand
         Dim myConnection As System.Data.SqlClient.SqlConnection
@@ -186,11 +193,11 @@ Public Class FormOrderPayDelay_Pay
                         End Try
 
                         ' Detail lines that share UserCode, ProductName, UnitPrice and Discount
-                        ' are merged into one line with their quantities summed, and ID is set to
-                        ' the OrderID.
-                        myCommand.CommandText = " INSERT INTO [Order Details] ([ID],[OrderID], [ProductID], [UserCode], [ProductName],[UnitPrice], [Discount],[Quantity]) "
+                        ' are merged into one line with their quantities summed; ID is an
+                        ' IDENTITY and gets a new value per line.
+                        myCommand.CommandText = " INSERT INTO [Order Details] ([OrderID], [ProductID], [UserCode], [ProductName],[UnitPrice], [Discount],[Quantity]) "
 
-                        myCommand.CommandText = myCommand.CommandText & " SELECT   TOP (100) PERCENT OrderID AS ID, OrderID, UserCode AS ProductID, UserCode, ProductName, UnitPrice, Discount,SUM(Quantity) AS Quantity"
+                        myCommand.CommandText = myCommand.CommandText & " SELECT   TOP (100) PERCENT OrderID, UserCode AS ProductID, UserCode, ProductName, UnitPrice, Discount,SUM(Quantity) AS Quantity"
                         myCommand.CommandText = myCommand.CommandText & " FROM Orders_pay_delay_Details WHERE (OrderID = @OrderID) GROUP BY OrderID,  UnitPrice, UserCode, ProductName, Discount"
                         myCommand.ExecuteNonQuery()
                     Catch ex As Exception

@@ -2,7 +2,12 @@ Public Class OrderPayDelayAdd
 
     Private Sub OrderPayDelayAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.CustomersTableAdapter.FillBy1(Me.Res_dataDataSet.Customers)
-
+        ' The order screen's current order is the one put on account, its customer preselected.
+        OrderIDTextBox.Text = FormOrders.OrderIDTextBox.Text
+        SubTotalTextBox.Text = FormOrders.SubtotalLabel1.Text
+        EmployeTextBox.Text = FormOrders.TextBoxEmploye.Text
+        RemarkTextBox.Text = FormOrders.TextBoxRemark.Text
+        CompanyNameComboBox.SelectedValue = FormOrders.CustomerIDTextBox.Text
     End Sub
 
     Private Sub ButtonAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd.Click
@@ -25,9 +30,9 @@ Public Class OrderPayDelayAdd
             Try
                 ' Rows with the same product, price, discount and user code merge into one with
                 ' summed quantity, e.g. 2 and 3 become 5. They are stored under the order's
-                ' FacturaID.
+                ' OrderID, the key of Orders_pay_delay.
                 cmd.CommandText = "INSERT INTO Orders_pay_delay_Details ([OrderID],[UserCode],	[UnitPrice],[Quantity],[ProductName],[Discount]) "
-                cmd.CommandText = cmd.CommandText & " SELECT TOP (100) PERCENT Orders.FacturaID, [Order Details].UserCode, [Order Details].UnitPrice,  "
+                cmd.CommandText = cmd.CommandText & " SELECT TOP (100) PERCENT [Order Details].OrderID, [Order Details].UserCode, [Order Details].UnitPrice,  "
                 cmd.CommandText = cmd.CommandText & " SUM([Order Details].Quantity) AS Quantity, [Order Details].ProductName, [Order Details].Discount "
                 cmd.CommandText = cmd.CommandText & " FROM [Order Details] INNER JOIN "
                 cmd.CommandText = cmd.CommandText & " Orders ON [Order Details].OrderID = Orders.OrderID "
@@ -46,6 +51,11 @@ Public Class OrderPayDelayAdd
                 cmd.CommandText = "INSERT INTO Orders_pay_delay ([OrderID],[CustomerID],[OrderDate],[OrderTime],[FacturaID],[RequiredDate],[ShippedDate],[Remark],[SubTotal],[PayMode],[Cash],[VISA],[PayOthers],[Body]) " & _
                 "SELECT [OrderID],[CustomerID],[OrderDate],[OrderTime],[FacturaID],[RequiredDate],[ShippedDate],[Remark],[SubTotal],[PayMode],[Cash],[VISA],[PayOthers],[Body]   " & _
                 "FROM   Orders  where Orders.OrderID=" & orderid
+                cmd.ExecuteNonQuery()
+                ' The debt goes to the customer chosen here, by phone as the debts list matches it.
+                cmd.CommandText = "UPDATE Orders_pay_delay SET CustomerID = @CustomerID WHERE OrderID = @OrderID"
+                cmd.Parameters.AddWithValue("@CustomerID", CompanyNameComboBox.Text)
+                cmd.Parameters.AddWithValue("@OrderID", orderid)
                 cmd.ExecuteNonQuery()
             Catch ex As SqlClient.SqlException
                 ' ErrorCode is the HRESULT shared by SqlException, so this message shows for any
