@@ -168,15 +168,15 @@ Public Class FormOrderPayDelayPay
                 End If
 
                 If (pays > (subtotal - paid)) Then
-                    Me.CustomerPayDelayDataGridView.Rows(i).Cells("Paid").Value = subtotal + paid
-                    pays = pays - subtotal
+                    Me.CustomerPayDelayDataGridView.Rows(i).Cells("Paid").Value = subtotal
+                    pays = pays - (subtotal - paid)
                     ss = FormatNumber2(CDbl(subtotal)).ToString.PadLeft(12, " ")
                     line = line + s + m + "   " + ss + chrLF
                 Else
                     Me.CustomerPayDelayDataGridView.Rows(i).Cells("Paid").Value = pays + paid
                     ss = FormatNumber2(CDbl(pays)).ToString.PadLeft(12, " ")
 
-                    Me.CustomerPayDelayDataGridView.Rows(i).Cells("DataGridViewTextBoxColumn10").Value = (subtotal - pays) + paid
+                    Me.CustomerPayDelayDataGridView.Rows(i).Cells("DataGridViewTextBoxColumn10").Value = (subtotal - pays) - paid
 
                     Me.CustomerPayDelayDataGridView.Rows(i).Cells("Paid").Value = 0
                     pays = Nothing
