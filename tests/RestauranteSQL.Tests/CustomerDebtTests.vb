@@ -9,6 +9,9 @@ Public Class CustomerDebtTests
         cs = fixture.ConnectionString
         Global.RestauranteSQL.My.MySettings.Default.Item("ConnectionString") = cs
         Global.RestauranteSQL.My.MySettings.Default.pay_delay_details = False
+        ' The receipts are shown in FormDEBUG instead of printed.
+        Global.RestauranteSQL.My.MySettings.Default.PrintTicket = True
+        Global.RestauranteSQL.My.MySettings.Default.PRINT_PREVIEW = True
         Exec("DELETE FROM CustomerPayDelay")
         Exec("DELETE FROM Orders_pay_delay")
         Exec("DELETE FROM Orders_pay_delay_Details")
@@ -29,16 +32,16 @@ Public Class CustomerDebtTests
              "VALUES (@p0, @p1, @p2, N'Client', @p3, N'admin', N'', @p4)", Today, orderId, cid, subTotal, paid)
     End Sub
 
-    ' A message box blocks the test: the next modal window gets answer r.
-    Private Shared Sub Answer(r As DialogResult)
-        Dim t As New Timer With {.Interval = 100}
+    ' A message box blocks the test: while the timer lives, every modal window gets answer r.
+    Private Shared Function Answer(r As DialogResult) As Timer
+        Dim t As New Timer With {.Interval = 100, .Enabled = True}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms
-                                   If f.Modal Then t.Stop() : f.DialogResult = r : Exit For
+                                   If f.Modal Then f.DialogResult = r : Exit For
                                Next
                            End Sub
-        t.Start()
-    End Sub
+        Return t
+    End Function
 
     Private Function Debt(cid As Integer) As Decimal
         Dim o As Object = Exec("SELECT SUM(SubTotal - Paid) FROM CustomerPayDelay WHERE CustomerID = @p0", cid)
@@ -74,6 +77,7 @@ Public Class CustomerDebtTests
         AddDebt(5, 12, 8D, 0D)
         Pay(5, "10")
         Assert.Equal(13D, Debt(5))
+        Assert.Contains("Entrada Total", CType(Application.OpenForms("FormDEBUG"), FormDEBUG).RichTextBox1.Text)
         Pay(5, "13")
         Assert.Equal(0D, Debt(5))
     End Sub
@@ -81,8 +85,9 @@ Public Class CustomerDebtTests
     <Fact>
     Public Sub PaymentWithNoTicketTickedIsRefused()
         AddDebt(6, 21, 20D, 0D)
-        Answer(DialogResult.OK)
-        Pay(6, "5", False)
+        Using Answer(DialogResult.Yes)
+            Pay(6, "5", False)
+        End Using
         Assert.Equal(20D, Debt(6))
     End Sub
 
@@ -92,19 +97,20 @@ Public Class CustomerDebtTests
         Exec("DELETE FROM [Order Details] WHERE OrderID = 31")
         Exec("INSERT INTO Orders (OrderID, CustomerID, Status, SubTotal, TaxInclude) VALUES (31, N'612000031', N'被注销', 0, 0)")
         Exec("INSERT INTO Orders_pay_delay (OrderID, CustomerID, OrderDate, FacturaID, SubTotal, Body) VALUES (31, N'612000031', @p0, 0, 12.5, 2)", Today.AddDays(-3))
-        Dim line As String = "INSERT INTO Orders_pay_delay_Details (OrderID, UserCode, ProductName, UnitPrice, Quantity, Discount) VALUES (31, N'7', N'Sopa', 2.5, @p0, 0)"
-        Exec(line, 2)
-        Exec(line, 3)
+        Dim line As String = "INSERT INTO Orders_pay_delay_Details (OrderID, UserCode, ProductName, UnitPrice, Quantity, Discount) VALUES (31, @p0, N'Sopa', 2.5, @p1, 0)"
+        Exec(line, "7", 2)
+        Exec(line, "8", 3)
         Using f As New FormOrderPayDelay_Pay
             f.cid_load(612000031)
             f.Show()
             f.ButtonCheckAll.PerformClick()
-            Answer(DialogResult.Yes)
-            f.ButtonPayOk.PerformClick()
+            Using Answer(DialogResult.Yes)
+                f.ButtonPayOk.PerformClick()
+            End Using
         End Using
         Assert.Equal("后付", Exec("SELECT PayMode FROM Orders WHERE OrderID = 31"))
-        Assert.Equal(12.5D, Exec("SELECT Cash FROM Orders WHERE OrderID = 31"))
-        Assert.Equal(5D, Exec("SELECT SUM(Quantity) FROM [Order Details] WHERE OrderID = 31"))
+        Assert.Equal(12.5D, CDec(Exec("SELECT Cash FROM Orders WHERE OrderID = 31")))
+        Assert.Equal(5D, CDec(Exec("SELECT SUM(Quantity) FROM [Order Details] WHERE OrderID = 31")))
         Assert.Equal(0, Exec("SELECT COUNT(*) FROM Orders_pay_delay") + Exec("SELECT COUNT(*) FROM Orders_pay_delay_Details"))
     End Sub
 End Class
