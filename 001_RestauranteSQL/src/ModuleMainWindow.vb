@@ -154,7 +154,8 @@ Module ModuleMainWindow
             Case "街道名称ToolStripMenuItem"
                 FormStreeName.Show()
             Case "客户欠款管理ToolStripMenuItem"
-                FormOrderPayDelaySumaV2.Show()
+                ' CustomerPayDelay keeps the debts in the CustomerPayDelay table (the first screens).
+                If My.Settings.CustomerPayDelay Then FormOrderPayDelaySuma.Show() Else FormOrderPayDelaySumaV2.Show()
             Case "日报表ToolStripMenuItem", "日报表ToolStripMenuItem1", "ToolStripButtonReport"
                 FormDayReport.Show()
             Case "月报表ToolStripMenuItem"
