@@ -4,7 +4,13 @@ Public Class FormTouchMenu
     Private Sub FormTouchMenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
+End Class
 
+''' <summary>
+''' The product list of the touch order screen: its columns (ProductName_p, UserCode_p, CategoryIDD)
+''' are FormTouchOrders' product grid.
+''' </summary>
+Partial Public Class FormTouchOrders
 
     Private Sub refreshListViewTable()
         Dim I As Integer
