@@ -13,9 +13,11 @@ Public Class OrdersTests
         ConStr = db.ConnectionString
         RestauranteSQL.My.MySettings.Default.Item("ConnectionString") = ConStr
         EmployeName = "admin"
-        Exec("DELETE FROM Products")
-        Exec("INSERT INTO Products (UserCode, ProductName, UnitPrice, CategoryID) VALUES (N'11', N'Agua', 2.5, 1)")
-        Exec("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, CategoryID) VALUES (N'12', N'8400000000012', N'Paella', 12, 1)")
+        Exec("DELETE FROM Products WHERE UserCode IN (N'7011', N'7012')")
+        Exec("DELETE FROM [Order Details] WHERE OrderID = 900")
+        Exec("DELETE FROM Orders WHERE OrderID = 900")
+        Exec("INSERT INTO Products (UserCode, ProductName, UnitPrice, CategoryID) VALUES (N'7011', N'Agua', 2.5, 1)")
+        Exec("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, CategoryID) VALUES (N'7012', N'8400000070120', N'Paella', 12, 1)")
     End Sub
 
     Private Function Exec(ByVal sql As String) As Object
@@ -31,7 +33,7 @@ Public Class OrdersTests
         Dim order As DataRow = ds.Orders.NewRow()
         order("OrderID") = 900 : order("CustomerID") = "5" : order("TaxInclude") = False
         ds.Orders.Rows.Add(order)
-        For Each code As String In {"11", "8400000000012"}
+        For Each code As String In {"7011", "8400000070120"}
             Dim line As DataRow = ds.Order_Details.NewRow()
             line("OrderID") = 900
             FillOrderLine(line, ProductByCode(code))
@@ -63,13 +65,13 @@ Public Class OrdersTests
         Dim f As FormOrders = RestauranteSQL.My.MyProject.Forms.FormOrders
         f.Show()
         Pump(Function() f.OrderIDTextBox.Text <> "")
-        CType(f.Order_DetailsBindingSource.AddNew(), DataRowView)("UserCode") = "999"
+        CType(f.Order_DetailsBindingSource.AddNew(), DataRowView)("UserCode") = "7999"
         Pump(Function() Not f.TimerUserCodeFromProduct.Enabled)
         For Each line As DataRowView In f.Order_DetailsBindingSource.List
-            Assert.NotEqual("999", line("UserCode").ToString)
+            Assert.NotEqual("7999", line("UserCode").ToString)
         Next
-        Assert.StartsWith("999", f.MsgToolStripStatusLabel.Text)
-        Assert.Null(ProductByCode("999"))
+        Assert.StartsWith("7999", f.MsgToolStripStatusLabel.Text)
+        Assert.Null(ProductByCode("7999"))
         f.Dispose()
     End Sub
 
