@@ -49,7 +49,7 @@ Partial Public Class FormOrders
             Try
                 b.WriteValue()
             Catch ex As Exception
-                ' An empty box over a number keeps the row's value, as .NET does.
+                ' Mono refuses an empty box over a number; the row keeps its value.
             End Try
         Next
         OrdersBindingSource.EndEdit()
