@@ -27,9 +27,9 @@ Partial Public Class FormTouchOrders
             ButtonCook.PerformClick()
         End If
         LabelShipCity.Text = ""
-        ' A single grid row counts as nothing to save. When TouchOrderingS1 is set, the order was
-        ' already saved and cleared on the last hide.
-        If (Me.Order_DetailsDataGridView.RowCount > 1 And TouchOrderingS1 = False) Then
+        ' An order without lines is not saved. When TouchOrderingS1 is set, the order was already
+        ' saved and cleared on the last hide.
+        If (Me.Order_DetailsDataGridView.RowCount > 0 And TouchOrderingS1 = False) Then
             Save()
         End If
 
@@ -151,13 +151,13 @@ Partial Public Class FormTouchOrders
 
         If My.Settings.TouchOrderingStayMem Then
             ' Same rule as on closing: an order saved on hide is not saved twice.
-            If Me.Order_DetailsDataGridView.RowCount > 1 And TouchOrderingS1 = False Then
+            If Me.Order_DetailsDataGridView.RowCount > 0 And TouchOrderingS1 = False Then
 
                 Save()
 
             End If
         Else
-            If Me.Order_DetailsDataGridView.RowCount > 1 Then
+            If Me.Order_DetailsDataGridView.RowCount > 0 Then
 
                 Save()
 

@@ -71,9 +71,8 @@ Partial Public Class FormTouchOrders
             Me.Order_DetailsTableAdapter.FillByOrderID(Me.Res_dataDataSet.Order_Details, Load_Order_id)
             Try
                 If My.Settings.OrderReadOnly = True Then
-                    ' The loop stops before the last grid row, the empty new-record row, which is
-                    ' never set read-only.
-                    For i As Integer = 0 To Order_DetailsDataGridView.RowCount - 2
+                    ' The grid has no new-record row: every row is a line.
+                    For i As Integer = 0 To Order_DetailsDataGridView.RowCount - 1
                         Dim menu_id As String = Order_DetailsDataGridView.Rows(i).Cells("UserCode_Orders").Value.ToString
                         Debug.Print("menu_id:" & menu_id)
                         Dim IsMenu As Boolean = False
@@ -286,6 +285,8 @@ Partial Public Class FormTouchOrders
 
             End Try
         End If
+        ' The row takes what the boxes hold only once its edit ends; the lines need it ended.
+        EndOrderEdit()
 
         Me.CustomersTableAdapter.FillByPhoneNumber(Me.Res_dataDataSet.Customers, CustomerIDTextBox.Text)
 
@@ -300,7 +301,7 @@ Partial Public Class FormTouchOrders
             ' TextBox1 holds the discount as a fraction, so 0.1 is shown as 10.
             TextBoxDiscunt.Text = TextBox1.Text * 100
 
-            For doit As Integer = 0 To Order_DetailsDataGridView.RowCount - 2
+            For doit As Integer = 0 To Order_DetailsDataGridView.RowCount - 1
                 Try
                     Dim syn As Boolean = False
                     Try

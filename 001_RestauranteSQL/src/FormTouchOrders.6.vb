@@ -242,8 +242,10 @@ Partial Public Class FormTouchOrders
 
                     GoTo ENDPrint
                 End If
-                ' The loop stops at RowCount - 2, so the last grid row is never printed.
-                For i = 0 To Order_DetailsDataGridView.RowCount - 2
+                ' The grid's empty new-record row, the last row where the grid has one, is not
+                ' printed.
+                For i = 0 To Order_DetailsDataGridView.RowCount - 1
+                    If Order_DetailsDataGridView.Rows(i).IsNewRow Then Exit For
                     Try
                         discount = CDbl(Order_DetailsDataGridView.Rows(i).Cells("Discount_Orders").Value)
                         product_name = Order_DetailsDataGridView.Rows(i).Cells("ProductName_Orders").Value.ToString
@@ -368,7 +370,8 @@ ENDPrint:
 
                     Else
                         ' Only the first row with a non-zero discount is shown.
-                        For i As Integer = 0 To Order_DetailsDataGridView.RowCount - 2
+                        For i As Integer = 0 To Order_DetailsDataGridView.RowCount - 1
+                            If Order_DetailsDataGridView.Rows(i).IsNewRow Then Exit For
                             Dim discount_1 As Double
                             discount_1 = CDbl(Order_DetailsDataGridView.Rows(i).Cells("Discount_Orders").Value)
                             If discount_1 <> 0 Then

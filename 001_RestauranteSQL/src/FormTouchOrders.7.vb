@@ -27,11 +27,12 @@ Partial Public Class FormTouchOrders
             Beep()
             Return False
         End If
-        Dim line As DataRowView = CType(Order_DetailsBindingSource.AddNew(), DataRowView)
-        FillOrderLine(line.Row, p)
+        Dim line As DataRow = Res_dataDataSet.Order_Details.NewRow()
+        line("OrderID") = OrdersBindingSource.Current("OrderID")
+        FillOrderLine(line, p)
         line("Quantity") = qty
         If My.Settings.Test2 And IsNumeric(price) Then line("UnitPrice") = CDec(price)
-        Order_DetailsBindingSource.EndEdit()
+        Res_dataDataSet.Order_Details.Rows.Add(line)
         Orders_Ptotal()
         Return True
     End Function
@@ -95,7 +96,7 @@ Partial Public Class FormTouchOrders
     ''' </summary>
     Private Sub SaveData()
         Me.Validate()
-        OrdersBindingSource.EndEdit()
+        EndOrderEdit()
         Order_DetailsBindingSource.EndEdit()
         Try
             OrdersTableAdapter.Update(Res_dataDataSet.Orders)
@@ -104,6 +105,38 @@ Partial Public Class FormTouchOrders
         Catch ex As Exception
             Set_log_sale(OrderIDTextBox.Text, "(" & My.Computer.Name & ")" & TextBoxEmploye.Text & " {数据存储出现问题} " & ex.Message, 0)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' An empty box is no value (DBNull) in the order's or the customer's row, as it is on Windows.
+    ''' Mono's bindings refuse it for a number or a date, and a refused box stops every validation,
+    ''' closing too.
+    ''' </summary>
+    Private Sub FormTouchOrders_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        For Each bs As BindingSource In New BindingSource() {OrdersBindingSource, CustomersBindingSource}
+            For Each b As Binding In bs.CurrencyManager.Bindings
+                AddHandler b.Parse, AddressOf EmptyIsNull
+            Next
+        Next
+    End Sub
+
+    Private Sub EmptyIsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If e.Value Is Nothing OrElse e.Value.ToString = "" Then e.Value = DBNull.Value
+    End Sub
+
+    ''' <summary>
+    ''' Writes what the order's boxes hold to its row and ends its edit. Mono writes a bound box
+    ''' only when the box is validated, and not when the edit ends, so the values the code puts in
+    ''' them would not reach the row; a box whose text its column cannot take is left out.
+    ''' </summary>
+    Private Sub EndOrderEdit()
+        For Each b As Binding In OrdersBindingSource.CurrencyManager.Bindings
+            Try
+                b.WriteValue()
+            Catch ex As Exception
+            End Try
+        Next
+        OrdersBindingSource.EndEdit()
     End Sub
 
     Private Sub OrdersBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrdersBindingNavigatorSaveItem.Click
@@ -125,12 +158,20 @@ Partial Public Class FormTouchOrders
     ''' </summary>
     Private Sub Order_DetailsDataGridView_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Order_DetailsDataGridView.CellClick
         If e.RowIndex < 0 Or e.RowIndex >= Order_DetailsBindingSource.Count Then Exit Sub
-        If Order_DetailsDataGridView.Rows(e.RowIndex).ReadOnly Then Exit Sub
+        If Locked(e.RowIndex) Then Exit Sub
         Order_DetailsBindingSource.Position = e.RowIndex
         PanelInput1_TextBoxQuinty.Text = Order_DetailsBindingSource.Current("Quantity")
         PanelInput1.Visible = True
         PanelInput1.BringToFront()
     End Sub
+
+    ''' <summary>
+    ''' A line already printed (up to LabelPrintRow) stays as it is when PrintedNoChgOrdersDetails
+    ''' is set. The grid itself is read-only, so its rows cannot tell.
+    ''' </summary>
+    Private Function Locked(ByVal i As Integer) As Boolean
+        Return My.Settings.PrintedNoChgOrdersDetails AndAlso IsNumeric(LabelPrintRow.Text) AndAlso i <= CInt(LabelPrintRow.Text)
+    End Function
 
     Private Sub PanelInput1_ButtonADD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PanelInput1_ButtonADD.Click, PanelInput1_ButtonMenos.Click
         Dim q As Decimal = 0
@@ -224,8 +265,8 @@ Partial Public Class FormTouchOrders
     Private Sub TextBoxPCODE_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxPCODE.TextChanged
         Dim p As DataRow = Nothing
         If TextBoxPCODE.TextLength > 0 Then p = ProductByCode(TextBoxPCODE.Text)
-        Label_Pname.Text = IIf(p Is Nothing, "", p("ProductName"))
-        TextBox_PPrice.Text = IIf(p Is Nothing, "", p("UnitPrice"))
+        Label_Pname.Text = If(p Is Nothing, "", p("ProductName"))
+        TextBox_PPrice.Text = If(p Is Nothing, "", p("UnitPrice"))
     End Sub
 
     Private Sub TextBoxPCODE_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxPCODE.KeyDown, TextBoxCantidad.KeyDown
@@ -565,7 +606,7 @@ Partial Public Class FormTouchOrders
         If My.Settings.GerenteDtoLimit And Not Authority_DelDB And CDbl(TextBoxDiscunt.Text) > My.Settings.GerenteDtoLimitValue Then TextBoxDiscunt.Text = My.Settings.GerenteDtoLimitValue
         For i As Integer = 0 To Order_DetailsBindingSource.Count - 1
             Dim line As DataRowView = Order_DetailsBindingSource(i)
-            If Order_DetailsDataGridView.Rows(i).ReadOnly Then Continue For
+            If Locked(i) Then Continue For
             If ComboBoxDiscunt.SelectedIndex = 1 AndAlso Val(line("Discount").ToString) <> 0 Then Continue For
             If ProductsTableAdapter.ScalarQueryNoDto(line("UserCode").ToString) = True Then Continue For
             line("Discount") = CSng(TextBoxDiscunt.Text)

@@ -988,8 +988,8 @@ Partial Class FormTouchOrders
         '
         'Order_DetailsBindingSource
         '
-        Me.Order_DetailsBindingSource.DataMember = "FK_Order Details_Orders"
         Me.Order_DetailsBindingSource.DataSource = Me.OrdersBindingSource
+        Me.Order_DetailsBindingSource.DataMember = "FK_Order Details_Orders"
         '
         'ToolStripButtonDEL
         '
@@ -1041,6 +1041,7 @@ Partial Class FormTouchOrders
         '
         'Order_DetailsDataGridView
         '
+        Me.Order_DetailsDataGridView.AllowUserToAddRows = False
         Me.Order_DetailsDataGridView.AllowUserToDeleteRows = False
         Me.Order_DetailsDataGridView.AllowUserToResizeRows = False
         DataGridViewCellStyle4.BackColor = System.Drawing.Color.LightSkyBlue

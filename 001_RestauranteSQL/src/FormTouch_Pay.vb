@@ -23,7 +23,10 @@ Public Class FormTouch_Pay
     ''' entered) or goes at its end; the key's name ends with its digit.
     ''' </summary>
     Private Sub ButtonPad_Num_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPad_Num0.Click, ButtonPad_Num1.Click, ButtonPad_Num2.Click, ButtonPad_Num3.Click, ButtonPad_Num4.Click, ButtonPad_Num5.Click, ButtonPad_Num6.Click, ButtonPad_Num7.Click, ButtonPad_Num8.Click, ButtonPad_Num9.Click, ButtonPad_Point.Click
-        If PadBox Is Nothing Then PadBox = TextBoxPay
+        If PadBox Is Nothing Then
+            PadBox = TextBoxPay
+            PadBox.SelectAll()
+        End If
         PadBox.SelectedText = IIf(sender Is ButtonPad_Point, ".", Strings.Right(sender.Name, 1))
     End Sub
 

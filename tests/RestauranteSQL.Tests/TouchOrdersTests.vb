@@ -1,0 +1,113 @@
+Imports System.Reflection
+Imports RestauranteSQL
+
+''' <summary>
+''' The touch order screen (FormTouchOrders) as FormTouchMain opens it for table 7: products added
+''' by tapping a category and a product and by the code keypad, a quantity changed on the keypad,
+''' a tap on an empty code, and payment in FormTouch_Pay with change.
+''' </summary>
+<Collection("db")>
+Public Class TouchOrdersTests
+    Private ReadOnly ConStr As String
+    Private ReadOnly Cat As Integer
+
+    Public Sub New(ByVal db As SqlServerFixture)
+        ConStr = db.ConnectionString
+        RestauranteSQL.My.MySettings.Default.Item("ConnectionString") = ConStr
+        With RestauranteSQL.My.MySettings.Default
+            .PrintTicket = False
+            .Attach = False
+            .NoCashTerminal = True
+            .UseGDI_MenuSelector = True
+            .PayFormStay = False
+        End With
+        EmployeName = "admin"
+        ' SQL_quiry1's connection was made when ModuleMain first ran, which may be before the line above.
+        ConPublic = New SqlClient.SqlConnection(ConStr)
+        Exec("DELETE FROM Products")
+        Exec("DELETE FROM Categories")
+        Cat = Scalar("INSERT INTO Categories (CategoryName) VALUES (N'Bebidas'); SELECT SCOPE_IDENTITY()")
+        Exec("INSERT INTO Products (UserCode, ProductName, UnitPrice, CategoryID) VALUES (N'11', N'Agua', 2.5, " & Cat & ")")
+        Exec("INSERT INTO Products (UserCode, ProductName, UnitPrice, CategoryID) VALUES (N'12', N'Paella', 12, " & Cat & ")")
+    End Sub
+
+    Private Sub Exec(ByVal sql As String)
+        Scalar(sql)
+    End Sub
+
+    Private Function Scalar(ByVal sql As String) As Object
+        Using con As New SqlClient.SqlConnection(ConStr)
+            con.Open()
+            Return New SqlClient.SqlCommand(sql, con).ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Sub Pump(ByVal done As Func(Of Boolean))
+        Dim start As Date = Now
+        Do Until done() OrElse (Now - start).TotalSeconds > 10
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ''' <summary>Raises a control's event as a tap does (OnMouseClick, OnCellClick).</summary>
+    Private Shared Sub Tap(ByVal c As Control, ByVal onEvent As String, ByVal e As EventArgs)
+        c.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
+    End Sub
+
+    Private Shared Function OpenTable() As FormTouchOrders
+        customer_id = "7"
+        Load_Order_id = 0
+        Dim f As FormTouchOrders = RestauranteSQL.My.MyProject.Forms.FormTouchOrders
+        f.Show()
+        f.load_orders()
+        Pump(Function() f.OrderIDTextBox.Text <> "" And f.TabControl_Categories.TabCount > 0)
+        Return f
+    End Function
+
+    Private Shared Sub Keys(ByVal ParamArray buttons() As Button)
+        For Each b As Button In buttons
+            b.PerformClick()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub OrderBuiltByTapsAndKeypadHasItsTotal()
+        Dim f As FormTouchOrders = OpenTable()
+        Dim id As String = f.OrderIDTextBox.Text
+        Tap(f.TabControl_Categories, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Dim agua As ListViewItem = f.ListViewTable.Items(0)
+        Assert.Equal("11", agua.ToolTipText)
+        Dim r As Drawing.Rectangle = agua.Bounds
+        Tap(f.ListViewTable, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, r.X + 2, r.Y + 2, 0))
+        Tap(f.Order_DetailsDataGridView, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+        Keys(f.PanelInput1_ButtonADD, f.PanelInput1_ButtonOK)
+        Keys(f.ButtonEnter, f.ButtonPad_Num1, f.ButtonPad_Num2, f.ButtonPad_Jia, f.ButtonPad_Enter)
+        Keys(f.ButtonPad_Enter)
+        Assert.Equal(2, f.Order_DetailsBindingSource.Count)
+        Assert.Equal(FormatNumber2(2 * 2.5 + 2 * 12), f.SubtotalLabel1.Text)
+        f.Close()
+        Assert.Equal(4D, CDec(Scalar("SELECT SUM(Quantity) FROM [Order Details] WHERE OrderID = " & id)))
+    End Sub
+
+    <Fact>
+    Public Sub PaymentOnTheTouchPadShowsChangeAndTheTableIsPaid()
+        Dim f As FormTouchOrders = OpenTable()
+        Dim id As String = f.OrderIDTextBox.Text, paidStatus As String = f.StatusComboBox.Items(2).ToString
+        Keys(f.ButtonEnter, f.ButtonPad_Num1, f.ButtonPad_Num2, f.ButtonPad_Enter)
+        Dim pay As FormTouch_Pay = RestauranteSQL.My.MyProject.Forms.FormTouch_Pay, change As String = ""
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               If Not pay.Visible Then Exit Sub
+                               t.Stop()
+                               Keys(pay.ButtonPad_Num2, pay.ButtonPad_Num0)
+                               change = pay.TextBoxChange.Text
+                               pay.ButtonPayOk.PerformClick()
+                           End Sub
+        t.Start()
+        f.ButtonPAY.PerformClick()
+        Assert.Equal(FormatNumber2(8), change)
+        Assert.Equal(paidStatus, Scalar("SELECT Status FROM Orders WHERE OrderID = " & id).ToString)
+        Assert.Equal(12D, CDec(Scalar("SELECT Cash FROM Orders WHERE OrderID = " & id)))
+    End Sub
+End Class
