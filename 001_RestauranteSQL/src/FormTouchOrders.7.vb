@@ -28,7 +28,7 @@ Partial Public Class FormTouchOrders
             Return False
         End If
         Dim line As DataRow = Res_dataDataSet.Order_Details.NewRow()
-        line("OrderID") = OrdersBindingSource.Current("OrderID")
+        line("OrderID") = OrderIDTextBox.Text
         FillOrderLine(line, p)
         line("Quantity") = qty
         If My.Settings.Test2 And IsNumeric(price) Then line("UnitPrice") = CDec(price)
@@ -459,8 +459,18 @@ Partial Public Class FormTouchOrders
         TextBoxPay.Text = FormTouch_Pay.TextBoxTTOTAL.Text - FormTouch_Pay.TextBoxVISA.Text - FormTouch_Pay.TextBoxOthers.Text
         Set_log_sale(OrderIDTextBox.Text, "(" & My.Computer.Name & ")" & TextBoxEmploye.Text & " {付款}" + " 现金:" + TextBoxPay.Text + "  VISA:" + TextBoxVISA.Text + " 其他:" + TextBoxOthers.Text, SubtotalLabel1.Text)
         printed = True
-        PrintTicketChn()
+        PrintOrderTicket()
         Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The customer ticket. An order without an invoice or delivery note number has 0, as FormOrders
+    ''' gives it before printing.
+    ''' </summary>
+    Private Sub PrintOrderTicket()
+        If FacturaIDTextBox.Text = "" Then FacturaIDTextBox.Text = "0"
+        If AlbaranIDTextBox.Text = "" Then AlbaranIDTextBox.Text = "0"
+        PrintTicketChn()
     End Sub
 
     ''' <summary>Prints the ticket, marks the order printed (status index 1) and closes.</summary>
@@ -471,7 +481,7 @@ Partial Public Class FormTouchOrders
         LabelPrintRow.Text = Order_DetailsBindingSource.Count - 1
         If Not Save() Then Exit Sub
         printed = True
-        PrintTicketChn()
+        PrintOrderTicket()
         Me.Close()
     End Sub
 

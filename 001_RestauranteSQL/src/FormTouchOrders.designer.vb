@@ -988,8 +988,8 @@ Partial Class FormTouchOrders
         '
         'Order_DetailsBindingSource
         '
-        Me.Order_DetailsBindingSource.DataSource = Me.OrdersBindingSource
-        Me.Order_DetailsBindingSource.DataMember = "FK_Order Details_Orders"
+        Me.Order_DetailsBindingSource.DataMember = "Order Details"
+        Me.Order_DetailsBindingSource.DataSource = Me.Res_dataDataSet
         '
         'ToolStripButtonDEL
         '
