@@ -193,7 +193,7 @@ Partial Public Class FormDayReport
         End If
         ' Authority_Config limits the context menu and the report, clearing and configuration
         ' buttons to authorised staff.
-        ContextMenuStrip1.Visible = Authority_Config
+        ContextMenuStrip1.Enabled = Authority_Config
         ToolStripButton3.Enabled = Authority_Config
         ButtonMReport.Enabled = Authority_Config
         Button1.Enabled = Authority_Config

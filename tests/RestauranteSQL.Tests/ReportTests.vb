@@ -12,6 +12,7 @@ Public Class ReportTests
         S.DelayHour = 0
         S.day_report_fill_FID = False
         S.PrintOrderDayDirectTranHistoria = True
+        Authority_ReportHide = True
         Exec("DELETE FROM Orders")
         Exec("DELETE FROM Orders_hitory")
     End Sub
@@ -27,8 +28,8 @@ Public Class ReportTests
     End Function
 
     Private Sub AddOrder(id As Integer, status As String, cash As Decimal, visa As Decimal, others As Decimal)
-        Exec("INSERT INTO Orders (OrderID, CustomerID, OrderDate, Status, FacturaID, SubTotal, Cash, VISA, PayOthers, TaxInclude, Body) " &
-             "VALUES (@p0, N'5', @p1, @p2, @p0, @p3, @p4, @p5, @p6, 1, 2)", id, Today, status, cash + visa + others, cash, visa, others)
+        Exec("INSERT INTO Orders (OrderID, CustomerID, OrderDate, Status, FacturaID, AlbaranID, SubTotal, Cash, VISA, PayOthers, TaxInclude, Body) " &
+             "VALUES (@p0, N'5', @p1, @p2, @p0, @p0, @p3, @p4, @p5, @p6, 1, 2)", id, Today, status, cash + visa + others, cash, visa, others)
     End Sub
 
     <Fact>
@@ -57,8 +58,8 @@ Public Class ReportTests
             f.ToolStripButtonClearFac.PerformClick()
             Assert.Equal(0.0, CDbl(f.LabelTotal.Text))
         End Using
-        Assert.Equal(30D, Exec("SELECT SUM(SubTotal) FROM Orders_hitory"))
-        Assert.Equal(0, Exec("SELECT COUNT(*) FROM Orders WHERE CustomerID IS NOT NULL"))
+        Assert.Equal(30D, CDec(Exec("SELECT SUM(SubTotal) FROM Orders_hitory")))
+        Assert.Equal(0, CInt(Exec("SELECT COUNT(*) FROM Orders WHERE CustomerID IS NOT NULL")))
     End Sub
 
     <Fact>
