@@ -18,7 +18,11 @@ Public Class SetupToolTests
         Using f As New FormSqlServerConfig, t As Timer = Answer(DialogResult.Yes)
             f.Show()
             GetType(FormSqlServerConfig).GetField("DB_name", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, "res_data")
-            f.ButtonConfig.PerformClick()
+            Try
+                f.ButtonConfig.PerformClick()
+            Catch ex As NotImplementedException
+                ' Its service restart (step 3) goes through ServiceController, which Mono doesn't implement.
+            End Try
             Return String.Join(vbLf, f.ListBoxLog.Items.Cast(Of Object))
         End Using
     End Function
