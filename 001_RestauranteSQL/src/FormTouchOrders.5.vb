@@ -286,7 +286,7 @@ Partial Public Class FormTouchOrders
             End Try
         End If
         ' The row takes what the boxes hold only once its edit ends; the lines need it ended.
-        EndOrderEdit()
+        EndOrderEdit(OrdersBindingSource)
 
         Me.CustomersTableAdapter.FillByPhoneNumber(Me.Res_dataDataSet.Customers, CustomerIDTextBox.Text)
 

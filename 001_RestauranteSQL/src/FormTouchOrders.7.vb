@@ -96,7 +96,7 @@ Partial Public Class FormTouchOrders
     ''' </summary>
     Private Sub SaveData()
         Me.Validate()
-        EndOrderEdit()
+        EndOrderEdit(OrdersBindingSource)
         Order_DetailsBindingSource.EndEdit()
         Try
             OrdersTableAdapter.Update(Res_dataDataSet.Orders)
@@ -125,11 +125,12 @@ Partial Public Class FormTouchOrders
     End Sub
 
     ''' <summary>
-    ''' Writes what the order's boxes hold to its row and ends its edit. Mono writes a bound box
-    ''' only when the box is validated, and not when the edit ends, so the values the code puts in
-    ''' them would not reach the row; a box whose text its column cannot take is left out.
+    ''' Writes what the boxes bound to an order form's OrdersBindingSource hold to its row and ends
+    ''' its edit. Mono writes a bound box only when the box is validated, and not when the edit ends,
+    ''' so the values the code puts in them would not reach the row; a box whose text its column
+    ''' cannot take is left out.
     ''' </summary>
-    Private Sub EndOrderEdit()
+    Friend Shared Sub EndOrderEdit(ByVal OrdersBindingSource As BindingSource)
         For Each b As Binding In OrdersBindingSource.CurrencyManager.Bindings
             Try
                 b.WriteValue()
