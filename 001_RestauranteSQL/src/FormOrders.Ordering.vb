@@ -41,18 +41,11 @@ Partial Public Class FormOrders
     End Sub
 
     ''' <summary>
-    ''' Ends the edit of the order's row as .NET does, reading the boxes into it first. Mono ends it
-    ''' without reading them, and a new row without its OrderID would then be dropped.
+    ''' Ends the edit of the order's row, reading the boxes into it first as .NET does (Mono ends it
+    ''' without reading them, and a new row without its OrderID would then be dropped).
     ''' </summary>
     Private Sub EndOrderEdit()
-        For Each b As Binding In OrdersBindingSource.CurrencyManager.Bindings
-            Try
-                b.WriteValue()
-            Catch ex As Exception
-                ' Mono refuses an empty box over a number; the row keeps its value.
-            End Try
-        Next
-        OrdersBindingSource.EndEdit()
+        FormTouchOrders.EndOrderEdit(OrdersBindingSource)
     End Sub
 
     ''' <summary>
