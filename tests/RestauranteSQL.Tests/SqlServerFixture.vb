@@ -20,6 +20,7 @@ Public Class SqlServerFixture
         ConnectionString = "Data Source=.\SQLEXPRESS," & server.Port & ";Initial Catalog=res_data;User ID=sa;Password=sa"
         ' The program's connection setting points at the stand-in, as the start would find it configured.
         RestauranteSQL.My.MySettings.Default.Item("ConnectionString") = ConnectionString
+        RestauranteSQL.ModuleMain.ConPublic = New SqlConnection(ConnectionString)
     End Sub
 
     Public Function Open() As SqlConnection
