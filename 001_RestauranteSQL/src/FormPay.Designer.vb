@@ -30,6 +30,7 @@ Partial Class FormPay
         Me.Label5 = New System.Windows.Forms.Label
         Me.ButtonPayOk = New System.Windows.Forms.Button
         Me.ButtonCancel = New System.Windows.Forms.Button
+        Me.ButtonPayLater = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'Label1
@@ -127,11 +128,19 @@ Partial Class FormPay
         Me.ButtonCancel.TabIndex = 4
         Me.ButtonCancel.Text = "取消[ESC]"
         '
+        'ButtonPayLater
+        '
+        Me.ButtonPayLater.Location = New System.Drawing.Point(40, 300)
+        Me.ButtonPayLater.Name = "ButtonPayLater"
+        Me.ButtonPayLater.Size = New System.Drawing.Size(306, 36)
+        Me.ButtonPayLater.TabIndex = 5
+        Me.ButtonPayLater.Text = "后付 (客户欠款)"
+        '
         'FormPay
         '
         Me.AcceptButton = Me.ButtonPayOk
         Me.CancelButton = Me.ButtonCancel
-        Me.ClientSize = New System.Drawing.Size(390, 310)
+        Me.ClientSize = New System.Drawing.Size(390, 350)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.TextBoxTTOTAL)
         Me.Controls.Add(Me.Label2)
@@ -145,6 +154,7 @@ Partial Class FormPay
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.ButtonPayOk)
         Me.Controls.Add(Me.ButtonCancel)
+        Me.Controls.Add(Me.ButtonPayLater)
         Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.KeyPreview = True
@@ -170,4 +180,5 @@ Partial Class FormPay
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents ButtonPayOk As System.Windows.Forms.Button
     Friend WithEvents ButtonCancel As System.Windows.Forms.Button
+    Friend WithEvents ButtonPayLater As System.Windows.Forms.Button
 End Class

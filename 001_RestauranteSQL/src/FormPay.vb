@@ -35,6 +35,14 @@ Public Class FormPay
         If paid AndAlso FormOrders.StatusComboBox.SelectedIndex <> 3 Then FormOrders.StatusComboBox.SelectedIndex = 2
     End Sub
 
+    ''' <summary>
+    ''' Puts the order on a customer's account: OrderPayDelayAdd copies it and settles it here
+    ''' with nothing paid.
+    ''' </summary>
+    Private Sub ButtonPayLater_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPayLater.Click
+        OrderPayDelayAdd.ShowDialog()
+    End Sub
+
     Private Sub FormPay_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         ' Every payment shown starts unpaid, so a cancelled one leaves the order open.
         If Visible Then SetPaid(False) : TextBoxPay.Focus()

@@ -8,6 +8,11 @@ Public Class FormTouch_Pay
     ''' <summary>The amount box that the keypad writes to: the last one entered, cash at first.</summary>
     Dim PadBox As TextBox
 
+    Private Sub FormTouch_Pay_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Putting an order on account (OrderPayDelayAdd) works on the keyboard order form.
+        ButtonPayLater.Visible = False
+    End Sub
+
     Protected Overrides Sub SetPaid(ByVal paid As Boolean)
         Dim order As FormTouchOrders = Owner
         order.paid = paid
