@@ -17,31 +17,10 @@ Public Class CustomerDebtTests
         Exec("DELETE FROM Orders_pay_delay_Details")
     End Sub
 
-    Private Function Exec(sql As String, ParamArray p() As Object) As Object
-        Using c As New SqlConnection(cs), cmd As New SqlCommand(sql, c)
-            For i As Integer = 0 To p.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, p(i))
-            Next
-            c.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     Private Sub AddDebt(cid As Integer, orderId As Integer, subTotal As Decimal, paid As Decimal)
         Exec("INSERT INTO CustomerPayDelay (RequiredDate, OrderID, CustomerID, CompanyName, SubTotal, Employe, Remark, Paid) " &
              "VALUES (@p0, @p1, @p2, N'Client', @p3, N'admin', N'', @p4)", Today, orderId, cid, subTotal, paid)
     End Sub
-
-    ' A message box blocks the test: while the timer lives, every modal window gets answer r.
-    Private Shared Function Answer(r As DialogResult) As Timer
-        Dim t As New Timer With {.Interval = 100, .Enabled = True}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms
-                                   If f.Modal Then f.DialogResult = r : Exit For
-                               Next
-                           End Sub
-        Return t
-    End Function
 
     Private Function Debt(cid As Integer) As Decimal
         Dim o As Object = Exec("SELECT SUM(SubTotal - Paid) FROM CustomerPayDelay WHERE CustomerID = @p0", cid)

@@ -10,15 +10,6 @@ Public Class LoginMainTests
         db = fixture
     End Sub
 
-    Private Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
-        Using c As SqlConnection = db.Open(), cmd As New SqlCommand(sql, c)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     Private Function TryLogin(ByVal user As String, ByVal pw As String, Optional ByRef f As FormTouchLogin = Nothing) As Boolean
         f = New FormTouchLogin()
         f.UserID.Text = user

@@ -17,16 +17,6 @@ Public Class ReportTests
         Exec("DELETE FROM Orders_hitory")
     End Sub
 
-    Private Function Exec(sql As String, ParamArray p() As Object) As Object
-        Using c As New SqlConnection(cs), cmd As New SqlCommand(sql, c)
-            For i As Integer = 0 To p.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, p(i))
-            Next
-            c.Open()
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     Private Sub AddOrder(id As Integer, status As String, cash As Decimal, visa As Decimal, others As Decimal)
         Exec("INSERT INTO Orders (OrderID, CustomerID, OrderDate, Status, FacturaID, AlbaranID, SubTotal, Cash, VISA, PayOthers, TaxInclude, Body) " &
              "VALUES (@p0, N'5', @p1, @p2, @p0, @p0, @p3, @p4, @p5, @p6, 1, 2)", id, Today, status, cash + visa + others, cash, visa, others)

@@ -1,6 +1,17 @@
 ' Helpers shared by the tests.
 Public Module TestHelpers
 
+    ' Runs one statement on the program's database (the stand-in) with @p0, @p1... and returns its first value.
+    Public Function Exec(sql As String, ParamArray p() As Object) As Object
+        Using c As New SqlClient.SqlConnection(RestauranteSQL.My.MySettings.Default.ConnectionString), cmd As New SqlClient.SqlCommand(sql, c)
+            For i As Integer = 0 To p.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, p(i))
+            Next
+            c.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
     ' A message box blocks the test: while the timer lives, every modal window gets answer r.
     Public Function Answer(r As DialogResult) As Timer
         Dim t As New Timer With {.Interval = 100, .Enabled = True}

@@ -26,21 +26,10 @@ Public Class TouchOrdersTests
         ConPublic = New SqlClient.SqlConnection(ConStr)
         Exec("DELETE FROM Products")
         Exec("DELETE FROM Categories")
-        Cat = Scalar("INSERT INTO Categories (CategoryName) VALUES (N'Bebidas'); SELECT SCOPE_IDENTITY()")
+        Cat = Exec("INSERT INTO Categories (CategoryName) VALUES (N'Bebidas'); SELECT SCOPE_IDENTITY()")
         Exec("INSERT INTO Products (UserCode, ProductName, UnitPrice, CategoryID) VALUES (N'11', N'Agua', 2.5, " & Cat & ")")
         Exec("INSERT INTO Products (UserCode, ProductName, UnitPrice, CategoryID) VALUES (N'12', N'Paella', 12, " & Cat & ")")
     End Sub
-
-    Private Sub Exec(ByVal sql As String)
-        Scalar(sql)
-    End Sub
-
-    Private Function Scalar(ByVal sql As String) As Object
-        Using con As New SqlClient.SqlConnection(ConStr)
-            con.Open()
-            Return New SqlClient.SqlCommand(sql, con).ExecuteScalar()
-        End Using
-    End Function
 
     Private Shared Sub Pump(ByVal done As Func(Of Boolean))
         Dim start As Date = Now
@@ -87,7 +76,7 @@ Public Class TouchOrdersTests
         Assert.Equal(2, f.Order_DetailsBindingSource.Count)
         Assert.Equal(FormatNumber2(2 * 2.5 + 2 * 12), f.SubtotalLabel1.Text)
         f.Close()
-        Assert.Equal(4D, CDec(Scalar("SELECT SUM(Quantity) FROM [Order Details] WHERE OrderID = " & id)))
+        Assert.Equal(4D, CDec(Exec("SELECT SUM(Quantity) FROM [Order Details] WHERE OrderID = " & id)))
     End Sub
 
     <Fact>
@@ -107,7 +96,7 @@ Public Class TouchOrdersTests
         t.Start()
         f.ButtonPAY.PerformClick()
         Assert.Equal(FormatNumber2(8), change)
-        Assert.Equal(paidStatus, Scalar("SELECT Status FROM Orders WHERE OrderID = " & id).ToString)
-        Assert.Equal(12D, CDec(Scalar("SELECT Cash FROM Orders WHERE OrderID = " & id)))
+        Assert.Equal(paidStatus, Exec("SELECT Status FROM Orders WHERE OrderID = " & id).ToString)
+        Assert.Equal(12D, CDec(Exec("SELECT Cash FROM Orders WHERE OrderID = " & id)))
     End Sub
 End Class
