@@ -208,7 +208,7 @@ Partial Public Class FormOrders
             Case Keys.PageUp
                 e.Handled = True
                 Try
-                    NewLine = Order_DetailsDataGridView.CurrentRow.IsNewRow
+                    NewLine = Order_DetailsDataGridView.CurrentRow.Index = Order_DetailsDataGridView.RowCount - 1
                 Catch ex As Exception
                 End Try
 

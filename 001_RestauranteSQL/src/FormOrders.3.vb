@@ -259,6 +259,7 @@ Partial Public Class FormOrders
         Me.Activate()
         '====================================================
 
+        BlankLine()
         Try
             Order_DetailsDataGridView.CurrentCell = Order_DetailsDataGridView.Item(0, Order_DetailsDataGridView.RowCount - 1)
 

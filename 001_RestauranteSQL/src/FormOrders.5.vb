@@ -247,6 +247,7 @@ Partial Public Class FormOrders
     End Sub
 
     Private Sub Orders_Ptotal()
+        BlankLine()
         ' A count of one resets the labels only. The total_ fields keep their previous values.
         If Order_DetailsDataGridView.RowCount = 1 Then
             SubtotalLabel1.Text = FormatNumber2(0)

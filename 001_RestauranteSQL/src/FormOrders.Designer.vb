@@ -412,6 +412,7 @@ Partial Class FormOrders
         '
         'Order_DetailsDataGridView
         '
+        Me.Order_DetailsDataGridView.AllowUserToAddRows = False
         Me.Order_DetailsDataGridView.AllowUserToDeleteRows = False
         Me.Order_DetailsDataGridView.AllowUserToResizeRows = False
         DataGridViewCellStyle7.BackColor = System.Drawing.Color.Azure
@@ -541,8 +542,8 @@ Partial Class FormOrders
         '
         'Order_DetailsBindingSource
         '
-        Me.Order_DetailsBindingSource.DataMember = "FK_Order Details_Orders"
-        Me.Order_DetailsBindingSource.DataSource = Me.OrdersBindingSource
+        Me.Order_DetailsBindingSource.DataMember = "Order Details"
+        Me.Order_DetailsBindingSource.DataSource = Me.Res_dataDataSet
         '
         'ProductsBindingSource
         '
@@ -1088,7 +1089,7 @@ Partial Class FormOrders
         '
         'BindingNavigator1
         '
-        Me.BindingNavigator1.AddNewItem = Me.BindingNavigatorAddNewItem1
+        Me.BindingNavigator1.AddNewItem = Nothing
         Me.BindingNavigator1.BindingSource = Me.Order_DetailsBindingSource
         Me.BindingNavigator1.CountItem = Nothing
         Me.BindingNavigator1.DeleteItem = Me.ToolStripButtonDEL
@@ -1118,7 +1119,7 @@ Partial Class FormOrders
         '
         'BindingNavigator2
         '
-        Me.BindingNavigator2.AddNewItem = Me.BindingNavigatorAddNewItem1
+        Me.BindingNavigator2.AddNewItem = Nothing
         Me.BindingNavigator2.CountItem = Nothing
         Me.BindingNavigator2.DeleteItem = Nothing
         resources.ApplyResources(Me.BindingNavigator2, "BindingNavigator2")

@@ -10,6 +10,26 @@ Partial Public Class FormOrders
     ''' category's kitchen flags).
     ''' </summary>
     Dim CookLines As New Dictionary(Of DataRow, DataRow)
+    ''' <summary>
+    ''' The empty last line a code is typed into. Mono's grid does not keep its own new-record row
+    ''' in step with the lines, so the grid has none and this line stands in for it: it is kept
+    ''' last, unchanged, so no save stores it, and the code that leaves out the grid's last row
+    ''' leaves it out.
+    ''' </summary>
+    Dim Blank As DataRow
+
+    Private Sub BlankLine()
+        If Blank IsNot Nothing AndAlso Blank.RowState = DataRowState.Unchanged AndAlso Order_DetailsBindingSource.Count > 0 AndAlso Order_DetailsBindingSource(Order_DetailsBindingSource.Count - 1).Row Is Blank Then Exit Sub
+        Blank = Res_dataDataSet.Order_Details.NewRow()
+        Res_dataDataSet.Order_Details.Rows.Add(Blank)
+        Blank.AcceptChanges()
+    End Sub
+
+    ''' <summary>A product for a new line goes to the empty last line.</summary>
+    Private Sub BindingNavigatorAddNewItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem1.Click
+        BlankLine()
+        Order_DetailsDataGridView.CurrentCell = Order_DetailsDataGridView.Item(0, Order_DetailsDataGridView.RowCount - 1)
+    End Sub
 
     ''' <summary>
     ''' Runs once the form has loaded (FormMain_Load hands it to the UI thread): the window as the
@@ -86,6 +106,7 @@ Partial Public Class FormOrders
                 cmd.CommandText = "DELETE FROM [Order Details] WHERE OrderID = @OrderID"
                 cmd.ExecuteNonQuery()
                 For Each line As DataRowView In Order_DetailsBindingSource.List
+                    If line.Row Is Blank Then Continue For
                     Dim cols As New List(Of String)
                     cmd.Parameters.Clear()
                     For Each c As DataColumn In line.Row.Table.Columns
@@ -233,13 +254,18 @@ Partial Public Class FormOrders
         UserCodeFilling = True
         Try
             If p IsNot Nothing Then
+                ' The empty last line becomes a new line of the order.
+                If line Is Blank Then line.AcceptChanges() : line.SetAdded()
+                line("OrderID") = OrderIDTextBox.Text
                 FillOrderLine(line, p)
                 CookLines(line) = p
             Else
                 ' Told in the status bar with a beep, so that scanning can go on.
                 Beep()
                 MsgToolStripStatusLabel.Text = code & IIf(My.Settings.Language = "es-ES", ": no existe", IIf(My.Settings.Language = "en", ": unknown code", ": 没有这个编码"))
-                If IsDBNull(UserCodeOld) OrElse UserCodeOld Is Nothing Then
+                If line Is Blank Then
+                    line.RejectChanges()
+                ElseIf IsDBNull(UserCodeOld) OrElse UserCodeOld Is Nothing Then
                     For Each item As DataRowView In Order_DetailsBindingSource.List
                         If item.Row Is line Then item.Delete() : Exit For
                     Next
@@ -279,7 +305,7 @@ Partial Public Class FormOrders
         Select Case e.KeyCode
             Case Keys.Enter
                 ' Enter on the empty last line ends the order when OrderLastLineEnterQuit is set.
-                If My.Settings.OrderLastLineEnterQuit AndAlso Order_DetailsDataGridView.CurrentRow IsNot Nothing AndAlso Order_DetailsDataGridView.CurrentRow.IsNewRow Then
+                If My.Settings.OrderLastLineEnterQuit AndAlso Order_DetailsDataGridView.CurrentRow IsNot Nothing AndAlso Order_DetailsDataGridView.CurrentRow.Index = Order_DetailsDataGridView.RowCount - 1 Then
                     e.Handled = True
                     Me.Close()
                 End If
@@ -334,7 +360,7 @@ Partial Public Class FormOrders
                 e.SuppressKeyPress = True
                 If ProductsDataGridView.RowCount = 0 Then Exit Sub
                 If ProductsDataGridView.CurrentRow Is Nothing Then ProductsDataGridView.CurrentCell = ProductsDataGridView.Rows(0).Cells("ProductName_p")
-                NewLine = Order_DetailsDataGridView.CurrentRow Is Nothing OrElse Order_DetailsDataGridView.CurrentRow.IsNewRow Or My.Settings.OrdersNewLine
+                NewLine = Order_DetailsDataGridView.CurrentRow Is Nothing OrElse Order_DetailsDataGridView.CurrentRow.Index = Order_DetailsDataGridView.RowCount - 1 Or My.Settings.OrdersNewLine
                 ProductsDataGridView_KeyDown(ProductsDataGridView, e)
                 Exit Sub
             Case Else : Exit Sub

@@ -164,6 +164,6 @@ Partial Public Class FormOrders
         InitializeComponent()
         ' The designer's DataMember, which Mono drops while InitializeComponent runs: without it
         ' the lines grid would list the orders.
-        Order_DetailsBindingSource.DataMember = "FK_Order Details_Orders"
+        Order_DetailsBindingSource.DataMember = "Order Details"
     End Sub
 End Class

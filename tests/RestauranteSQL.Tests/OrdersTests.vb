@@ -2,8 +2,7 @@ Imports RestauranteSQL
 
 ''' <summary>
 ''' Ordering: lines made from product codes and their total, payment with change, and a code no
-''' product has. The order grid itself is left out: Mono's DataGridView does not keep a bound grid
-''' in step with its list when lines are added.
+''' product has; codes typed into the order grid.
 ''' </summary>
 <Collection("db")>
 Public Class OrdersTests
@@ -72,6 +71,30 @@ Public Class OrdersTests
         Next
         Assert.StartsWith("7999", f.MsgToolStripStatusLabel.Text)
         Assert.Null(ProductByCode("7999"))
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub CodesTypedInTheGridMakeTheOrder()
+        customer_id = "6"
+        Load_Order_id = 0
+        Dim f As FormOrders = RestauranteSQL.My.MyProject.Forms.FormOrders
+        f.Show()
+        Pump(Function() f.OrderIDTextBox.Text <> "")
+        Dim g As DataGridView = f.Order_DetailsDataGridView
+        For Each code As String In {"7011", "8400000070120"}
+            g.Focus()
+            g.CurrentCell = g.Rows(g.RowCount - 1).Cells("UserCode_Orders")
+            g.BeginEdit(False)
+            g.EditingControl.Text = code
+            g.NotifyCurrentCellDirty(True)
+            g.EndEdit()
+            Pump(Function() Not f.TimerUserCodeFromProduct.Enabled)
+        Next
+        Assert.Equal(3, g.RowCount)
+        Assert.Equal(FormatNumber2(14.5), f.SubtotalLabel1.Text)
+        f.OrdersBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal(2, CInt(Exec("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & CInt(f.OrderIDTextBox.Text))))
         f.Dispose()
     End Sub
 
