@@ -19,13 +19,6 @@ Public Class OrdersTests
         Exec("INSERT INTO Products (UserCode, BarCode, ProductName, UnitPrice, CategoryID) VALUES (N'7012', N'8400000070120', N'Paella', 12, 1)")
     End Sub
 
-    Private Function Exec(ByVal sql As String) As Object
-        Using con As New SqlClient.SqlConnection(ConStr)
-            con.Open()
-            Return New SqlClient.SqlCommand(sql, con).ExecuteScalar()
-        End Using
-    End Function
-
     <Fact>
     Public Sub NewOrderWithTwoLinesHasItsTotal()
         Dim ds As New res_dataDataSet
@@ -93,8 +86,24 @@ Public Class OrdersTests
         Next
         Assert.Equal(3, g.RowCount)
         Assert.Equal(FormatNumber2(14.5), f.SubtotalLabel1.Text)
-        f.OrdersBindingNavigatorSaveItem.PerformClick()
-        Assert.Equal(2, CInt(Exec("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & CInt(f.OrderIDTextBox.Text))))
+        ' Paid in cash through FormPay: 20.00 for 14.50 gives 5.50 change, and the order is saved paid.
+        Dim change As String = Nothing
+        Dim t As New Timer With {.Interval = 100, .Enabled = True}
+        AddHandler t.Tick, Sub()
+                               If Not RestauranteSQL.My.MyProject.Forms.FormPay.Visible Then Return
+                               t.Enabled = False
+                               Dim pay = RestauranteSQL.My.MyProject.Forms.FormPay
+                               pay.TextBoxPay.Text = "20"
+                               change = pay.TextBoxChange.Text
+                               pay.ButtonPayOk.PerformClick()
+                           End Sub
+        Dim id As Integer = CInt(f.OrderIDTextBox.Text)
+        f.ButtonPAY.PerformClick()
+        t.Dispose()
+        Assert.Equal(FormatNumber2(5.5), change)
+        Pump(Function() CStr(Exec("SELECT Status FROM Orders WHERE OrderID = " & id)) = "已结账")
+        Assert.Equal("已结账", Exec("SELECT Status FROM Orders WHERE OrderID = " & id))
+        Assert.Equal(2, CInt(Exec("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & id)))
         f.Dispose()
     End Sub
 
