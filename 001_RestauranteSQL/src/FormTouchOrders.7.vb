@@ -358,7 +358,9 @@ Partial Public Class FormTouchOrders
         For Each c As res_dataDataSet.CategoriesRow In Res_dataDataSet.Categories
             TabControl_Categories.TabPages.Add("C" & c.CategoryID, c.CategoryName)
         Next
-        If TabControl_Categories.TabCount > 0 Then TabControl_Categories.SelectedIndex = 0
+        ' Without categories one empty tab stands, so that a tab is always selected.
+        If TabControl_Categories.TabCount = 0 Then TabControl_Categories.TabPages.Add("C0", "")
+        TabControl_Categories.SelectedIndex = 0
     End Sub
 
     ''' <summary>Lists the products of category id (all of them with CheckBoxSerchAll).</summary>
