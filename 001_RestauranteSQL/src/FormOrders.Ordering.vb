@@ -323,7 +323,7 @@ Partial Public Class FormOrders
 #Region "Search"
     ''' <summary>
     ''' Search as you type: the products whose name (or also code, with OrderSerchMenuSQL_IncUC)
-    ''' holds the text, or starts with it unless OrderSerchMenuSQLall is set.
+    ''' holds the text, or starts with it unless OrderSerchMenuSQLall is set (FormTouchOrders.FindProducts).
     ''' </summary>
     Private Sub TextBoxSerch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxSerch.TextChanged
         Try
@@ -333,12 +333,8 @@ Partial Public Class FormOrders
                 Else
                     ProductsTableAdapter.FillByCategoryID(Res_dataDataSet.Products, CategoriesDataGridView.Rows(CategoriesDataGridView.CurrentRow.Index).Cells("CategoryID").Value)
                 End If
-            ElseIf Not My.Settings.OrderSerchMenuSQLall Then
-                ProductsTableAdapter.FillByName(Res_dataDataSet.Products, TextBoxSerch.Text & "%")
-            ElseIf My.Settings.OrderSerchMenuSQL_IncUC Then
-                ProductsTableAdapter.FillByNameUsercode(Res_dataDataSet.Products, "%" & TextBoxSerch.Text & "%")
             Else
-                ProductsTableAdapter.FillByName(Res_dataDataSet.Products, "%" & TextBoxSerch.Text & "%")
+                FormTouchOrders.FindProducts(ProductsTableAdapter, Res_dataDataSet.Products, TextBoxSerch.Text)
             End If
             If My.Settings.UseGDI_MenuSelector Then refreshListViewTable()
         Catch ex As Exception

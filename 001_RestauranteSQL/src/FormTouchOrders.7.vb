@@ -67,6 +67,14 @@ Partial Public Class FormTouchOrders
     End Sub
 
     ''' <summary>
+    ''' The tax ticked or not (also by Insert) changes the total. Loading an order sets the box
+    ''' before its lines are there, so the totals follow only once it has loaded.
+    ''' </summary>
+    Private Sub CheckBoxAttach_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxAttach.CheckedChanged
+        If Loadok Then Orders_Ptotal()
+    End Sub
+
+    ''' <summary>
     ''' Stores the order. An order without lines, a cancelled one (status index 3) or one being
     ''' removed (wantDelOrder) is asked about first: No keeps it open and returns False, Yes cancels
     ''' it (with noShowDel the order row is deleted).
@@ -174,6 +182,46 @@ Partial Public Class FormTouchOrders
         Return My.Settings.PrintedNoChgOrdersDetails AndAlso IsNumeric(LabelPrintRow.Text) AndAlso i <= CInt(LabelPrintRow.Text)
     End Function
 
+    ''' <summary>
+    ''' Delete takes the current line out, as a quantity of 0 on the quantity panel does; a line
+    ''' locked as printed stays.
+    ''' </summary>
+    Private Sub Order_DetailsDataGridView_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Order_DetailsDataGridView.KeyDown
+        If e.KeyCode <> Keys.Delete Or Order_DetailsBindingSource.Current Is Nothing Then Exit Sub
+        e.Handled = True
+        If Locked(Order_DetailsBindingSource.Position) Then Exit Sub
+        Order_DetailsBindingSource.RemoveCurrent()
+        Orders_Ptotal()
+    End Sub
+
+    ''' <summary>
+    ''' The colours of FormOrders' lines: a line locked as printed yellow, a quantity below 0 pink,
+    ''' a discount light pink.
+    ''' </summary>
+    Private Sub Order_DetailsDataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles Order_DetailsDataGridView.CellFormatting
+        If Locked(e.RowIndex) Then e.CellStyle.BackColor = Color.Yellow
+        If Not IsNumeric(e.Value) Then Exit Sub
+        Select Case Order_DetailsDataGridView.Columns(e.ColumnIndex).Name
+            Case "Quantity_Orders"
+                If e.Value < 0 Then
+                    e.CellStyle.BackColor = Color.Pink
+                    e.CellStyle.SelectionBackColor = Color.Red
+                    e.CellStyle.SelectionForeColor = Color.Black
+                End If
+            Case "Discount_Orders"
+                If e.Value > 0 Then
+                    e.CellStyle.BackColor = Color.LightPink
+                    e.CellStyle.SelectionBackColor = Color.LightPink
+                    e.CellStyle.SelectionForeColor = Color.Black
+                End If
+        End Select
+    End Sub
+
+    Private Sub Order_DetailsDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Order_DetailsDataGridView.DataError
+        ' A value the grid cannot show is left unshown, as in FormOrders, without the grid's error box.
+        e.ThrowException = False
+    End Sub
+
     Private Sub PanelInput1_ButtonADD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PanelInput1_ButtonADD.Click, PanelInput1_ButtonMenos.Click
         Dim q As Decimal = 0
         If IsNumeric(PanelInput1_TextBoxQuinty.Text) Then q = PanelInput1_TextBoxQuinty.Text
@@ -270,7 +318,7 @@ Partial Public Class FormTouchOrders
         TextBox_PPrice.Text = If(p Is Nothing, "", p("UnitPrice"))
     End Sub
 
-    Private Sub TextBoxPCODE_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxPCODE.KeyDown, TextBoxCantidad.KeyDown
+    Private Sub TextBoxPCODE_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxPCODE.KeyDown, TextBoxCantidad.KeyDown, TextBox_PPrice.KeyUp
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = True
             ButtonPad_Enter.PerformClick()
@@ -322,7 +370,8 @@ Partial Public Class FormTouchOrders
         If ShowKB Then ShowKeyboard()
     End Sub
 
-    Private Sub TextBoxSerchMenu_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxSerchMenu.GotFocus
+    ''' <summary>A box that takes the focus brings the on-screen keyboard when ButtonKB turned it on.</summary>
+    Private Sub TextBoxSerchMenu_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxSerchMenu.GotFocus, TextBoxSerch.GotFocus, BodyTextBox.GotFocus, CustomerIDTextBox.GotFocus, TextBoxDiscunt.GotFocus
         If ShowKB Then ShowKeyboard()
     End Sub
 
@@ -401,6 +450,62 @@ Partial Public Class FormTouchOrders
         End If
         ProductsTableAdapter.FillByNameUsercode(Res_dataDataSet.Products, "%" & TextBoxSerchMenu.Text & "%")
         If My.Settings.UseGDI_MenuSelector Then refreshListViewTable()
+    End Sub
+
+    ''' <summary>
+    ''' Search as you type, as in FormOrders (FindProducts); an empty box shows the category again.
+    ''' </summary>
+    Private Sub TextBoxSerch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxSerch.TextChanged
+        If TextBoxSerch.TextLength = 0 Then
+            ShowCategory(nowCategories)
+            Exit Sub
+        End If
+        FindProducts(ProductsTableAdapter, Res_dataDataSet.Products, TextBoxSerch.Text)
+        If My.Settings.UseGDI_MenuSelector Then refreshListViewTable()
+    End Sub
+
+    ''' <summary>
+    ''' The products of an order form whose name (or also code, with OrderSerchMenuSQL_IncUC) holds
+    ''' text, or starts with it unless OrderSerchMenuSQLall is set: FormOrders' search box and this
+    ''' one.
+    ''' </summary>
+    Friend Shared Sub FindProducts(ByVal ProductsTableAdapter As res_dataDataSetTableAdapters.ProductsTableAdapter, ByVal Products As res_dataDataSet.ProductsDataTable, ByVal text As String)
+        If Not My.Settings.OrderSerchMenuSQLall Then
+            ProductsTableAdapter.FillByName(Products, text & "%")
+        ElseIf My.Settings.OrderSerchMenuSQL_IncUC Then
+            ProductsTableAdapter.FillByNameUsercode(Products, "%" & text & "%")
+        Else
+            ProductsTableAdapter.FillByName(Products, "%" & text & "%")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Up and Down move through the products found; Enter adds the one they stand on, or, when the
+    ''' search found none, takes what was typed (a scanner types here too) as a product's code.
+    ''' </summary>
+    Private Sub TextBoxSerch_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxSerch.KeyDown
+        Select Case e.KeyCode
+            Case Keys.Down : ProductsBindingSource.MoveNext()
+            Case Keys.Up : ProductsBindingSource.MovePrevious()
+            Case Keys.Enter
+                If ProductsBindingSource.Current Is Nothing Then
+                    TimerUserCodeFromProduct.Enabled = True
+                Else
+                    AddProduct(ProductsBindingSource.Current("UserCode").ToString)
+                End If
+            Case Else : Exit Sub
+        End Select
+        e.SuppressKeyPress = True
+    End Sub
+
+    ''' <summary>
+    ''' Once the key is over, the code typed in the search box becomes a line of the product whose
+    ''' UserCode or BarCode it is, and the box is cleared for the next; an unknown code beeps and
+    ''' stays to be corrected.
+    ''' </summary>
+    Private Sub TimerUserCodeFromProduct_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerUserCodeFromProduct.Tick
+        TimerUserCodeFromProduct.Enabled = False
+        If AddProduct(TextBoxSerch.Text) Then TextBoxSerch.Text = ""
     End Sub
 
     Private Sub ProductsDataGridView_CellMouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles ProductsDataGridView.CellMouseDoubleClick
@@ -640,6 +745,32 @@ Partial Public Class FormTouchOrders
             cm.ExecuteNonQuery()
         End Using
         Order_DetailsDataGridView.Focus()
+    End Sub
+
+    ''' <summary>Enter in the guests' number or the waiter goes back to the lines, as in FormOrders.</summary>
+    Private Sub BodyTextBox_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BodyTextBox.KeyUp, TextBoxEmploye.KeyDown
+        If e.KeyCode = Keys.Enter Then Order_DetailsDataGridView.Focus()
+    End Sub
+
+    ''' <summary>The customer's amount shows with two decimals, as in FormOrders; what is no number shows 0.</summary>
+    Private Sub ConsumerOnOrderTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConsumerOnOrderTextBox.TextChanged
+        ConsumerOnOrderTextBox.Text = FormatNumber2(IIf(IsNumeric(ConsumerOnOrderTextBox.Text), ConsumerOnOrderTextBox.Text, 0))
+    End Sub
+
+    ''' <summary>
+    ''' Each key released starts TimerBak again (KeyDown stops it), as in FormOrders: after
+    ''' OrderBackTime2 seconds without a key the order closes, and closing saves it. 0 leaves it off.
+    ''' </summary>
+    Private Sub FormTouchOrders_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+        If My.Settings.OrderBackTime2 > 0 And Not paing Then
+            TimerBak.Interval = CInt(My.Settings.OrderBackTime2 * 1000)
+            TimerBak.Enabled = True
+        End If
+    End Sub
+
+    Private Sub TimerBak_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerBak.Tick
+        TimerBak.Enabled = False
+        Me.Close()
     End Sub
 
 #End Region

@@ -3,8 +3,9 @@ Imports RestauranteSQL
 
 ''' <summary>
 ''' The touch order screen (FormTouchOrders) as FormTouchMain opens it for table 7: products added
-''' by tapping a category and a product and by the code keypad, a quantity changed on the keypad,
-''' a tap on an empty code, and payment in FormTouch_Pay with change.
+''' by tapping a category and a product, by the code keypad, by the search box and by a code typed
+''' there, a quantity changed on the keypad, a tap on an empty code, and payment in FormTouch_Pay
+''' with change.
 ''' </summary>
 <Collection("db")>
 Public Class TouchOrdersTests
@@ -77,6 +78,32 @@ Public Class TouchOrdersTests
         Assert.Equal(FormatNumber2(2 * 2.5 + 2 * 12), f.SubtotalLabel1.Text)
         f.Close()
         Assert.Equal(4D, CDec(Exec("SELECT SUM(Quantity) FROM [Order Details] WHERE OrderID = " & id)))
+    End Sub
+
+    ''' <summary>Types text in the search box and presses Enter there.</summary>
+    Private Shared Sub Search(ByVal f As FormTouchOrders, ByVal text As String)
+        f.TextBoxSerch.Text = text
+        Tap(f.TextBoxSerch, "OnKeyDown", New KeyEventArgs(Windows.Forms.Keys.Enter))
+    End Sub
+
+    <Fact>
+    Public Sub SearchBoxFindsTheProductThatEnterAdds()
+        Dim f As FormTouchOrders = OpenTable()
+        Search(f, "Pae")
+        Assert.Equal("Paella", f.Order_DetailsBindingSource(0)("ProductName"))
+        Assert.Equal(FormatNumber2(12), f.SubtotalLabel1.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CodeTypedInTheSearchBoxBecomesALine()
+        Dim f As FormTouchOrders = OpenTable()
+        Search(f, "11")
+        Pump(Function() f.Order_DetailsBindingSource.Count > 0)
+        Assert.Equal("Agua", f.Order_DetailsBindingSource(0)("ProductName"))
+        Assert.Equal(FormatNumber2(2.5), f.SubtotalLabel1.Text)
+        Assert.Equal("", f.TextBoxSerch.Text)
+        f.Close()
     End Sub
 
     <Fact>
