@@ -208,7 +208,30 @@ Module ModuleMainWindow
                 If table IsNot Nothing Then OpenTable(table.Text, ds, touch)
             Case "打印ToolStripMenuItem"
                 If table IsNot Nothing AndAlso table.Tag IsNot Nothing Then FormOrdersTicket.PrintTicket(table.Tag)
-            Case "类别列表ToolStripMenuItem", "添加特殊台号ToolStripMenuItem", "VIP卡管理ToolStripMenuItem", "外卖结账ToolStripMenuItem1", "销售排行榜ToolStripMenuItem",
+            Case "外卖结账ToolStripMenuItem1"
+                ' The take-away (phone) order selected in the open orders' grid, paid in its order window.
+                OpenGridRow(f.Controls.Find("OrderingMainDataGridView", True)(0), ds, touch)
+            Case "类别列表ToolStripMenuItem", "销售排行榜ToolStripMenuItem"
+                ' Shown in FormDEBUG, where tickets and reports are shown and printed: the categories,
+                ' or the products by the quantity sold in the orders and the archived ones (a
+                ' cancelled order's lines left out).
+                Dim t As New DataTable
+                If item.Name = "类别列表ToolStripMenuItem" Then
+                    Call New res_dataDataSetTableAdapters.CategoriesTableAdapter().Fill(ds.Categories)
+                    t = ds.Categories.DefaultView.ToTable(False, "CategoryID", "CategoryName")
+                Else
+                    Using da As New SqlClient.SqlDataAdapter("SELECT CAST(SUM(Quantity) AS float) AS Quantity, UserCode, ProductName FROM (SELECT Quantity, UserCode, ProductName FROM [Order Details] WHERE OrderID NOT IN (SELECT OrderID FROM Orders WHERE Status = @Status) UNION ALL SELECT Quantity, UserCode, ProductName FROM Orders_hitory_Details) AS Sold GROUP BY UserCode, ProductName ORDER BY SUM(Quantity) DESC", My.Settings.ConnectionString)
+                        da.SelectCommand.Parameters.AddWithValue("@Status", "被注销")
+                        da.Fill(t)
+                    End Using
+                End If
+                Dim text As String = item.Text & vbCrLf
+                For Each r As DataRow In t.Rows
+                    text &= String.Join("  ", Array.ConvertAll(r.ItemArray, Function(v) v.ToString)) & vbCrLf
+                Next
+                FormDEBUG.Show()
+                FormDEBUG.RichTextBox1.Text = text
+            Case "添加特殊台号ToolStripMenuItem", "VIP卡管理ToolStripMenuItem",
                  "帮助ToolStripMenuItem1", "访问主页ToolStripMenuItem", "技术支持ToolStripMenuItem", "联络我们ToolStripMenuItem", "ToolStripMenuItem4",
                  "关于ToolStripMenuItem", "ToolStripMenuItem5", "在线更新ToolStripMenuItem", "经销商ToolStripMenuItem", "注册ToolStripMenuItem"
                 ' The program holds no more for these than its version and the supplier's number.
