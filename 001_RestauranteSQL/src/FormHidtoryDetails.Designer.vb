@@ -199,6 +199,7 @@ Partial Class FormHidtoryDetails
         Me.Orders_hitoryDataGridView.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Orders_hitoryDataGridView.AllowUserToAddRows = False
         Me.Orders_hitoryDataGridView.AutoGenerateColumns = False
         Me.Orders_hitoryDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13})
         Me.Orders_hitoryDataGridView.DataSource = Me.Orders_hitoryBindingSource
@@ -276,8 +277,8 @@ Partial Class FormHidtoryDetails
         '
         'Orders_hitory_DetailsBindingSource
         '
-        Me.Orders_hitory_DetailsBindingSource.DataMember = "Orders_hitory_Orders_hitory_Details"
-        Me.Orders_hitory_DetailsBindingSource.DataSource = Me.Orders_hitoryBindingSource
+        Me.Orders_hitory_DetailsBindingSource.DataMember = "Orders_hitory_Details"
+        Me.Orders_hitory_DetailsBindingSource.DataSource = Me.Res_dataDataSet
         '
         'Orders_hitory_DetailsTableAdapter
         '
@@ -287,6 +288,7 @@ Partial Class FormHidtoryDetails
         '
         Me.Orders_hitory_DetailsDataGridView.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Orders_hitory_DetailsDataGridView.AllowUserToAddRows = False
         Me.Orders_hitory_DetailsDataGridView.AutoGenerateColumns = False
         Me.Orders_hitory_DetailsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Orders_hitory_DetailsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.FacturaID, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18})

@@ -193,6 +193,7 @@ Partial Class FormHistorial
         '
         'Orders_hitoryDataGridView
         '
+        Me.Orders_hitoryDataGridView.AllowUserToAddRows = False
         Me.Orders_hitoryDataGridView.AutoGenerateColumns = False
         Me.Orders_hitoryDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Orders_hitoryDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14})
@@ -204,11 +205,12 @@ Partial Class FormHistorial
         '
         'Orders_hitory_DetailsBindingSource
         '
-        Me.Orders_hitory_DetailsBindingSource.DataMember = "Orders_hitory_Orders_hitory_Details"
-        Me.Orders_hitory_DetailsBindingSource.DataSource = Me.Orders_hitoryBindingSource
+        Me.Orders_hitory_DetailsBindingSource.DataMember = "Orders_hitory_Details"
+        Me.Orders_hitory_DetailsBindingSource.DataSource = Me.Res_dataDataSet
         '
         'Orders_hitory_DetailsDataGridView
         '
+        Me.Orders_hitory_DetailsDataGridView.AllowUserToAddRows = False
         Me.Orders_hitory_DetailsDataGridView.AutoGenerateColumns = False
         Me.Orders_hitory_DetailsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Orders_hitory_DetailsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22})
