@@ -281,6 +281,7 @@ Partial Class FormDBorders
         '
         'OrdersDataGridView
         '
+        Me.OrdersDataGridView.AllowUserToAddRows = False
         Me.OrdersDataGridView.AllowUserToOrderColumns = True
         Me.OrdersDataGridView.AutoGenerateColumns = False
         Me.OrdersDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn26, Me.DataGridViewTextBoxColumn27, Me.DataGridViewTextBoxColumn31, Me.DataGridViewTextBoxColumn32, Me.DataGridViewTextBoxColumn33, Me.DataGridViewTextBoxColumn34, Me.DataGridViewCheckBoxColumn1, Me.DataGridViewTextBoxColumn39})
@@ -294,11 +295,12 @@ Partial Class FormDBorders
         '
         'Order_DetailsBindingSource
         '
-        Me.Order_DetailsBindingSource.DataMember = "FK_Order Details_Orders"
-        Me.Order_DetailsBindingSource.DataSource = Me.OrdersBindingSource
+        Me.Order_DetailsBindingSource.DataMember = "Order Details"
+        Me.Order_DetailsBindingSource.DataSource = Me.Res_dataDataSet
         '
         'Order_DetailsDataGridView
         '
+        Me.Order_DetailsDataGridView.AllowUserToAddRows = False
         Me.Order_DetailsDataGridView.AllowUserToOrderColumns = True
         Me.Order_DetailsDataGridView.AutoGenerateColumns = False
         Me.Order_DetailsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn40, Me.DataGridViewTextBoxColumn41, Me.DataGridViewTextBoxColumn42, Me.DataGridViewTextBoxColumn43, Me.DataGridViewTextBoxColumn44, Me.DataGridViewTextBoxColumn45, Me.DataGridViewTextBoxColumn46, Me.DataGridViewTextBoxColumn47, Me.DataGridViewTextBoxColumn48, Me.DataGridViewTextBoxColumn49, Me.DataGridViewTextBoxColumn50})

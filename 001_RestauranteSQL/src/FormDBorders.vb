@@ -24,6 +24,13 @@ Public Class FormDBorders
 
     End Sub
 
+    Private Sub OrdersBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles OrdersBindingSource.CurrentChanged
+        ' Mono's grid shows no lines through the relation: the lines grid is bound to the Order
+        ' Details table and shows the current order's.
+        Dim row As DataRowView = OrdersBindingSource.Current
+        Order_DetailsBindingSource.Filter = "OrderID = " & If(row Is Nothing OrElse IsDBNull(row("OrderID")), -1, row("OrderID"))
+    End Sub
+
     Private Sub 测试数据ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 测试数据ToolStripMenuItem.Click
         Me.ProgressBar1.Maximum = 10000
         GroupBox2.Visible = True
