@@ -201,8 +201,8 @@ Partial Class FormOrderPayDelaySumaV2
         '
         'Orders_pay_delayBindingSource
         '
-        Me.Orders_pay_delayBindingSource.DataMember = "Orders_pay_delay_suma_Orders_pay_delay"
-        Me.Orders_pay_delayBindingSource.DataSource = Me.Orders_pay_delay_sumaBindingSource
+        Me.Orders_pay_delayBindingSource.DataMember = "Orders_pay_delay"
+        Me.Orders_pay_delayBindingSource.DataSource = Me.Res_dataDataSet
         '
         'Orders_pay_delayDataGridView
         '
@@ -258,8 +258,8 @@ Partial Class FormOrderPayDelaySumaV2
         '
         'Orders_pay_delay_DetailsBindingSource
         '
-        Me.Orders_pay_delay_DetailsBindingSource.DataMember = "Orders_pay_delay_Orders_pay_delay_Details"
-        Me.Orders_pay_delay_DetailsBindingSource.DataSource = Me.Orders_pay_delayBindingSource
+        Me.Orders_pay_delay_DetailsBindingSource.DataMember = "Orders_pay_delay_Details"
+        Me.Orders_pay_delay_DetailsBindingSource.DataSource = Me.Res_dataDataSet
         '
         'Orders_pay_delay_DetailsDataGridView
         '

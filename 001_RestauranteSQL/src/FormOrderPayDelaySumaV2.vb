@@ -1,11 +1,22 @@
 Public Class FormOrderPayDelaySumaV2
     Private Sub FormOrderPayDelaySumaV2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' The order and detail grids follow the selected customer through DataSet relations set in
-        ' the designer.
+        ' The order and detail grids follow the selected customer (the CurrentChanged handlers).
         Me.Orders_pay_delay_sumaTableAdapter.Fill(Me.Res_dataDataSet.Orders_pay_delay_suma)
         Me.Orders_pay_delayTableAdapter.Fill(Me.Res_dataDataSet.Orders_pay_delay)
         Me.Orders_pay_delay_DetailsTableAdapter.Fill(Me.Res_dataDataSet.Orders_pay_delay_Details)
+    End Sub
+
+    Private Sub Orders_pay_delay_sumaBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Orders_pay_delay_sumaBindingSource.CurrentChanged
+        ' Mono's grids show nothing through the relations: each lower grid is bound to its table
+        ' and shows the current customer's orders (by phone), then the current order's lines.
+        Dim row As DataRowView = Orders_pay_delay_sumaBindingSource.Current
+        Orders_pay_delayBindingSource.Filter = "CustomerID = '" & If(row Is Nothing, "", "" & row("Phone")).Replace("'", "''") & "'"
+    End Sub
+
+    Private Sub Orders_pay_delayBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Orders_pay_delayBindingSource.CurrentChanged
+        Dim row As DataRowView = Orders_pay_delayBindingSource.Current
+        Orders_pay_delay_DetailsBindingSource.Filter = "OrderID = " & If(row Is Nothing, -1, row("OrderID"))
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
