@@ -78,12 +78,14 @@ Partial Class FinancialForm
         '
         'ExpenseDataGridView
         '
+        Me.ExpenseDataGridView.AllowUserToAddRows = False
         Me.ExpenseDataGridView.DataSource = Me.ExpenseBindingSource
         Me.ExpenseDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ExpenseDataGridView.Name = "ExpenseDataGridView"
         '
         'IncomeDataGridView
         '
+        Me.IncomeDataGridView.AllowUserToAddRows = False
         Me.IncomeDataGridView.DataSource = Me.IncomeBindingSource
         Me.IncomeDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.IncomeDataGridView.Name = "IncomeDataGridView"
