@@ -58,7 +58,7 @@ Partial Class FormStreeName
         '
         'StreeNameBindingNavigator
         '
-        Me.StreeNameBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
+        Me.StreeNameBindingNavigator.AddNewItem = Nothing
         Me.StreeNameBindingNavigator.BindingSource = Me.StreeNameBindingSource
         Me.StreeNameBindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.StreeNameBindingNavigator.DeleteItem = Nothing
@@ -151,6 +151,7 @@ Partial Class FormStreeName
         'StreeNameDataGridView
         '
         resources.ApplyResources(Me.StreeNameDataGridView, "StreeNameDataGridView")
+        Me.StreeNameDataGridView.AllowUserToAddRows = False
         Me.StreeNameDataGridView.AutoGenerateColumns = False
         Me.StreeNameDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.StreeNameDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.编号, Me.StreeName})

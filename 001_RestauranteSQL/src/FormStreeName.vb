@@ -14,6 +14,10 @@ Public Class FormStreeName
             ' Update would miss it.
             Me.Validate()
             Me.StreeNameBindingSource.EndEdit()
+            ' A new line left empty is dropped, not saved.
+            For Each line As DataRow In Me.res_dataDataSet.StreeName1.Select("StreeName = ''", "", DataViewRowState.Added)
+                line.Delete()
+            Next
             Me.StreeName1TableAdapter.Update(Me.res_dataDataSet.StreeName1)
         Catch ex As Exception
             MsgBox("新添加的资料出了点问题,请检查一下." + CRLF + CRLF + ex.Message)
@@ -92,13 +96,12 @@ first:
             If SaveFileDialog.ShowDialog = DialogResult.OK Then
                 filename = SaveFileDialog.FileName
                 ProgressBar1.Visible = True
-                ' RowCount includes the blank new-row line at the bottom, so the data rows are 0
-                ' to RowCount - 2.
-                ProgressBar1.Maximum = StreeNameDataGridView.RowCount - 2
+                ' The grid has no new-record row, so the data rows are 0 to RowCount - 1.
+                ProgressBar1.Maximum = StreeNameDataGridView.RowCount - 1
                 Me.Refresh()
                 Dim exports As String = ""
                 Dim fd As Integer
-                For fd = 0 To StreeNameDataGridView.RowCount - 2
+                For fd = 0 To StreeNameDataGridView.RowCount - 1
                     ' Names are joined with CRLF and there is no trailing newline, which matches
                     ' the one-name-per-line import.
                     If exports <> "" Then
@@ -115,7 +118,7 @@ first:
                     End Try
                 Next
                 My.Computer.FileSystem.WriteAllText(filename, exports, False)
-                ' After the loop fd is RowCount - 1, the number of rows exported: 6 grid rows give
+                ' After the loop fd is RowCount, the number of rows exported: 5 grid rows give
                 ' fd = 5 names.
                 MsgBox("导出到文件" & filename & "完成。" & CRLF & "成功导出" & fd & "条记录。", , "数据导出")
             End If
@@ -130,7 +133,12 @@ first:
     End Sub
 
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
-
+        ' Mono's grid keeps no new-record row: a new street is an empty line added to the list
+        ' and typed into.
+        Dim line As DataRow = res_dataDataSet.StreeName1.NewRow()
+        line("StreeName") = ""
+        res_dataDataSet.StreeName1.Rows.Add(line)
+        StreeNameDataGridView.CurrentCell = StreeNameDataGridView.Item("StreeName", StreeNameDataGridView.RowCount - 1)
     End Sub
 
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
