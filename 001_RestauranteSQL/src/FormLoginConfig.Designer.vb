@@ -72,7 +72,7 @@ Partial Class FormLoginConfig
         '
         'ConfigBindingNavigator
         '
-        Me.ConfigBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
+        Me.ConfigBindingNavigator.AddNewItem = Nothing
         Me.ConfigBindingNavigator.BindingSource = Me.ConfigBindingSource
         Me.ConfigBindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.ConfigBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
@@ -196,6 +196,7 @@ Partial Class FormLoginConfig
         Me.ConfigDataGridView.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ConfigDataGridView.AllowUserToAddRows = False
         Me.ConfigDataGridView.AutoGenerateColumns = False
         Me.ConfigDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.ConfigDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ID, Me.UserID, Me.UserPW, Me.EditProduct, Me.EditCustomer, Me.OrderList, Me.Config, Me.ReportDay, Me.ReportMonth, Me.ReportHide, Me.DelDBDataGridViewCheckBoxColumn, Me.LanguageDataGridViewTextBoxColumn})

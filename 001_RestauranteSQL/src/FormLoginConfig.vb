@@ -3,6 +3,8 @@ Public Class FormLoginConfig
     Private Sub ConfigBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfigBindingNavigatorSaveItem.Click
         Try
             Me.Validate()
+            ' Mono doesn't implement Validate: the password box writes its binding here.
+            MaskedTextBoxPW.DataBindings("Text").WriteValue()
             Me.ConfigBindingSource.EndEdit()
             Me.ConfigTableAdapter.Update(Me.res_dataDataSet.Config)
         Catch ex As Exception
@@ -54,6 +56,13 @@ Public Class FormLoginConfig
     End Sub
 
    
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+        ' Mono's grid keeps no new-record row: a new user is a line added to the list and typed
+        ' into.
+        res_dataDataSet.Config.Rows.Add(res_dataDataSet.Config.NewRow())
+        ConfigBindingSource.MoveLast()
+    End Sub
+
     Private Sub ButtonAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd.Click
         BindingNavigatorAddNewItem.PerformClick()
     End Sub
