@@ -68,11 +68,17 @@ Public Class FormPay
     End Sub
 
     ''' <summary>
-    ''' Marks the order paid and closes. With PayFormStay the amounts stay on screen in
-    ''' FormPaidStatus, where 应收 is what is due in cash.
+    ''' Marks the order paid and closes. A payment short of the total (cash, card and others
+    ''' together) is refused with a message, as the debts' pay dialog refuses it, and the order
+    ''' stays open. With PayFormStay the amounts stay on screen in FormPaidStatus, where 应收 is
+    ''' what is due in cash.
     ''' </summary>
     Private Sub ButtonPayOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPayOk.Click
         caculator_total()
+        If Change(Amount(TextBoxTTOTAL), Amount(TextBoxPay), Amount(TextBoxVISA), Amount(TextBoxOthers)) < 0 Then
+            MsgBox("付款金额小于单据金额，请检查！", MsgBoxStyle.Exclamation, "输入")
+            Exit Sub
+        End If
         SetPaid(True)
         If My.Settings.PayFormStay Then
             FormPaidStatus.TextBoxTTOTAL.Text = TextBoxTTOTAL.Text

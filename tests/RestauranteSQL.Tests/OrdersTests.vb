@@ -1,8 +1,8 @@
 Imports RestauranteSQL
 
 ''' <summary>
-''' Ordering: lines made from product codes and their total, payment with change, and a code no
-''' product has; codes typed into the order grid.
+''' Ordering: lines made from product codes and their total, payment with change (a short one refused),
+''' and a code no product has; codes typed into the order grid.
 ''' </summary>
 <Collection("db")>
 Public Class OrdersTests
@@ -42,6 +42,15 @@ Public Class OrdersTests
         Dim pay As New FormPay
         pay.Show()
         pay.TextBoxTTOTAL.Text = "23.50"
+        ' 10.00 cash and 10.00 by card are short of 23.50: refused with a message, the order stays open.
+        pay.TextBoxPay.Text = "10"
+        pay.TextBoxVISA.Text = "10"
+        Using Answer(DialogResult.OK)
+            pay.ButtonPayOk.PerformClick()
+        End Using
+        Assert.True(pay.Visible)
+        Assert.False(RestauranteSQL.My.MyProject.Forms.FormOrders.paid)
+        pay.TextBoxVISA.Text = "0"
         pay.TextBoxPay.Text = "50"
         Assert.Equal(FormatNumber2(26.5), pay.TextBoxChange.Text)
         pay.ButtonPayOk.PerformClick()
