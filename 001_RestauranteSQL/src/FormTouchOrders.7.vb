@@ -69,7 +69,7 @@ Partial Public Class FormTouchOrders
     ''' <summary>
     ''' Stores the order. An order without lines, a cancelled one (status index 3) or one being
     ''' removed (wantDelOrder) is asked about first: No keeps it open and returns False, Yes cancels
-    ''' it (with noShowDel the order row is deleted).
+    ''' it (with noShowDel the order and its lines are deleted).
     ''' </summary>
     Private Function Save() As Boolean
         If NoSave Then Return True
@@ -83,6 +83,12 @@ Partial Public Class FormTouchOrders
             Set_log_sale(OrderIDTextBox.Text, "(" & My.Computer.Name & ")" & TextBoxEmploye.Text & " {取消单据}", 0)
             If My.Settings.noShowDel And OrderIDTextBox.TextLength > 0 Then
                 OrdersTableAdapter.DeleteQueryFromOid(CInt(OrderIDTextBox.Text))
+                ' Its lines go with it, or the next order, which takes its number, would have them.
+                Using con As New SqlConnection(My.Settings.ConnectionString), cmd As New SqlCommand("DELETE FROM [Order Details] WHERE OrderID = @OrderID", con)
+                    cmd.Parameters.AddWithValue("@OrderID", CInt(OrderIDTextBox.Text))
+                    con.Open()
+                    cmd.ExecuteNonQuery()
+                End Using
                 Return True
             End If
         End If

@@ -40,12 +40,15 @@ Module ModuleMainWindow
     End Sub
 
     ''' <summary>
-    ''' Opens the order of a table or phone number: its open order when ds.OrderingMain holds one,
-    ''' else a new order for it. A number above My.Settings.Table is a phone number (take-away).
+    ''' Opens the order of a table or phone number: its open order when ds.OrderingMain, read
+    ''' again here, holds one, else a new order for it. A number above My.Settings.Table is a phone
+    ''' number (take-away).
     ''' </summary>
     Public Sub OpenTable(ByVal cid As String, ByVal ds As res_dataDataSet, ByVal touch As Boolean)
         cid = cid.Trim
         If cid = "" Then Exit Sub
+        ' The windows refresh it on a timer that is off while an order is open.
+        Call New res_dataDataSetTableAdapters.OrderingMainTableAdapter().Fill(ds.OrderingMain)
         Load_Order_id = 0
         For Each r As DataRow In ds.OrderingMain.Rows
             If r("CustomerID").ToString = cid Then Load_Order_id = r("OrderID")

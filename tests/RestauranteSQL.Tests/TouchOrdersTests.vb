@@ -4,7 +4,8 @@ Imports RestauranteSQL
 ''' <summary>
 ''' The touch order screen (FormTouchOrders) as FormTouchMain opens it for table 7: products added
 ''' by tapping a category and a product and by the code keypad, a quantity changed on the keypad,
-''' a tap on an empty code, and payment in FormTouch_Pay with change.
+''' a tap on an empty code, and payment in FormTouch_Pay with change; table 9 opened again from the
+''' main windows' routine right after its order closed, and that order cancelled.
 ''' </summary>
 <Collection("db")>
 Public Class TouchOrdersTests
@@ -98,5 +99,26 @@ Public Class TouchOrdersTests
         Assert.Equal(FormatNumber2(8), change)
         Assert.Equal(paidStatus, Exec("SELECT Status FROM Orders WHERE OrderID = " & id).ToString)
         Assert.Equal(12D, CDec(Exec("SELECT Cash FROM Orders WHERE OrderID = " & id)))
+    End Sub
+
+    <Fact>
+    Public Sub TableOpenedAgainShowsItsOrderAndCancelRemovesItsLines()
+        Exec("DELETE FROM Orders WHERE CustomerID = N'9'")
+        Dim main As New res_dataDataSet
+        ModuleMainWindow.OpenTable("9", main, True)
+        Dim f As FormTouchOrders = RestauranteSQL.My.MyProject.Forms.FormTouchOrders
+        Pump(Function() f.OrderIDTextBox.Text <> "" And f.TabControl_Categories.TabCount > 0)
+        Dim id As String = f.OrderIDTextBox.Text
+        Keys(f.ButtonEnter, f.ButtonPad_Num1, f.ButtonPad_Num2, f.ButtonPad_Enter)
+        f.Close()
+        ' At once, before the main window's refresh: the table's open order, not a second one.
+        ModuleMainWindow.OpenTable("9", main, True)
+        f = RestauranteSQL.My.MyProject.Forms.FormTouchOrders
+        Pump(Function() f.OrderIDTextBox.Text <> "")
+        Assert.Equal(id, f.OrderIDTextBox.Text)
+        Using Answer(DialogResult.Yes)
+            f.ButtonRemove.PerformClick()
+        End Using
+        Assert.Equal(0, Exec("SELECT COUNT(*) FROM Orders WHERE OrderID = " & id) + Exec("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & id))
     End Sub
 End Class
