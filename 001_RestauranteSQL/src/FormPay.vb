@@ -36,11 +36,17 @@ Public Class FormPay
     End Sub
 
     ''' <summary>
-    ''' Puts the order on a customer's account: OrderPayDelayAdd copies it and settles it here
-    ''' with nothing paid.
+    ''' Puts the order on a customer's account: OrderPayDelayAdd copies it, cancels it on the order
+    ''' form (status index 3, total 0) and settles it here with nothing paid.
     ''' </summary>
     Private Sub ButtonPayLater_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPayLater.Click
         OrderPayDelayAdd.ShowDialog()
+        ' Its click on OK does nothing from inside its dialog under Mono: once the dialog is closed,
+        ' OK settles the order here, for its total that is now 0.
+        If FormOrders.StatusComboBox.SelectedIndex = 3 And Visible Then
+            TextBoxTTOTAL.Text = FormOrders.SubtotalLabel1.Text
+            ButtonPayOk.PerformClick()
+        End If
     End Sub
 
     Private Sub FormPay_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged

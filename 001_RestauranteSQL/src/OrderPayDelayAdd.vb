@@ -52,8 +52,10 @@ Public Class OrderPayDelayAdd
                 "SELECT [OrderID],[CustomerID],[OrderDate],[OrderTime],[FacturaID],[RequiredDate],[ShippedDate],[Remark],[SubTotal],[PayMode],[Cash],[VISA],[PayOthers],[Body]   " & _
                 "FROM   Orders  where Orders.OrderID=" & orderid
                 cmd.ExecuteNonQuery()
-                ' The debt goes to the customer chosen here, by phone as the debts list matches it.
-                cmd.CommandText = "UPDATE Orders_pay_delay SET CustomerID = @CustomerID WHERE OrderID = @OrderID"
+                ' The debt goes to the customer chosen here, by phone as the debts list matches it. An
+                ' order without an invoice has number 0: paying the debt copies it into the order's
+                ' TaxInclude, which takes no NULL.
+                cmd.CommandText = "UPDATE Orders_pay_delay SET CustomerID = @CustomerID, FacturaID = ISNULL(FacturaID, 0) WHERE OrderID = @OrderID"
                 cmd.Parameters.AddWithValue("@CustomerID", CompanyNameComboBox.Text)
                 cmd.Parameters.AddWithValue("@OrderID", orderid)
                 cmd.ExecuteNonQuery()

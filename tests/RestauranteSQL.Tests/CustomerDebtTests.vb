@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-' Debts on a customer's account: the total per customer, a part payment, a paid debt back in Orders.
+' Debts on a customer's account: the total per customer, a part payment, an order put on account and paid back in Orders.
 <Collection("db")>
 Public Class CustomerDebtTests
     Private ReadOnly cs As String
@@ -70,26 +70,68 @@ Public Class CustomerDebtTests
         Assert.Equal(20D, Debt(6))
     End Sub
 
+    ' Table 8's order (12.00 + 2.50) goes on Ana's account through 后付 in FormPay: it is settled and
+    ' leaves the day's orders. Paid in full, it is back in Orders, paid, and the debt is gone.
     <Fact>
-    Public Sub PaidDebtMovesBackToOrders()
-        Exec("DELETE FROM Orders WHERE OrderID = 31")
-        Exec("DELETE FROM [Order Details] WHERE OrderID = 31")
-        Exec("INSERT INTO Orders (OrderID, CustomerID, Status, SubTotal, TaxInclude) VALUES (31, N'612000031', N'被注销', 0, 0)")
-        Exec("INSERT INTO Orders_pay_delay (OrderID, CustomerID, OrderDate, FacturaID, SubTotal, Body) VALUES (31, N'612000031', @p0, 0, 12.5, 2)", Today.AddDays(-3))
-        Dim line As String = "INSERT INTO Orders_pay_delay_Details (OrderID, UserCode, ProductName, UnitPrice, Quantity, Discount) VALUES (31, @p0, N'Sopa', 2.5, @p1, 0)"
-        Exec(line, "7", 2)
-        Exec(line, "8", 3)
-        Using f As New FormOrderPayDelay_Pay
-            f.cid_load(612000031)
-            f.Show()
-            f.ButtonCheckAll.PerformClick()
+    Public Sub OrderOnAccountThenPaidIsBackInOrders()
+        Exec("DELETE FROM Customers WHERE CustomerID = N'612000041'")
+        Exec("INSERT INTO Customers (CustomerID, CompanyName, Phone) VALUES (N'612000041', N'Ana Lopez', N'612000041')")
+        Exec("DELETE FROM Products WHERE UserCode IN (N'7031', N'7032')")
+        Exec("INSERT INTO Products (UserCode, ProductName, UnitPrice, CategoryID) VALUES (N'7031', N'Paella', 12, 1), (N'7032', N'Cerveza', 2.5, 1)")
+        customer_id = "8"
+        Load_Order_id = 0
+        Dim f = Global.RestauranteSQL.My.MyProject.Forms.FormOrders
+        f.Show()
+        Pump(Function() f.OrderIDTextBox.Text <> "")
+        For Each code As String In {"7031", "7032"}
+            CType(f.Order_DetailsBindingSource.AddNew(), DataRowView)("UserCode") = code
+            Pump(Function() Not f.TimerUserCodeFromProduct.Enabled)
+        Next
+        Dim id As Integer = CInt(f.OrderIDTextBox.Text)
+        Dim pay = Global.RestauranteSQL.My.MyProject.Forms.FormPay, onAccount = Global.RestauranteSQL.My.MyProject.Forms.OrderPayDelayAdd
+        Dim answers As Timer = Nothing
+        ' A timer doesn't tick while its Tick runs: one for each dialog.
+        Dim t As New Timer With {.Interval = 100, .Enabled = True}, t2 As New Timer With {.Interval = 100, .Enabled = True}
+        AddHandler t.Tick, Sub()
+                               If Not pay.Visible Then Return
+                               t.Enabled = False
+                               pay.ButtonPayLater.PerformClick()
+                               ' Yes to cancelling the order on the order form (and closes a FormPay left open).
+                               answers = Answer(DialogResult.Yes)
+                           End Sub
+        AddHandler t2.Tick, Sub()
+                                If Not onAccount.Visible Then Return
+                                t2.Enabled = False
+                                onAccount.CompanyNameComboBox.SelectedValue = "612000041"
+                                onAccount.ButtonAdd.PerformClick()
+                            End Sub
+        f.ButtonPAY.PerformClick()
+        answers.Dispose()
+        Assert.True(f.paid)
+        Assert.False(pay.Visible)
+        Assert.Equal(0, Exec("SELECT COUNT(*) FROM Orders WHERE OrderID = @p0", id))
+        Assert.Equal(14.5D, CDec(Exec("SELECT SubTotal FROM Orders_pay_delay WHERE OrderID = @p0 AND CustomerID = N'612000041'", id)))
+        f.Dispose()
+        Using p As New FormOrderPayDelay_Pay
+            p.cid_load(612000041)
+            p.Show()
+            p.ButtonCheckAll.PerformClick()
             Using Answer(DialogResult.Yes)
-                f.ButtonPayOk.PerformClick()
+                p.ButtonPayOk.PerformClick()
             End Using
         End Using
-        Assert.Equal("后付", Exec("SELECT PayMode FROM Orders WHERE OrderID = 31"))
-        Assert.Equal(12.5D, CDec(Exec("SELECT Cash FROM Orders WHERE OrderID = 31")))
-        Assert.Equal(5D, CDec(Exec("SELECT SUM(Quantity) FROM [Order Details] WHERE OrderID = 31")))
+        Assert.Equal("已结账", Exec("SELECT Status FROM Orders WHERE OrderID = @p0", id))
+        Assert.Equal("后付", Exec("SELECT PayMode FROM Orders WHERE OrderID = @p0", id))
+        Assert.Equal(14.5D, CDec(Exec("SELECT Cash FROM Orders WHERE OrderID = @p0", id)))
+        Assert.Equal(2, Exec("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = @p0", id))
         Assert.Equal(0, Exec("SELECT COUNT(*) FROM Orders_pay_delay") + Exec("SELECT COUNT(*) FROM Orders_pay_delay_Details"))
+    End Sub
+
+    Private Shared Sub Pump(ByVal done As Func(Of Boolean))
+        Dim start As Date = Now
+        Do Until done() OrElse (Now - start).TotalSeconds > 10
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
     End Sub
 End Class
