@@ -56,6 +56,13 @@ Partial Public Class FormOrders
             ConfigTableAdapter.Fill(Res_dataDataSet.Config)
         Catch ex As Exception
         End Try
+        ' An empty box is no value, as in FormTouchOrders: Mono's bindings refuse it for a number,
+        ' and the refusal cancels the closing.
+        For Each bs As BindingSource In New BindingSource() {OrdersBindingSource, CustomersBindingSource}
+            For Each b As Binding In bs.CurrencyManager.Bindings
+                AddHandler b.Parse, AddressOf FormTouchOrders.EmptyIsNull
+            Next
+        Next
         AddHandler Res_dataDataSet.Order_Details.ColumnChanging, AddressOf Order_Details_ColumnChanging
         init_Categories()
     End Sub

@@ -1,7 +1,11 @@
 Public Class FormStock
 
     Private Sub FormStock_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        ' An empty box is no value, as in FormTouchOrders: Mono's bindings refuse it for a number,
+        ' and the refusal cancels the closing.
+        For Each b As Binding In ProductsBindingSource.CurrencyManager.Bindings
+            AddHandler b.Parse, AddressOf FormTouchOrders.EmptyIsNull
+        Next
     End Sub
 
     Public Sub stock(ByVal pid As Integer, ByVal sto As Integer)

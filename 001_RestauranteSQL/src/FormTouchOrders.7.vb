@@ -120,7 +120,7 @@ Partial Public Class FormTouchOrders
         Next
     End Sub
 
-    Private Sub EmptyIsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
+    Friend Shared Sub EmptyIsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If e.Value Is Nothing OrElse e.Value.ToString = "" Then e.Value = DBNull.Value
     End Sub
 
