@@ -16,7 +16,8 @@ Partial Public Class FormOrders
     Private Sub Button1_Click_2(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonDelLine.Click
         Try
 
-            If Order_DetailsDataGridView.CurrentRow.Index = Order_DetailsDataGridView.RowCount Then Exit Sub
+            ' The empty last line stands in for the new-record row, which is no line to remove.
+            If Order_DetailsDataGridView.CurrentRow.Index = Order_DetailsDataGridView.RowCount - 1 Then Exit Sub
             Dim readR As Boolean = Order_DetailsDataGridView.Rows(Order_DetailsDataGridView.CurrentCell.RowIndex).ReadOnly
 
 
@@ -45,7 +46,10 @@ Partial Public Class FormOrders
                         End If
                     End If
 
-                    Order_DetailsDataGridView.Rows.RemoveAt(Order_DetailsDataGridView.CurrentCell.RowIndex)
+                    ' The line goes from the order's table (Mono's RemoveAt on the bound grid only
+                    ' takes the grid's row away), and the total follows.
+                    Order_DetailsBindingSource.RemoveAt(Order_DetailsDataGridView.CurrentCell.RowIndex)
+                    Orders_Ptotal()
                     Try
                         Order_DetailsDataGridView.Focus()
                         ' Errors from moving the selection are swallowed, so the removal stands
