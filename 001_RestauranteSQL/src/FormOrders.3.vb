@@ -194,6 +194,8 @@ Partial Public Class FormOrders
             '================================================================
 
             QuantityTotalLabel1.Text = 0
+            ' A new order's total starts at 0 ("0.00" below), as the code that reads it expects.
+            SubtotalLabel1.Text = 0
             CheckBoxAttach.Checked = My.Settings.Attach
             If PanelTakeAway.Visible = True And My.Settings.TakeAwayNOAttach Then
                 CheckBoxAttach.Checked = False

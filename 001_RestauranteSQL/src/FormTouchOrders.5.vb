@@ -244,6 +244,8 @@ Partial Public Class FormTouchOrders
 
 
             QuantityTotalLabel1.Text = 0
+            ' A new order's total starts at 0 ("0.00" below), as the code that reads it expects.
+            SubtotalLabel1.Text = 0
 
             CheckBoxAttach.Checked = My.Settings.Attach
             ' Take-away orders can be set to never include tax, whatever the default is.
