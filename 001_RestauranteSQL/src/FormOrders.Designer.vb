@@ -662,7 +662,7 @@ Partial Class FormOrders
         Me.TextBoxEmploye.FormattingEnabled = True
         Me.TextBoxEmploye.Name = "TextBoxEmploye"
         Me.TextBoxEmploye.TabStop = False
-        Me.TextBoxEmploye.ValueMember = "EmployeeID"
+        Me.TextBoxEmploye.ValueMember = "UserID"
         '
         'ConfigBindingSource
         '

@@ -113,6 +113,11 @@ Partial Public Class FormTouchOrders
     ''' closing too.
     ''' </summary>
     Private Sub FormTouchOrders_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            ' The employees offered in TextBoxEmploye, where an order starts with the user's name.
+            ConfigTableAdapter.Fill(Res_dataDataSet.Config)
+        Catch ex As Exception
+        End Try
         For Each bs As BindingSource In New BindingSource() {OrdersBindingSource, CustomersBindingSource}
             For Each b As Binding In bs.CurrencyManager.Bindings
                 AddHandler b.Parse, AddressOf EmptyIsNull

@@ -1231,7 +1231,7 @@ Partial Class FormTouchOrders
         Me.TextBoxEmploye.FormattingEnabled = True
         Me.TextBoxEmploye.Name = "TextBoxEmploye"
         Me.TextBoxEmploye.TabStop = False
-        Me.TextBoxEmploye.ValueMember = "EmployeeID"
+        Me.TextBoxEmploye.ValueMember = "UserID"
         '
         'ConfigBindingSource
         '
