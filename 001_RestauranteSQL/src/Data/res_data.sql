@@ -17,7 +17,7 @@ CREATE TABLE [dbo].[Orders] (
 GO
 CREATE TABLE [dbo].[Order Details] (
   ID int IDENTITY(1,1) PRIMARY KEY, OrderID int, ProductID int, UserCode nvarchar(128), ProductName nvarchar(128),
-  UnitPrice money, Quantity money, Discount real, Tax real, TaxC money, PriceBase money, PriceIncTax money)
+  UnitPrice money, Quantity numeric(18, 2), Discount real, Tax real, TaxC money, PriceBase money, PriceIncTax money)
 GO
 CREATE TABLE [dbo].[Customers] (
   CustomerID nvarchar(255) NOT NULL PRIMARY KEY, CompanyName nvarchar(255) NOT NULL, ContactName nvarchar(255),
