@@ -207,7 +207,15 @@ Module ModuleMainWindow
                 ' Paying and clearing a table are done in its order window.
                 If table IsNot Nothing Then OpenTable(table.Text, ds, touch)
             Case "打印ToolStripMenuItem"
-                If table IsNot Nothing AndAlso table.Tag IsNot Nothing Then FormOrdersTicket.PrintTicket(table.Tag)
+                If table IsNot Nothing AndAlso table.Tag IsNot Nothing Then
+                    ' The order's lines, sent on as the order window sends its ticket: to the ticket
+                    ' printer, or to FormDEBUG with PRINT_PREVIEW.
+                    FormOrdersTicket.Show()
+                    FormOrdersTicket.PrintTicket(table.Tag)
+                    FormOrdersTicket.Close()
+                    Dim T As String = "Mesa: " & table.Text & "   No. " & table.Tag & vbCrLf & TicketNew
+                    If My.Settings.prnLPT Then FormTicketLPT.PrintTicket(T, Now, Now, False, True) Else FormTicketHead.PrintTicket(T, Now, Now, False)
+                End If
             Case "类别列表ToolStripMenuItem", "添加特殊台号ToolStripMenuItem", "VIP卡管理ToolStripMenuItem", "外卖结账ToolStripMenuItem1", "销售排行榜ToolStripMenuItem",
                  "帮助ToolStripMenuItem1", "访问主页ToolStripMenuItem", "技术支持ToolStripMenuItem", "联络我们ToolStripMenuItem", "ToolStripMenuItem4",
                  "关于ToolStripMenuItem", "ToolStripMenuItem5", "在线更新ToolStripMenuItem", "经销商ToolStripMenuItem", "注册ToolStripMenuItem"
