@@ -2,7 +2,7 @@ Imports RestauranteSQL
 
 ''' <summary>
 ''' Ordering: lines made from product codes and their total, payment with change, and a code no
-''' product has; codes typed into the order grid.
+''' product has; codes typed into the order grid, and a line removed from it.
 ''' </summary>
 <Collection("db")>
 Public Class OrdersTests
@@ -75,15 +75,7 @@ Public Class OrdersTests
         f.Show()
         Pump(Function() f.OrderIDTextBox.Text <> "")
         Dim g As DataGridView = f.Order_DetailsDataGridView
-        For Each code As String In {"7011", "8400000070120"}
-            g.Focus()
-            g.CurrentCell = g.Rows(g.RowCount - 1).Cells("UserCode_Orders")
-            g.BeginEdit(False)
-            g.EditingControl.Text = code
-            g.NotifyCurrentCellDirty(True)
-            g.EndEdit()
-            Pump(Function() Not f.TimerUserCodeFromProduct.Enabled)
-        Next
+        TypeCodes(f, "7011", "8400000070120")
         Assert.Equal(3, g.RowCount)
         Assert.Equal(FormatNumber2(14.5), f.SubtotalLabel1.Text)
         ' Paid in cash through FormPay: 20.00 for 14.50 gives 5.50 change, and the order is saved paid.
@@ -105,6 +97,49 @@ Public Class OrdersTests
         Assert.Equal("已结账", Exec("SELECT Status FROM Orders WHERE OrderID = " & id))
         Assert.Equal(2, CInt(Exec("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & id)))
         f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub LineRemovedFromTheGridLeavesTheOrderAndItsTotal()
+        customer_id = "4"
+        Load_Order_id = 0
+        Dim f As FormOrders = RestauranteSQL.My.MyProject.Forms.FormOrders
+        f.Show()
+        Pump(Function() f.OrderIDTextBox.Text <> "")
+        ' A new order: no total yet as the code reads it, and the logged-in user as its waiter.
+        Assert.Equal("0.00", f.SubtotalLabel1.Text)
+        Assert.Equal(EmployeName, f.TextBoxEmploye.Text)
+        TypeCodes(f, "7011", "7012", "7011")
+        f.Order_DetailsDataGridView.CurrentCell = f.Order_DetailsDataGridView.Rows(1).Cells("UserCode_Orders")
+        f.ButtonDelLine.PerformClick()
+        Assert.Equal(FormatNumber2(5), f.SubtotalLabel1.Text)
+        Assert.Equal(3, f.Order_DetailsBindingSource.Count)
+        ' Return saves the two lines left and closes the window.
+        Dim id As Integer = CInt(f.OrderIDTextBox.Text)
+        f.ButtonReturn.PerformClick()
+        Pump(Function() f.IsDisposed)
+        Assert.True(f.IsDisposed)
+        Assert.Equal(2, CInt(Exec("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & id)))
+        Assert.Equal(5D, CDec(Exec("SELECT SubTotal FROM Orders WHERE OrderID = " & id)))
+        Assert.Equal(EmployeName, Exec("SELECT Employe FROM Orders WHERE OrderID = " & id))
+        ' The ticket counts the two Agua as 2.
+        Dim t As FormOrdersTicket = RestauranteSQL.My.MyProject.Forms.FormOrdersTicket
+        t.Show() : t.PrintTicket(id) : t.Close()
+        Assert.StartsWith("2x", TicketNew)
+    End Sub
+
+    ''' <summary>Types each code into the order grid's empty last line, as the keyboard does.</summary>
+    Private Shared Sub TypeCodes(ByVal f As FormOrders, ByVal ParamArray codes() As String)
+        Dim g As DataGridView = f.Order_DetailsDataGridView
+        For Each code As String In codes
+            g.Focus()
+            g.CurrentCell = g.Rows(g.RowCount - 1).Cells("UserCode_Orders")
+            g.BeginEdit(False)
+            g.EditingControl.Text = code
+            g.NotifyCurrentCellDirty(True)
+            g.EndEdit()
+            Pump(Function() Not f.TimerUserCodeFromProduct.Enabled)
+        Next
     End Sub
 
     Private Shared Sub Pump(ByVal done As Func(Of Boolean))
