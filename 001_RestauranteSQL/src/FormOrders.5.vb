@@ -38,11 +38,12 @@ Partial Public Class FormOrders
                     End If
                 Catch ex As Exception
                 End Try
-                ' With noShowDel the order row is deleted by id and pending dataset changes are
-                ' not saved. Otherwise the code falls through and saves the cancelled status
-                ' normally.
+                ' With noShowDel the order row and its lines are deleted by id and pending dataset
+                ' changes are not saved. Otherwise the code falls through and saves the cancelled
+                ' status normally.
                 If My.Settings.noShowDel Then
                     If OrderIDTextBox.TextLength > 0 Then Me.OrdersTableAdapter.DeleteQueryFromOid(CInt(OrderIDTextBox.Text))
+                    If OrderIDTextBox.TextLength > 0 Then DeleteOrderLines(CInt(OrderIDTextBox.Text))
                     Return True
                 End If
             Else

@@ -49,4 +49,16 @@ Module ModuleOrders
         If IsDBNull(line("Quantity")) OrElse CDbl(line("Quantity")) = 0 Then line("Quantity") = 1
     End Sub
 
+    ''' <summary>
+    ''' Deletes the lines of an order whose row a cancel deleted (noShowDel), or the next order,
+    ''' which takes its number, would have them.
+    ''' </summary>
+    Public Sub DeleteOrderLines(ByVal orderID As Integer)
+        Using con As New SqlClient.SqlConnection(My.Settings.ConnectionString), cmd As New SqlClient.SqlCommand("DELETE FROM [Order Details] WHERE OrderID = @OrderID", con)
+            cmd.Parameters.AddWithValue("@OrderID", orderID)
+            con.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
 End Module

@@ -2,7 +2,7 @@ Imports RestauranteSQL
 
 ''' <summary>
 ''' Ordering: lines made from product codes and their total, payment with change (a short one refused),
-''' and a code no product has; codes typed into the order grid, and a line removed from it.
+''' and a code no product has; codes typed into the order grid, a line removed from it, and the order cancelled.
 ''' </summary>
 <Collection("db")>
 Public Class OrdersTests
@@ -135,6 +135,28 @@ Public Class OrdersTests
         Dim t As FormOrdersTicket = RestauranteSQL.My.MyProject.Forms.FormOrdersTicket
         t.Show() : t.PrintTicket(id) : t.Close()
         Assert.StartsWith("2x", TicketNew)
+    End Sub
+
+    <Fact>
+    Public Sub CancelledOrderTakesItsLinesAway()
+        customer_id = "2"
+        Load_Order_id = 0
+        Dim f As FormOrders = RestauranteSQL.My.MyProject.Forms.FormOrders
+        f.Show()
+        Pump(Function() f.OrderIDTextBox.Text <> "")
+        TypeCodes(f, "7011")
+        Dim id As Integer = CInt(f.OrderIDTextBox.Text)
+        f.ButtonReturn.PerformClick()
+        Pump(Function() f.IsDisposed)
+        Load_Order_id = id
+        f = RestauranteSQL.My.MyProject.Forms.FormOrders
+        f.Show()
+        Pump(Function() f.Order_DetailsBindingSource.Count = 2)
+        Using Answer(DialogResult.Yes)
+            f.ButtonRemove.PerformClick()
+            Pump(Function() f.IsDisposed)
+        End Using
+        Assert.Equal(0, CInt(Exec("SELECT COUNT(*) FROM Orders WHERE OrderID = " & id)) + CInt(Exec("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & id)))
     End Sub
 
     ''' <summary>Types each code into the order grid's empty last line, as the keyboard does.</summary>
