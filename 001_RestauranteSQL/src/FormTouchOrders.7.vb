@@ -91,12 +91,7 @@ Partial Public Class FormTouchOrders
             Set_log_sale(OrderIDTextBox.Text, "(" & My.Computer.Name & ")" & TextBoxEmploye.Text & " {取消单据}", 0)
             If My.Settings.noShowDel And OrderIDTextBox.TextLength > 0 Then
                 OrdersTableAdapter.DeleteQueryFromOid(CInt(OrderIDTextBox.Text))
-                ' Its lines go with it, or the next order, which takes its number, would have them.
-                Using con As New SqlConnection(My.Settings.ConnectionString), cmd As New SqlCommand("DELETE FROM [Order Details] WHERE OrderID = @OrderID", con)
-                    cmd.Parameters.AddWithValue("@OrderID", CInt(OrderIDTextBox.Text))
-                    con.Open()
-                    cmd.ExecuteNonQuery()
-                End Using
+                DeleteOrderLines(CInt(OrderIDTextBox.Text))
                 Return True
             End If
         End If
@@ -137,6 +132,8 @@ Partial Public Class FormTouchOrders
                 AddHandler b.Parse, AddressOf EmptyIsNull
             Next
         Next
+        ' Mono draws no text in a line lower than its font: the lines are as high as their font needs.
+        Order_DetailsDataGridView.RowTemplate.Height = Order_DetailsDataGridView.RowsDefaultCellStyle.Font.Height + 6
     End Sub
 
     Friend Shared Sub EmptyIsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
