@@ -126,12 +126,4 @@ Public Class CustomerDebtTests
         Assert.Equal(2, Exec("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = @p0", id))
         Assert.Equal(0, Exec("SELECT COUNT(*) FROM Orders_pay_delay") + Exec("SELECT COUNT(*) FROM Orders_pay_delay_Details"))
     End Sub
-
-    Private Shared Sub Pump(ByVal done As Func(Of Boolean))
-        Dim start As Date = Now
-        Do Until done() OrElse (Now - start).TotalSeconds > 10
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Loop
-    End Sub
 End Class

@@ -61,11 +61,7 @@ Public Class OrdersTests
 
     <Fact>
     Public Sub UnknownCodeIsRefused()
-        customer_id = "5"
-        Load_Order_id = 0
-        Dim f As FormOrders = RestauranteSQL.My.MyProject.Forms.FormOrders
-        f.Show()
-        Pump(Function() f.OrderIDTextBox.Text <> "")
+        Dim f As FormOrders = NewOrder("5")
         CType(f.Order_DetailsBindingSource.AddNew(), DataRowView)("UserCode") = "7999"
         Pump(Function() Not f.TimerUserCodeFromProduct.Enabled)
         For Each line As DataRowView In f.Order_DetailsBindingSource.List
@@ -78,11 +74,7 @@ Public Class OrdersTests
 
     <Fact>
     Public Sub CodesTypedInTheGridMakeTheOrder()
-        customer_id = "6"
-        Load_Order_id = 0
-        Dim f As FormOrders = RestauranteSQL.My.MyProject.Forms.FormOrders
-        f.Show()
-        Pump(Function() f.OrderIDTextBox.Text <> "")
+        Dim f As FormOrders = NewOrder("6")
         Dim g As DataGridView = f.Order_DetailsDataGridView
         TypeCodes(f, "7011", "8400000070120")
         Assert.Equal(3, g.RowCount)
@@ -110,11 +102,7 @@ Public Class OrdersTests
 
     <Fact>
     Public Sub LineRemovedFromTheGridLeavesTheOrderAndItsTotal()
-        customer_id = "4"
-        Load_Order_id = 0
-        Dim f As FormOrders = RestauranteSQL.My.MyProject.Forms.FormOrders
-        f.Show()
-        Pump(Function() f.OrderIDTextBox.Text <> "")
+        Dim f As FormOrders = NewOrder("4")
         ' A new order: no total yet as the code reads it, and the logged-in user as its waiter.
         Assert.Equal("0.00", f.SubtotalLabel1.Text)
         Assert.Equal(EmployeName, f.TextBoxEmploye.Text)
@@ -139,11 +127,7 @@ Public Class OrdersTests
 
     <Fact>
     Public Sub CancelledOrderTakesItsLinesAway()
-        customer_id = "2"
-        Load_Order_id = 0
-        Dim f As FormOrders = RestauranteSQL.My.MyProject.Forms.FormOrders
-        f.Show()
-        Pump(Function() f.OrderIDTextBox.Text <> "")
+        Dim f As FormOrders = NewOrder("2")
         TypeCodes(f, "7011")
         Dim id As Integer = CInt(f.OrderIDTextBox.Text)
         f.ButtonReturn.PerformClick()
@@ -159,6 +143,16 @@ Public Class OrdersTests
         Assert.Equal(0, CInt(Exec("SELECT COUNT(*) FROM Orders WHERE OrderID = " & id)) + CInt(Exec("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & id)))
     End Sub
 
+    ''' <summary>FormOrders opened on a new order for a table, as the main windows open it.</summary>
+    Private Shared Function NewOrder(ByVal table As String) As FormOrders
+        customer_id = table
+        Load_Order_id = 0
+        Dim f As FormOrders = RestauranteSQL.My.MyProject.Forms.FormOrders
+        f.Show()
+        Pump(Function() f.OrderIDTextBox.Text <> "")
+        Return f
+    End Function
+
     ''' <summary>Types each code into the order grid's empty last line, as the keyboard does.</summary>
     Private Shared Sub TypeCodes(ByVal f As FormOrders, ByVal ParamArray codes() As String)
         Dim g As DataGridView = f.Order_DetailsDataGridView
@@ -171,13 +165,5 @@ Public Class OrdersTests
             g.EndEdit()
             Pump(Function() Not f.TimerUserCodeFromProduct.Enabled)
         Next
-    End Sub
-
-    Private Shared Sub Pump(ByVal done As Func(Of Boolean))
-        Dim start As Date = Now
-        Do Until done() OrElse (Now - start).TotalSeconds > 10
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Loop
     End Sub
 End Class

@@ -23,4 +23,13 @@ Public Module TestHelpers
         Return t
     End Function
 
+    ' Lets the windows work until done() holds, for 10 seconds at the most.
+    Public Sub Pump(ByVal done As Func(Of Boolean))
+        Dim start As Date = Now
+        Do Until done() OrElse (Now - start).TotalSeconds > 10
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
 End Module

@@ -33,14 +33,6 @@ Public Class TouchOrdersTests
         Exec("INSERT INTO Products (UserCode, ProductName, UnitPrice, CategoryID) VALUES (N'12', N'Paella', 12, " & Cat & ")")
     End Sub
 
-    Private Shared Sub Pump(ByVal done As Func(Of Boolean))
-        Dim start As Date = Now
-        Do Until done() OrElse (Now - start).TotalSeconds > 10
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Loop
-    End Sub
-
     ''' <summary>Raises a control's event as a tap does (OnMouseClick, OnCellClick).</summary>
     Private Shared Sub Tap(ByVal c As Control, ByVal onEvent As String, ByVal e As EventArgs)
         c.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
