@@ -60,7 +60,7 @@ Partial Public Class FormOrders
         ' and the refusal cancels the closing.
         For Each bs As BindingSource In New BindingSource() {OrdersBindingSource, CustomersBindingSource}
             For Each b As Binding In bs.CurrencyManager.Bindings
-                AddHandler b.Parse, AddressOf FormTouchOrders.EmptyIsNull
+                AddHandler b.Parse, AddressOf EmptyIsNull
             Next
         Next
         AddHandler Res_dataDataSet.Order_Details.ColumnChanging, AddressOf Order_Details_ColumnChanging
@@ -330,7 +330,7 @@ Partial Public Class FormOrders
 #Region "Search"
     ''' <summary>
     ''' Search as you type: the products whose name (or also code, with OrderSerchMenuSQL_IncUC)
-    ''' holds the text, or starts with it unless OrderSerchMenuSQLall is set (FormTouchOrders.FindProducts).
+    ''' holds the text, or starts with it unless OrderSerchMenuSQLall is set (ModuleOrders.FindProducts).
     ''' </summary>
     Private Sub TextBoxSerch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxSerch.TextChanged
         Try
@@ -341,7 +341,7 @@ Partial Public Class FormOrders
                     ProductsTableAdapter.FillByCategoryID(Res_dataDataSet.Products, CategoriesDataGridView.Rows(CategoriesDataGridView.CurrentRow.Index).Cells("CategoryID").Value)
                 End If
             Else
-                FormTouchOrders.FindProducts(ProductsTableAdapter, Res_dataDataSet.Products, TextBoxSerch.Text)
+                FindProducts(ProductsTableAdapter, Res_dataDataSet.Products, TextBoxSerch.Text)
             End If
             If My.Settings.UseGDI_MenuSelector Then refreshListViewTable()
         Catch ex As Exception

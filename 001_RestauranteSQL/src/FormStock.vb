@@ -4,7 +4,7 @@ Public Class FormStock
         ' An empty box is no value, as in FormTouchOrders: Mono's bindings refuse it for a number,
         ' and the refusal cancels the closing.
         For Each b As Binding In ProductsBindingSource.CurrencyManager.Bindings
-            AddHandler b.Parse, AddressOf FormTouchOrders.EmptyIsNull
+            AddHandler b.Parse, AddressOf EmptyIsNull
         Next
     End Sub
 

@@ -136,10 +136,6 @@ Partial Public Class FormTouchOrders
         Order_DetailsDataGridView.RowTemplate.Height = Order_DetailsDataGridView.RowsDefaultCellStyle.Font.Height + 6
     End Sub
 
-    Friend Shared Sub EmptyIsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
-        If e.Value Is Nothing OrElse e.Value.ToString = "" Then e.Value = DBNull.Value
-    End Sub
-
     ''' <summary>
     ''' Writes what the boxes bound to an order form's OrdersBindingSource hold to its row and ends
     ''' its edit. Mono writes a bound box only when the box is validated, and not when the edit ends,
@@ -470,21 +466,6 @@ Partial Public Class FormTouchOrders
         End If
         FindProducts(ProductsTableAdapter, Res_dataDataSet.Products, TextBoxSerch.Text)
         If My.Settings.UseGDI_MenuSelector Then refreshListViewTable()
-    End Sub
-
-    ''' <summary>
-    ''' The products of an order form whose name (or also code, with OrderSerchMenuSQL_IncUC) holds
-    ''' text, or starts with it unless OrderSerchMenuSQLall is set: FormOrders' search box and this
-    ''' one.
-    ''' </summary>
-    Friend Shared Sub FindProducts(ByVal ProductsTableAdapter As res_dataDataSetTableAdapters.ProductsTableAdapter, ByVal Products As res_dataDataSet.ProductsDataTable, ByVal text As String)
-        If Not My.Settings.OrderSerchMenuSQLall Then
-            ProductsTableAdapter.FillByName(Products, text & "%")
-        ElseIf My.Settings.OrderSerchMenuSQL_IncUC Then
-            ProductsTableAdapter.FillByNameUsercode(Products, "%" & text & "%")
-        Else
-            ProductsTableAdapter.FillByName(Products, "%" & text & "%")
-        End If
     End Sub
 
     ''' <summary>

@@ -1,6 +1,7 @@
 ''' <summary>
-''' What the order screens share: the pause between two UI steps, the ticket date formats and
-''' finding a product by the code typed for an order line.
+''' What the order screens share: the pause between two UI steps, the ticket date formats,
+''' finding a product by the code typed for an order line or by the search box, the lines of a
+''' cancelled order and the empty boxes of their bindings.
 ''' </summary>
 Module ModuleOrders
 
@@ -59,6 +60,29 @@ Module ModuleOrders
             con.Open()
             cmd.ExecuteNonQuery()
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' The products of an order form whose name (or also code, with OrderSerchMenuSQL_IncUC) holds
+    ''' text, or starts with it unless OrderSerchMenuSQLall is set: the search boxes of FormOrders
+    ''' and FormTouchOrders.
+    ''' </summary>
+    Public Sub FindProducts(ByVal ProductsTableAdapter As res_dataDataSetTableAdapters.ProductsTableAdapter, ByVal Products As res_dataDataSet.ProductsDataTable, ByVal text As String)
+        If Not My.Settings.OrderSerchMenuSQLall Then
+            ProductsTableAdapter.FillByName(Products, text & "%")
+        ElseIf My.Settings.OrderSerchMenuSQL_IncUC Then
+            ProductsTableAdapter.FillByNameUsercode(Products, "%" & text & "%")
+        Else
+            ProductsTableAdapter.FillByName(Products, "%" & text & "%")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A binding's Parse: an empty box is no value (DBNull), as it is on Windows; Mono's bindings
+    ''' refuse it for a number or a date, and the refusal stops every validation, closing too.
+    ''' </summary>
+    Public Sub EmptyIsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If e.Value Is Nothing OrElse e.Value.ToString = "" Then e.Value = DBNull.Value
     End Sub
 
 End Module
