@@ -158,6 +158,9 @@ Partial Public Class FormTouchOrders
 
                 cmSQL.ExecuteNonQuery()
                 cnSQL.Close()
+                ' The order is read again with the claim, so that the adapter's UPDATE, which
+                ' compares the values read, finds its row.
+                Me.OrdersTableAdapter.FillBy(Me.Res_dataDataSet.Orders, Load_Order_id)
 
 
             Catch ex As Exception

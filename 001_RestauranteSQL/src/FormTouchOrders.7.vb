@@ -76,8 +76,8 @@ Partial Public Class FormTouchOrders
 
     ''' <summary>
     ''' Stores the order. An order without lines, a cancelled one (status index 3) or one being
-    ''' removed (wantDelOrder) is asked about first: No keeps it open and returns False, Yes cancels
-    ''' it (with noShowDel the order and its lines are deleted).
+    ''' removed (wantDelOrder) is asked about first: No keeps it, saved as it is, and returns False
+    ''' (closing goes on); Yes cancels it (with noShowDel the order and its lines are deleted).
     ''' </summary>
     Private Function Save() As Boolean
         If NoSave Then Return True
@@ -85,6 +85,7 @@ Partial Public Class FormTouchOrders
         If Order_DetailsBindingSource.Count = 0 Or StatusComboBox.SelectedIndex = 3 Or wantDelOrder Then
             If MsgBox(multi_leng_str.FROM_FormOrder0, MsgBoxStyle.YesNo, "RESTAURANTE") <> MsgBoxResult.Yes Then
                 wantDelOrder = False
+                SaveData()
                 Return False
             End If
             StatusComboBox.SelectedIndex = 3
@@ -134,6 +135,8 @@ Partial Public Class FormTouchOrders
         Next
         ' Mono draws no text in a line lower than its font: the lines are as high as their font needs.
         Order_DetailsDataGridView.RowTemplate.Height = Order_DetailsDataGridView.RowsDefaultCellStyle.Font.Height + 6
+        ' Mono lays GroupBox2 out only when told: PanelSerch fills it, and the product lists show.
+        GroupBox2.PerformLayout()
     End Sub
 
     ''' <summary>

@@ -82,6 +82,8 @@ Public Class TouchOrdersTests
     <Fact>
     Public Sub SearchBoxFindsTheProductThatEnterAdds()
         Dim f As FormTouchOrders = OpenTable()
+        ' The search box and the product list lie inside the panel that holds them, on screen.
+        Assert.True(f.PanelSerch.ClientRectangle.Contains(Drawing.Rectangle.Union(f.TextBoxSerch.Bounds, f.ProductsDataGridView.Bounds)))
         Search(f, "Pae")
         Assert.Equal("Paella", f.Order_DetailsBindingSource(0)("ProductName"))
         Assert.Equal(FormatNumber2(12), f.SubtotalLabel1.Text)
@@ -99,11 +101,8 @@ Public Class TouchOrdersTests
         f.Close()
     End Sub
 
-    <Fact>
-    Public Sub PaymentOnTheTouchPadShowsChangeAndTheTableIsPaid()
-        Dim f As FormTouchOrders = OpenTable()
-        Dim id As String = f.OrderIDTextBox.Text, paidStatus As String = f.StatusComboBox.Items(2).ToString
-        Keys(f.ButtonEnter, f.ButtonPad_Num1, f.ButtonPad_Num2, f.ButtonPad_Enter)
+    ''' <summary>Pays 20 on FormTouch_Pay's keypad and returns the change it showed.</summary>
+    Private Shared Function PayTwenty(ByVal f As FormTouchOrders) As String
         Dim pay As FormTouch_Pay = RestauranteSQL.My.MyProject.Forms.FormTouch_Pay, change As String = ""
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
@@ -115,29 +114,68 @@ Public Class TouchOrdersTests
                            End Sub
         t.Start()
         f.ButtonPAY.PerformClick()
-        Assert.Equal(FormatNumber2(8), change)
+        Return change
+    End Function
+
+    <Fact>
+    Public Sub PaymentOnTheTouchPadShowsChangeAndTheTableIsPaid()
+        Dim f As FormTouchOrders = OpenTable()
+        Dim id As String = f.OrderIDTextBox.Text, paidStatus As String = f.StatusComboBox.Items(2).ToString
+        Keys(f.ButtonEnter, f.ButtonPad_Num1, f.ButtonPad_Num2, f.ButtonPad_Enter)
+        Assert.Equal(FormatNumber2(8), PayTwenty(f))
         Assert.Equal(paidStatus, Exec("SELECT Status FROM Orders WHERE OrderID = " & id).ToString)
         Assert.Equal(12D, CDec(Exec("SELECT Cash FROM Orders WHERE OrderID = " & id)))
     End Sub
 
-    <Fact>
-    Public Sub TableOpenedAgainShowsItsOrderAndCancelRemovesItsLines()
-        Exec("DELETE FROM Orders WHERE CustomerID = N'9'")
+    ''' <summary>
+    ''' Table cid opened from the main windows' routine: a new order of an Agua, closed, and at once
+    ''' (before the main window's refresh) opened again, with a Paella added.
+    ''' </summary>
+    Private Shared Function Reopened(ByVal cid As String) As FormTouchOrders
+        Exec("DELETE FROM Orders WHERE CustomerID = @p0", cid)
         Dim main As New res_dataDataSet
-        ModuleMainWindow.OpenTable("9", main, True)
+        ModuleMainWindow.OpenTable(cid, main, True)
         Dim f As FormTouchOrders = RestauranteSQL.My.MyProject.Forms.FormTouchOrders
         Pump(Function() f.OrderIDTextBox.Text <> "" And f.TabControl_Categories.TabCount > 0)
-        Dim id As String = f.OrderIDTextBox.Text
-        Keys(f.ButtonEnter, f.ButtonPad_Num1, f.ButtonPad_Num2, f.ButtonPad_Enter)
+        Keys(f.ButtonEnter, f.ButtonPad_Num1, f.ButtonPad_Num1, f.ButtonPad_Enter)
         f.Close()
-        ' At once, before the main window's refresh: the table's open order, not a second one.
-        ModuleMainWindow.OpenTable("9", main, True)
+        ModuleMainWindow.OpenTable(cid, main, True)
         f = RestauranteSQL.My.MyProject.Forms.FormTouchOrders
         Pump(Function() f.OrderIDTextBox.Text <> "")
-        Assert.Equal(id, f.OrderIDTextBox.Text)
+        Keys(f.ButtonEnter, f.ButtonPad_Num1, f.ButtonPad_Num2, f.ButtonPad_Enter)
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub TableOpenedAgainShowsItsOrderAndCancelRemovesItsLines()
+        Dim f As FormTouchOrders = Reopened("9")
+        Dim id As String = f.OrderIDTextBox.Text
+        ' The table's open order with its line, not a second order.
+        Assert.Equal(1, CInt(Exec("SELECT COUNT(*) FROM Orders WHERE CustomerID = N'9'")))
+        Assert.Equal(2, f.Order_DetailsBindingSource.Count)
         Using Answer(DialogResult.Yes)
             f.ButtonRemove.PerformClick()
         End Using
         Assert.Equal(0, Exec("SELECT COUNT(*) FROM Orders WHERE OrderID = " & id) + Exec("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & id))
+    End Sub
+
+    <Fact>
+    Public Sub ReopenedOrderPaidIsSavedPaidWithItsNewTotal()
+        Dim f As FormTouchOrders = Reopened("10")
+        Dim id As String = f.OrderIDTextBox.Text
+        Assert.Equal(FormatNumber2(20 - 14.5), PayTwenty(f))
+        Assert.Equal("已结账", Exec("SELECT Status FROM Orders WHERE OrderID = " & id))
+        Assert.Equal(14.5D, CDec(Exec("SELECT SubTotal FROM Orders WHERE OrderID = " & id)))
+    End Sub
+
+    <Fact>
+    Public Sub NoToTheCancelQuestionKeepsTheOrderWithItsNewLine()
+        Dim f As FormTouchOrders = Reopened("11")
+        Dim id As String = f.OrderIDTextBox.Text
+        Using Answer(DialogResult.No)
+            f.ButtonRemove.PerformClick()
+        End Using
+        Assert.Equal("服务中", Exec("SELECT Status FROM Orders WHERE OrderID = " & id))
+        Assert.Equal(2, CInt(Exec("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & id)))
     End Sub
 End Class
