@@ -7,12 +7,11 @@ Public Class FinancialForm
         Me.ExpenseIncomeTableAdapter.Fill(Me.Res_dataDataSet.ExpenseIncome)
         EmptyLine("支出")
         EmptyLine("收入")
-        ' Only the date, the amount and the remark are shown.
-        For Each g As DataGridView In New DataGridView() {ExpenseDataGridView, IncomeDataGridView}
-            For Each c As DataGridViewColumn In g.Columns
-                c.Visible = c.DataPropertyName = "Date" OrElse c.DataPropertyName = "Value1" OrElse c.DataPropertyName = "Remark"
-            Next
-        Next
+    End Sub
+
+    ' Only the date, the amount and the remark are shown, also when Mono builds a grid's columns again as its tab is first shown.
+    Private Sub DataGridView_ColumnAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewColumnEventArgs) Handles ExpenseDataGridView.ColumnAdded, IncomeDataGridView.ColumnAdded
+        e.Column.Visible = e.Column.DataPropertyName = "Date" OrElse e.Column.DataPropertyName = "Value1" OrElse e.Column.DataPropertyName = "Remark"
     End Sub
 
     ''' <summary>

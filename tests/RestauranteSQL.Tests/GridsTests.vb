@@ -107,6 +107,8 @@ Public Class GridsTests
         Assert.Equal(3, f.ExpenseDataGridView.RowCount)
         Type(f.ExpenseDataGridView, 2, "Value1", "7.25")
         f.TabControl1.SelectedTab = f.TabPageIncome
+        Pump(Function() f.IncomeDataGridView.Visible)
+        Assert.Equal({"Date", "Remark", "Value1"}, f.IncomeDataGridView.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).Select(Function(c) c.DataPropertyName))
         Type(f.IncomeDataGridView, 0, "Value1", "40")
         f.IncomeDataGridView.CurrentCell = f.IncomeDataGridView.Rows(1).Cells("Value1")
         f.ButtonSave.PerformClick()
