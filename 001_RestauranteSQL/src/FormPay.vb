@@ -27,12 +27,22 @@ Public Class FormPay
     End Function
 
     ''' <summary>
+    ''' The order's pay mode, in the words ModuleMain.trans translates: "Dinero" when cash pays a part
+    ''' (the total less card and others, as the order's Cash), "VISA" for a card amount, "Otros" for
+    ''' others, e.g. "Dinero VISA".
+    ''' </summary>
+    Protected Function PayMode() As String
+        Return Trim(If(Amount(TextBoxTTOTAL) - Amount(TextBoxVISA) - Amount(TextBoxOthers) > 0, "Dinero", "") & If(Amount(TextBoxVISA) > 0, " VISA", "") & If(Amount(TextBoxOthers) > 0, " Otros", ""))
+    End Function
+
+    ''' <summary>
     ''' Tells the keyboard order form whether its order is paid; a paid order that is not cancelled
-    ''' (status index 3) gets the paid status, index 2.
+    ''' (status index 3) gets the paid status, index 2. A paid order gets its pay mode.
     ''' </summary>
     Protected Overridable Sub SetPaid(ByVal paid As Boolean)
         FormOrders.paid = paid
         If paid AndAlso FormOrders.StatusComboBox.SelectedIndex <> 3 Then FormOrders.StatusComboBox.SelectedIndex = 2
+        If paid Then FormOrders.TextBoxPayMode.Text = PayMode()
     End Sub
 
     ''' <summary>

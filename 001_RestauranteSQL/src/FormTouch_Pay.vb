@@ -17,6 +17,7 @@ Public Class FormTouch_Pay
         Dim order As FormTouchOrders = Owner
         order.paid = paid
         If paid AndAlso order.StatusComboBox.SelectedIndex <> 3 Then order.StatusComboBox.SelectedIndex = 2
+        If paid Then order.TextBoxPayMode.Text = PayMode()
     End Sub
 
     Private Sub Amount_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxPay.Enter, TextBoxVISA.Enter, TextBoxOthers.Enter

@@ -79,14 +79,16 @@ Public Class OrdersTests
         TypeCodes(f, "7011", "8400000070120")
         Assert.Equal(3, g.RowCount)
         Assert.Equal(FormatNumber2(14.5), f.SubtotalLabel1.Text)
-        ' Paid in cash through FormPay: 20.00 for 14.50 gives 5.50 change, and the order is saved paid.
+        ' Paid cash and card through FormPay: 10.00 each for 14.50 gives 5.50 change, and the order is saved paid,
+        ' with its pay mode, which the day report shows.
         Dim change As String = Nothing
         Dim t As New Timer With {.Interval = 100, .Enabled = True}
         AddHandler t.Tick, Sub()
                                If Not RestauranteSQL.My.MyProject.Forms.FormPay.Visible Then Return
                                t.Enabled = False
                                Dim pay = RestauranteSQL.My.MyProject.Forms.FormPay
-                               pay.TextBoxPay.Text = "20"
+                               pay.TextBoxPay.Text = "10"
+                               pay.TextBoxVISA.Text = "10"
                                change = pay.TextBoxChange.Text
                                pay.ButtonPayOk.PerformClick()
                            End Sub
@@ -98,6 +100,11 @@ Public Class OrdersTests
         Assert.Equal("已结账", Exec("SELECT Status FROM Orders WHERE OrderID = " & id))
         Assert.Equal(2, CInt(Exec("SELECT COUNT(*) FROM [Order Details] WHERE OrderID = " & id)))
         f.Dispose()
+        Using r As New FormDayReport
+            r.Show()
+            r.refresh_day()
+            Assert.Equal("Dinero VISA", r.Order_Subtotals_DayDataGridView.Rows.Cast(Of DataGridViewRow).Single(Function(row) row.Cells("OrderID").Value = id).Cells("PayMode").Value)
+        End Using
     End Sub
 
     <Fact>

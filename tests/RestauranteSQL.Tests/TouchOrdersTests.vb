@@ -118,6 +118,7 @@ Public Class TouchOrdersTests
         Assert.Equal(FormatNumber2(8), change)
         Assert.Equal(paidStatus, Exec("SELECT Status FROM Orders WHERE OrderID = " & id).ToString)
         Assert.Equal(12D, CDec(Exec("SELECT Cash FROM Orders WHERE OrderID = " & id)))
+        Assert.Equal("Dinero", Exec("SELECT PayMode FROM Orders WHERE OrderID = " & id))
     End Sub
 
     <Fact>
