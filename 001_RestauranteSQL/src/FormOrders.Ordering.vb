@@ -153,7 +153,6 @@ Partial Public Class FormOrders
         FormOrdersTicket.Show()
         FormOrdersTicket.PrintTicket(OrderIDTextBox.Text)
         FormOrdersTicket.Close()
-        Dim line As String = "".PadRight(My.Settings.PrnOneLineWords, "-"c)
         Dim Factura As Boolean = IsNumeric(FacturaIDTextBox.Text) AndAlso CDbl(FacturaIDTextBox.Text) <> 0
         Dim T As String = "Mesa: " & CustomerIDTextBox.Text & "   No. " & OrderIDTextBox.Text & CRLF
         If Factura Then
@@ -163,16 +162,26 @@ Partial Public Class FormOrders
         ElseIf AlbaranIDTextBox.Text <> "" And AlbaranIDTextBox.Text <> "0" Then
             T &= "Num.Albaran " & AlbaranIDTextBox.Text & CRLF
         End If
+        PrintTicket(T, SubtotalLabel1.Text, Factura, paid, RequiredDateTextBox.Text)
+    End Sub
+
+    ''' <summary>
+    ''' The customer ticket under its head T: the lines FormOrdersTicket last laid out (TicketNew),
+    ''' the total, with an invoice its base and tax, when paid the payment, and the footer. The
+    ''' table menu's 打印 prints an order's ticket with it too.
+    ''' </summary>
+    Friend Sub PrintTicket(ByVal T As String, ByVal SubTotal As Object, ByVal Factura As Boolean, ByVal paid As Boolean, ByVal RequiredDate As String)
+        Dim line As String = "".PadRight(My.Settings.PrnOneLineWords, "-"c)
         T &= line & CRLF & TicketNew & line & CRLF
-        If IsNumeric(SubtotalLabel1.Text) Then
-            Dim total As Double = SubtotalLabel1.Text
+        If IsNumeric(SubTotal) Then
+            Dim total As Double = SubTotal
             T &= multi_leng_str.Total_ticket_txt & " " & FormatNumber2(total) & CRLF
             If Factura Then T &= multi_leng_str.Base_txt & " " & FormatNumber2(total * base_per) & "  " & My.Settings.TaxName & tax_Str & " " & FormatNumber2(total * tax_per) & CRLF
         End If
         If paid Then T &= "Cash " & FormPay.TextBoxPay.Text & "  Visa " & FormPay.TextBoxVISA.Text & "  Cambio " & FormPay.TextBoxChange.Text & CRLF
         T &= CRLF & My.Settings.foot_txt & CRLF & My.Settings.foot_txt2 & CRLF & My.Settings.foot_txt3 & CRLF
         Dim day As Date = Now
-        If IsDate(RequiredDateTextBox.Text) Then day = RequiredDateTextBox.Text
+        If IsDate(RequiredDate) Then day = RequiredDate
         If My.Settings.prnLPT Then
             FormTicketLPT.PrintTicket(T, day, day, Factura, True)
         Else

@@ -211,13 +211,12 @@ Module ModuleMainWindow
                 If table IsNot Nothing Then OpenTable(table.Text, ds, touch)
             Case "打印ToolStripMenuItem"
                 If table IsNot Nothing AndAlso table.Tag IsNot Nothing Then
-                    ' The order's lines, sent on as the order window sends its ticket: to the ticket
+                    ' The order's lines and its total, sent on by the order window's ticket code: to the ticket
                     ' printer, or to FormDEBUG with PRINT_PREVIEW.
                     FormOrdersTicket.Show()
                     FormOrdersTicket.PrintTicket(table.Tag)
                     FormOrdersTicket.Close()
-                    Dim T As String = "Mesa: " & table.Text & "   No. " & table.Tag & vbCrLf & TicketNew
-                    If My.Settings.prnLPT Then FormTicketLPT.PrintTicket(T, Now, Now, False, True) Else FormTicketHead.PrintTicket(T, Now, Now, False)
+                    FormOrders.PrintTicket("Mesa: " & table.Text & "   No. " & table.Tag & vbCrLf, New res_dataDataSetTableAdapters.OrdersTableAdapter().GetDataBy41(table.Tag).Rows(0)("SubTotal"), False, False, "")
                 End If
             Case "外卖结账ToolStripMenuItem1"
                 ' The take-away (phone) order selected in the open orders' grid, paid in its order window.
