@@ -25,10 +25,7 @@ Public Class FormDBorders
     End Sub
 
     Private Sub OrdersBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles OrdersBindingSource.CurrentChanged
-        ' Mono's grid shows no lines through the relation: the lines grid is bound to the Order
-        ' Details table and shows the current order's.
-        Dim row As DataRowView = OrdersBindingSource.Current
-        Order_DetailsBindingSource.Filter = "OrderID = " & If(row Is Nothing OrElse IsDBNull(row("OrderID")), -1, row("OrderID"))
+        ShowLinesOf(OrdersBindingSource, Order_DetailsBindingSource, "OrderID")
     End Sub
 
     Private Sub 测试数据ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 测试数据ToolStripMenuItem.Click

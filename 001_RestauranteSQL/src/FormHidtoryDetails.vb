@@ -24,10 +24,7 @@ Public Class FormHidtoryDetails
     End Sub
 
     Private Sub Orders_hitoryBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Orders_hitoryBindingSource.CurrentChanged
-        ' Mono's grid shows no lines through the relation: the lines grid is bound to the lines
-        ' table and shows the current archived order's.
-        Dim row As DataRowView = Orders_hitoryBindingSource.Current
-        Orders_hitory_DetailsBindingSource.Filter = "FacturaID = " & If(row Is Nothing OrElse IsDBNull(row("FacturaID")), -1, row("FacturaID"))
+        ShowLinesOf(Orders_hitoryBindingSource, Orders_hitory_DetailsBindingSource, "FacturaID")
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

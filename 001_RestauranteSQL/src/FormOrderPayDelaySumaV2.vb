@@ -15,8 +15,7 @@ Public Class FormOrderPayDelaySumaV2
     End Sub
 
     Private Sub Orders_pay_delayBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Orders_pay_delayBindingSource.CurrentChanged
-        Dim row As DataRowView = Orders_pay_delayBindingSource.Current
-        Orders_pay_delay_DetailsBindingSource.Filter = "OrderID = " & If(row Is Nothing, -1, row("OrderID"))
+        ShowLinesOf(Orders_pay_delayBindingSource, Orders_pay_delay_DetailsBindingSource, "OrderID")
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click

@@ -85,4 +85,13 @@ Module ModuleOrders
         If e.Value Is Nothing OrElse e.Value.ToString = "" Then e.Value = DBNull.Value
     End Sub
 
+    ''' <summary>
+    ''' Mono's grid shows no lines through a relation, so a lines grid is bound to its lines table:
+    ''' lines shows the rows whose key is that of orders' current row (none without one).
+    ''' </summary>
+    Public Sub ShowLinesOf(ByVal orders As BindingSource, ByVal lines As BindingSource, ByVal key As String)
+        Dim row As DataRowView = orders.Current
+        lines.Filter = key & " = " & If(row Is Nothing OrElse IsDBNull(row(key)), -1, row(key))
+    End Sub
+
 End Module
