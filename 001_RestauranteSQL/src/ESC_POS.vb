@@ -80,6 +80,8 @@ Module ESC_POS
            ByVal dwFlagsAndAttributes As Integer,
            ByVal hTemplateFile As Integer) As IntPtr
 
+    Private Declare Function CloseHandle Lib "kernel32" (ByVal hObject As IntPtr) As Boolean
+
     Public ports(5) As String
     Public Function ListAllPorts() As String()
         ' Without the "Count" value the default "0" is used, so the later numeric arithmetic still
@@ -295,6 +297,7 @@ Module ESC_POS
             If MyKey.SubKeyCount > 0 Then
                 Dim SubKeyNames() As String = MyKey.GetSubKeyNames()
                 For i As Integer = 0 To SubKeyNames.GetLength(0) - 1
+                    MyKey.Close()
                     MyKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\DeviceClasses\" & SubKeyNames(i).ToString(), True)
                     If MyKey.SubKeyCount > 0 Then
                         Dim Subsubkeys() As String = MyKey.GetSubKeyNames()
@@ -310,6 +313,8 @@ Module ESC_POS
                                     CreateResult = CreateFile(strPort, GENERIC_WRITE Or GENERIC_READ, 0, 0, OPEN_EXISTING, 0, 0)
                                     If CreateResult.ToInt32 = -1 Then
                                     Else 'GUID{c9c7......3f3ee76e}
+                                        CloseHandle(CreateResult)
+                                        MyKey.Close()
                                         Return strPort
                                     End If
                                 Catch ex As Exception
@@ -321,6 +326,7 @@ Module ESC_POS
                     End If
                 Next i
             End If
+            MyKey.Close()
 
             Dim strPortKey As String = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Enum\" & PortName & "\Device Parameters"
             strPort = My.Computer.Registry.GetValue(strPortKey, "SymbolicName", "")
@@ -340,9 +346,11 @@ Module ESC_POS
                                 ' fail, so callers see -1 rather than an exception.
                                 Return strPort & "FALSE"
                             Else
+                                CloseHandle(CreateResult)
                                 Return strPort
                             End If
                         Else
+                            CloseHandle(CreateResult)
                             Return strPort
                         End If
                     Catch ex As Exception
@@ -384,9 +392,13 @@ Module ESC_POS
             Dim StreamWriter As New System.IO.StreamWriter(FileStream, System.Text.Encoding.Default)
             ' The port name is printed ahead of the ticket, so the printout shows which port was
             ' used.
-            StreamWriter.Write(prname & vbCrLf & td)
-            StreamWriter.Close()
-            FileStream.Close()
+            Try
+                StreamWriter.Write(prname & vbCrLf & td)
+                StreamWriter.Close()
+            Finally
+                FileStream.Close()
+            End Try
+            Return True
         Catch ex As Exception
             MsgBoxDS("没有连接打印机！", "SYSTEM INFO", "", "", "False", "", "", "", "", 232)
         End Try
@@ -423,9 +435,12 @@ Module ESC_POS
             Dim FileStream As New System.IO.FileStream(varhandle, IO.FileAccess.ReadWrite)
             Dim StreamReader As New System.IO.StreamReader(FileStream)
             Dim StreamWriter As New System.IO.StreamWriter(FileStream, System.Text.Encoding.Default)
-            StreamWriter.Write(pentxt)
-            StreamWriter.Close()
-            FileStream.Close()
+            Try
+                StreamWriter.Write(pentxt)
+                StreamWriter.Close()
+            Finally
+                FileStream.Close()
+            End Try
         Catch ex As Exception
             MsgBoxDS("没有连接打印机！", "SYSTEM INFO", "", "", "False", "", "", "", "", 232)
         End Try
@@ -510,9 +525,11 @@ Module ESC_POS
 
         If fontsize <> 0 Then
             ' GS ! n takes width from the high nibble and height from the low nibble. For example,
-            ' 18 (&H12) prints triple width and double height. When fontsize is 0, str1 is not
-            ' printed at all.
+            ' 18 (&H12) prints triple width and double height. When fontsize is 0, str1 is
+            ' printed at normal size.
             tStr &= GS & "!" & Chr(fontsize) & str1 & GS & "!" & Chr(0)
+        Else
+            tStr &= str1
         End If
 
         If bold = True Then tStr &= ESC & "E" & Chr(0)
@@ -526,10 +543,13 @@ Module ESC_POS
             ' Here DirectPrint_Port must hold an IPv4 literal, whereas prntxt treats the same
             ' setting as a device path. 9100 is the usual raw printing port.
             Dim ipEndPoint As New IPEndPoint(IPAddress.Parse(My.Settings.DirectPrint_Port), port)
-            sock.Connect(ipEndPoint)
-            ' Encoding.ASCII replaces every non-ASCII character with '?'.
-            sock.Send(Encoding.ASCII.GetBytes(msg))
-            sock.Close()
+            Try
+                sock.Connect(ipEndPoint)
+                ' Encoding.ASCII replaces every non-ASCII character with '?'.
+                sock.Send(Encoding.ASCII.GetBytes(msg))
+            Finally
+                sock.Close()
+            End Try
             Return "Send!"
         Catch ex As Exception
             ' Never throws: the caller gets "Send!" or the exception message.
