@@ -14,9 +14,9 @@ Public Class FormBarcodeConfig
 
         Try
             For I As Integer = 0 To PrinterSettings.InstalledPrinters.Count - 1
-                ' No Exit For: when several printer names contain the saved name, the last match
-                ' is selected.
-                If PrinterSettings.InstalledPrinters.Item(I).Contains(My.Settings.A4PrinterName) = True Then
+                ' The saved name must match the whole printer name; a printer whose name only
+                ' contains it is not selected.
+                If String.Equals(PrinterSettings.InstalledPrinters.Item(I), My.Settings.A4PrinterName, StringComparison.OrdinalIgnoreCase) Then
                     PrintA4ComboBox.SelectedIndex = I
                 End If
             Next

@@ -44,10 +44,9 @@ Public Class FormReport
             PrintCookComboBox.Items.Add(PrinterSettings.InstalledPrinters(i))
         Next
         For i As Integer = 0 To PrinterSettings.InstalledPrinters.Count - 1
-            ' The loop does not stop at the first match, so the last printer whose name contains
-            ' PrinterCookName is selected. Setting SelectedIndex raises SelectedIndexChanged,
-            ' which saves that name.
-            If PrinterSettings.InstalledPrinters(i).Contains(PrinterCookName) = True Then
+            ' The saved name must match the whole printer name. Setting SelectedIndex raises
+            ' SelectedIndexChanged, which saves that name.
+            If String.Equals(PrinterSettings.InstalledPrinters(i), PrinterCookName, StringComparison.OrdinalIgnoreCase) Then
                 PrintCookComboBox.SelectedIndex = i
             End If
         Next
