@@ -40,7 +40,8 @@ Public Class FormCusLangConfig
             Lang_CONFIGDataGridView.Columns(9).HeaderText = "8 " & "葡萄牙语(Português)"
 
         Catch ex As Exception
-
+            MsgBox("数据加载错误。" & vbCrLf & ex.Message)
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
         End Try
 
     End Sub
