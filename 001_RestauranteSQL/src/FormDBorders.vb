@@ -48,28 +48,38 @@ Public Class FormDBorders
     End Sub
 
     Private Sub ToolStripButtonDEL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonDEL.Click
-        ' Cancel or non-numeric input throws on the implicit conversion.
-        Dim Pencent As Integer = InputBox("百分比%", , "30")
+        ' Cancel or non-numeric input ends the button here.
+        Dim PencentText As String = InputBox("百分比%", , "30")
+        If Not IsNumeric(PencentText) Then Exit Sub
+        Dim Pencent As Integer = PencentText
         Dim DateS, DateE As Date
-        DateS = InputBox("开始日期", , "2008-4-1")
-        DateE = InputBox("结束日期", , "2008-4-30")
+        Dim DateText As String = InputBox("开始日期", , "2008-4-1")
+        If Not IsDate(DateText) Then Exit Sub
+        DateS = DateText
+        DateText = InputBox("结束日期", , "2008-4-30")
+        If Not IsDate(DateText) Then Exit Sub
+        DateE = DateText
         ' Only loads the matching share into the grid; nothing is deleted.
         Me.OrdersTableAdapter.FillByPencent(Me.Res_dataDataSet.Orders, Pencent, DateS, DateE)
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
-        Dim Pencent As Integer = InputBox("百分比%", , "30")
+        Dim PencentText As String = InputBox("百分比%", , "30")
+        If Not IsNumeric(PencentText) Then Exit Sub
+        Dim Pencent As Integer = PencentText
         Dim DateS, DateE As Date
-        DateS = InputBox("开始日期", , "2008-4-1")
-        DateE = InputBox("结束日期", , "2008-4-30")
-        Dim SD As Integer = CInt(DateS.Day)
-        Dim ED As Integer = CInt(DateE.Day)
+        Dim DateText As String = InputBox("开始日期", , "2008-4-1")
+        If Not IsDate(DateText) Then Exit Sub
+        DateS = DateText
+        DateText = InputBox("结束日期", , "2008-4-30")
+        If Not IsDate(DateText) Then Exit Sub
+        DateE = DateText
         Dim DF As Date
-        ' One delete per day number from start day to end day, in the start date's year and month.
-        ' Days 5 to 7 give three calls. The end month is ignored, and an end day below the start
-        ' day deletes nothing.
-        For i As Integer = SD To ED
-            DF = DateS.Year & "-" & DateS.Month & "-" & i
+        ' One delete per calendar day from start date to end date.
+        ' Days 5 to 7 give three calls. An end date before the start
+        ' date deletes nothing.
+        For i As Integer = 0 To (DateE.Date - DateS.Date).Days
+            DF = DateS.Date.AddDays(i)
             Me.OrdersTableAdapter.DeleteQueryPercent(Pencent, DF, DF)
         Next
         MsgBox("Done")
@@ -88,7 +98,9 @@ Public Class FormDBorders
     End Sub
 
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
-        Me.OrdersTableAdapter.UpdateQueryNewOID(InputBox("请输入新的OID，目前日报表的OID是", "重设OID", Oid))
+        Dim newOid As Integer
+        If Not Integer.TryParse(InputBox("请输入新的OID，目前日报表的OID是", "重设OID", Oid), newOid) Then Exit Sub
+        Me.OrdersTableAdapter.UpdateQueryNewOID(newOid)
         MsgBox("完成")
         Me.Order_DetailsTableAdapter.Fill(Me.Res_dataDataSet.Order_Details)
         Me.OrdersTableAdapter.Fill(Me.Res_dataDataSet.Orders)
