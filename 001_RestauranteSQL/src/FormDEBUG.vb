@@ -38,20 +38,26 @@ Public Class FormDEBUG
 
             ' The company title is left out only when both settings together are true.
             If Not (My.Settings.ImpPicNoPrnTitle1 And My.Settings.RecLineSpacing) Then
-                e.Graphics.DrawString(My.Settings.CompanyName, New Font("Arial Black", 12), Brushes.Black, rectPrintR1, sformat)
+                Using titleFont As New Font("Arial Black", 12)
+                    e.Graphics.DrawString(My.Settings.CompanyName, titleFont, Brushes.Black, rectPrintR1, sformat)
+                End Using
             End If
 
             Try
 
                 ' The two leading line breaks push the body below the title, since both are drawn
                 ' into the same rectangle from the same top corner.
-                e.Graphics.DrawString(CRLF & CRLF & prn_string & CRLF & CRLF, _
-                    New Font(comboxFont.Text, Convert.ToSingle(My.Settings.CookFontSize)), New SolidBrush(Color.Black), rectPrintR1, sformat)
+                Using bodyFont As New Font(comboxFont.Text, Convert.ToSingle(My.Settings.CookFontSize)), bodyBrush As New SolidBrush(Color.Black)
+                    e.Graphics.DrawString(CRLF & CRLF & prn_string & CRLF & CRLF, _
+                        bodyFont, bodyBrush, rectPrintR1, sformat)
+                End Using
             Catch ex As Exception
                 ' If drawing the body fails, the error is shown and the raw text is printed again
                 ' in a fixed font, without the blank lines.
                 MsgBox(ex.Message)
-                e.Graphics.DrawString(prn_string, New Font("Chinese2312_2x1", 9), Brushes.Black, rectPrintR1, sformat)
+                Using fallbackFont As New Font("Chinese2312_2x1", 9)
+                    e.Graphics.DrawString(prn_string, fallbackFont, Brushes.Black, rectPrintR1, sformat)
+                End Using
             End Try
 
         End With
