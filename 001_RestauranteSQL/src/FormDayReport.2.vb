@@ -197,7 +197,7 @@ Partial Public Class FormDayReport
         ToolStripButton3.Enabled = Authority_Config
         ButtonMReport.Enabled = Authority_Config
         Button1.Enabled = Authority_Config
-        ToolStripButtonClearFac.Enabled = Authority_Config
+        ToolStripButtonClearFac.Enabled = Authority_Config AndAlso Not My.Settings.PrintOrderDayDirectTranHistoria
         ' Header texts are translated after the grids are filled by refresh_day.
         multi_leng_str.Trans_DataGridHeaderText(Order_Subtotals_DayDataGridView, My.Settings.Language)
         multi_leng_str.Trans_DataGridHeaderText(Order_DayMoneyDataGridView, My.Settings.Language)
