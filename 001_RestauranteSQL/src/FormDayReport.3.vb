@@ -157,7 +157,7 @@ Partial Public Class FormDayReport
                                 Dim Quantity As String = Order_Subtotals_DayDataGridView.Rows(i).Cells("Quantity_Orders").Value.ToString()
                                 Dim UP As String = Convert.ToDouble(Order_Subtotals_DayDataGridView.Rows(i).Cells("UnitPrice_Orders").Value.ToString())
                                 mytxt = mytxt & ProductName & "   " & UP & myLine4
-                                Exit For
+                                Continue For
                             End Try
                         Next
                         If My.Settings.DayReportPrnDetalles Then
@@ -166,6 +166,7 @@ Partial Public Class FormDayReport
 
                     Catch ex As Exception
                         MsgBox("Ticket Details")
+                        If My.Settings.DayReportPrnDetalles Then FormOrdersTicket.Close()
                     End Try
 
                     ''calculo del Total
@@ -173,7 +174,7 @@ Partial Public Class FormDayReport
                     Try
                         If My.Settings.TicketChn Then
                             Dim Perprn As String = ModuleMain.multi_leng_str.FormDayReport6_txt & LabelPer.Text
-                            If LabelPer.Text <> "" Or LabelPer.Text <> "0" Then
+                            If LabelPer.Text <> "" And LabelPer.Text <> "0" Then
                                 Perprn = Perprn.PadLeft(PrnOneLineWordsCount / 2 + 6, " ")
                                 mytxt = mytxt & Perprn & myLine4
                             End If
@@ -240,7 +241,8 @@ Partial Public Class FormDayReport
 
             End Select
         Catch ex As Exception
-
+            MsgBox("Ticket ERR" & ex.Message)
+            Exit Sub
         End Try
 
 
@@ -310,7 +312,7 @@ Partial Public Class FormDayReport
 
                 Dim myline As String = ModuleMain.multi_leng_str.FormDayReport5_txt
                 Try
-                    myline = myline.PadRight(PrnOneLineWordsCount - ModuleMain.multi_leng_str.FormDayReport5_txt.Length - ModuleMain.multi_leng_str.Total_ticket_txt.Length, " ")
+                    myline = myline.PadRight(PrnOneLineWordsCount - ModuleMain.multi_leng_str.Total_ticket_txt.Length, " ")
                 Catch ex As Exception
                 End Try
                 myHead = myHead & myline & ModuleMain.multi_leng_str.Total_ticket_txt & myLine4
@@ -395,7 +397,7 @@ Partial Public Class FormDayReport
                         Dim Quantity As String = Order_Subtotals_DayDataGridView.Rows(i).Cells("Quantity_Orders").Value.ToString()
                         Dim UP As String = Convert.ToDouble(Order_Subtotals_DayDataGridView.Rows(i).Cells("UnitPrice_Orders").Value.ToString())
                         myHead = myHead & ProductName & "   " & UP & myLine4
-                        Exit For
+                        Continue For
 
                     End Try
                 Next
@@ -406,13 +408,14 @@ Partial Public Class FormDayReport
             Catch ex As Exception
                 MsgBox("Ticket Details")
                 err1 = True
+                If My.Settings.DayReportPrnDetalles Then FormOrdersTicket.Close()
             End Try
 
             myHead = myHead & separatorLine & myLine4
             Try
                 If My.Settings.TicketChn Then
 
-                    If LabelPer.Text <> "" Or LabelPer.Text <> "0" Then
+                    If LabelPer.Text <> "" And LabelPer.Text <> "0" Then
                         Dim Perprn As String = ModuleMain.multi_leng_str.FormDayReport6_txt & LabelPer.Text
                         Perprn = Perprn.PadLeft(PrnOneLineWordsCount / 2, " ")
                         myHead = myHead & Perprn & myLine4
@@ -456,7 +459,7 @@ Partial Public Class FormDayReport
                         Const myline1NoBold As String = Chr(29) & "!" & Chr(0)
 
 
-                        If LabelPer.Text <> "" Or LabelPer.Text <> "0" Then
+                        If LabelPer.Text <> "" And LabelPer.Text <> "0" Then
                             Dim Perprn As String = ModuleMain.multi_leng_str.FormDayReport6_txt & LabelPer.Text
                             Perprn = Perprn.PadLeft(PrnOneLineWordsCount / 2, " ")
                             myHead = myHead & Perprn & myLine4
