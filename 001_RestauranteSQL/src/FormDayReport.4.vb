@@ -150,9 +150,10 @@ Partial Public Class FormDayReport
     End Sub
 
     Private Sub ToolStripButtonInCome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonInCome.Click
+        Dim wasOpen As Boolean = FinancialForm.Visible
         FinancialForm.Show()
-        ' The first tab of the financial form is removed after it is shown.
-        FinancialForm.TabControl1.TabPages.RemoveAt(0)
+        ' The first tab of the financial form is removed after it is first shown.
+        If Not wasOpen Then FinancialForm.TabControl1.TabPages.RemoveAt(0)
     End Sub
 
 
@@ -201,7 +202,7 @@ Partial Public Class FormDayReport
                                     ' number. Lines are merged per order, product, price, user
                                     ' code, name and discount: two lines of one product with
                                     ' quantities 2 and 1 become one row with quantity 3. A failure
-                                    ' here is ignored and the header copy still runs.
+                                    ' here skips the header copy and the reset.
                                     command.CommandText = "INSERT INTO Orders_hitory_Details ([OrderID],[UserCode],	[UnitPrice],[Quantity],[ProductName],[Discount]) "
                                     command.CommandText = command.CommandText & " SELECT TOP (100) PERCENT Orders.FacturaID, [Order Details].UserCode, [Order Details].UnitPrice, " & _
                                                             " SUM([Order Details].Quantity) AS Quantity, [Order Details].ProductName, [Order Details].Discount "
@@ -214,7 +215,7 @@ Partial Public Class FormDayReport
                                     command.CommandText = command.CommandText & " ORDER BY [Order Details].OrderID, [Order Details].ProductID "
                                     command.ExecuteNonQuery()
                                 Catch ex As Exception
-
+                                    Throw
                                 End Try
 
 
@@ -308,7 +309,7 @@ Partial Public Class FormDayReport
                                     command.CommandText = command.CommandText & " ORDER BY [Order Details].OrderID, [Order Details].ProductID "
                                     command.ExecuteNonQuery()
                                 Catch ex As Exception
-
+                                    Throw
                                 End Try
 
 
@@ -316,14 +317,13 @@ Partial Public Class FormDayReport
                                     command.CommandText = "INSERT INTO Orders_hitory ([OrderID]      ,[CustomerID]      ,[OrderDate]      ,[OrderTime]      ,[FacturaID]      ,[RequiredDate]      ,[ShippedDate]      ,[Remark]      ,[SubTotal]      ,[PayMode]      ,[Cash]      ,[VISA]      ,[PayOthers]      ,[Body]) SELECT [OrderID]      ,[CustomerID]      ,[OrderDate]      ,[OrderTime]      ,[FacturaID]      ,[RequiredDate]      ,[ShippedDate]      ,[Remark]      ,[SubTotal]      ,[PayMode]      ,[Cash]      ,[VISA]      ,[PayOthers]      ,[Body]   FROM   Orders  WHERE (FacturaID <> 0) AND (CustomerID IS NOT NULL)"
                                     command.ExecuteNonQuery()
                                 Catch ex As SqlException
-                                    ' For this error code, the user is shown the last archived
+                                    ' For a duplicate key, the user is shown the last archived
                                     ' order ID minus one and asked for a new starting OID. All
                                     ' details are deleted, the orders are renumbered, both
                                     ' datasets are reloaded and the header copy is retried once.
-                                    ' If the retry throws, the outer handler skips the reset. Any
-                                    ' other SqlException is dropped, and the reset below still
-                                    ' runs.
-                                    If ex.ErrorCode = "-2146232060" Then
+                                    ' If the retry throws, or the error is another one, the
+                                    ' outer handler skips the reset.
+                                    If ex.Number = 2627 OrElse ex.Number = 2601 Then
                                         MsgBox("修复数据库.CODE:Orders->OrdersID ")
                                         Dim oldOID As Integer = 1
                                         Try
@@ -331,16 +331,21 @@ Partial Public Class FormDayReport
                                             oldOID = oldOID - 1
                                         Catch ex2 As Exception
                                             oldOID = 1
-                                            MsgBox(ex.Message)
+                                            MsgBox(ex2.Message)
                                         End Try
+                                        Dim newOID As Integer
+                                        If Not Integer.TryParse(InputBox("请输入新的OID，目前日报表的OID是", "重设OID", oldOID), newOID) Then
+                                            Throw
+                                        End If
                                         Order_DetailsTableAdapter.DeleteQuery()
-                                        OrdersTableAdapter.UpdateQueryNewOID(InputBox("请输入新的OID，目前日报表的OID是", "重设OID", oldOID))
+                                        OrdersTableAdapter.UpdateQueryNewOID(newOID)
                                         MsgBox("完成")
                                         Me.Order_DetailsTableAdapter.Fill(Me.Res_dataDataSet.Order_Details)
                                         Me.OrdersTableAdapter.Fill(Me.Res_dataDataSet.Orders)
                                         command.CommandText = "INSERT INTO Orders_hitory ([OrderID]      ,[CustomerID]      ,[OrderDate]      ,[OrderTime]      ,[FacturaID]      ,[RequiredDate]      ,[ShippedDate]      ,[Remark]      ,[SubTotal]      ,[PayMode]      ,[Cash]      ,[VISA]      ,[PayOthers]      ,[Body]) SELECT [OrderID]      ,[CustomerID]      ,[OrderDate]      ,[OrderTime]      ,[FacturaID]      ,[RequiredDate]      ,[ShippedDate]      ,[Remark]      ,[SubTotal]      ,[PayMode]      ,[Cash]      ,[VISA]      ,[PayOthers]      ,[Body]   FROM   Orders  WHERE (FacturaID <> 0) AND (CustomerID IS NOT NULL)"
                                         command.ExecuteNonQuery()
-
+                                    Else
+                                        Throw
                                     End If
                                 End Try
 
