@@ -38,12 +38,12 @@ Partial Public Class FormDayReport
                         End If
 
                         ' The order of steps is delete, then Save, then find_fle. An exception in
-                        ' the mail or in these calls is caught by the empty handler, so no message
-                        ' appears.
+                        ' the mail or in these calls is caught below, and its message is shown.
                         OrdersTableAdapter.DeleteQueryFromOid(er_OID)
                         Save()
                         find_fle()
                     Catch ex As Exception
+                        MsgBox(multi_leng_str.FROM_FormDayReport4 & ex.Message)
                     End Try
                 End If
             Else
@@ -86,7 +86,7 @@ Partial Public Class FormDayReport
 
             MsgBox(multi_leng_str.FROM_FormDayReport9 & tn) '请到前台重新打开台号
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
 
@@ -161,6 +161,7 @@ Partial Public Class FormDayReport
 
     Private Sub 客户发票抬头信息ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 客户发票抬头信息ToolStripMenuItem.Click
         Dim invcStr As String
+        If Order_Subtotals_DayDataGridView.CurrentRow Is Nothing Then Exit Sub
         Load_Order_id = Order_Subtotals_DayDataGridView.Rows(Order_Subtotals_DayDataGridView.CurrentRow.Index).Cells("OrderID").Value '获取当中选择的整单
 
         invcStr = SQL_quiry1("SELECT   txtInvoice  FROM  Orders  WHERE  OrderID =" & Load_Order_id, True)
