@@ -81,6 +81,7 @@ Public Class FormDebugA
             g_sdc_select = ConPublic
             g_sdc = New SqlClient.SqlCommand(sqlstr, g_sdc_select)
             g_sdc.CommandType = CommandType.Text
+            g_sdc.CommandTimeout = cmdscope.CommandTimeout
             sda = New SqlClient.SqlDataAdapter
             sda.SelectCommand = g_sdc
             g_ds = New DataTable
@@ -127,7 +128,7 @@ Public Class FormDebugA
             fr_o_w.lOID(Load_Order_id)
 
         Catch ex As Exception
-
+            MsgBox("查看单据操作流程失败 " & ex.Message)
         End Try
 
     End Sub
