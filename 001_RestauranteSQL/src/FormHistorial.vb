@@ -41,7 +41,10 @@ Public Class FormHistorial
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
-        Orders_hitoryTableAdapter.UpdateQueryNewStartOrderID(InputBox("请输入新的OID，目前日报表的OID是", "重设OID", Oid.ToString))
+        Dim oidText As String = InputBox("请输入新的OID，目前日报表的OID是", "重设OID", Oid.ToString)
+        Dim newOid As Integer
+        If Not Integer.TryParse(oidText, newOid) Then Exit Sub
+        Orders_hitoryTableAdapter.UpdateQueryNewStartOrderID(newOid)
         MsgBox("完成")
         Orders_hitory_DetailsTableAdapter.Fill(Res_dataDataSet.Orders_hitory_Details)
         Orders_hitoryTableAdapter.Fill(Res_dataDataSet.Orders_hitory)
