@@ -63,73 +63,73 @@ Public Class FormHistory
     Private Sub ComboBoxMes_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxMes.SelectedIndexChanged
 
         ' Indexes 0-11 are months of the current year, 12 loads every row with no date filter, 13
-        ' is the current year and 14-16 are fixed years. The "M/d" strings are converted with the
-        ' current culture and the current year.
+        ' is the current year and 14-16 are fixed years. Months 0-11 are built as dates of the
+        ' current year.
         Select Case ComboBoxMes.SelectedIndex
             Case 0
-                Me.DateTimePickerMonthF.Value = "1/1"
-                Me.DateTimePickerMonthF_end.Value = "1/31"
+                Me.DateTimePickerMonthF.Value = New Date(Now.Year, 1, 1)
+                Me.DateTimePickerMonthF_end.Value = New Date(Now.Year, 1, 31)
                 Me.ButtonOrderMonthF.PerformClick()
                 Exit Select
             Case 1
-                Me.DateTimePickerMonthF.Value = "2/1"
+                Me.DateTimePickerMonthF.Value = New Date(Now.Year, 2, 1)
                 Try
-                    ' "2/29" throws in a non-leap year, so the catch falls back to the 28th.
-                    Me.DateTimePickerMonthF_end.Value = "2/29"
+                    ' February 29 throws in a non-leap year, so the catch falls back to the 28th.
+                    Me.DateTimePickerMonthF_end.Value = New Date(Now.Year, 2, 29)
                 Catch ex As Exception
-                    Me.DateTimePickerMonthF_end.Value = "2/28"
+                    Me.DateTimePickerMonthF_end.Value = New Date(Now.Year, 2, 28)
                 End Try
 
                 Me.ButtonOrderMonthF.PerformClick()
                 Exit Select
             Case 2
-                Me.DateTimePickerMonthF.Value = "3/1"
-                Me.DateTimePickerMonthF_end.Value = "3/31"
+                Me.DateTimePickerMonthF.Value = New Date(Now.Year, 3, 1)
+                Me.DateTimePickerMonthF_end.Value = New Date(Now.Year, 3, 31)
                 Me.ButtonOrderMonthF.PerformClick()
                 Exit Select
             Case 3
-                Me.DateTimePickerMonthF.Value = "4/1"
-                Me.DateTimePickerMonthF_end.Value = "4/30"
+                Me.DateTimePickerMonthF.Value = New Date(Now.Year, 4, 1)
+                Me.DateTimePickerMonthF_end.Value = New Date(Now.Year, 4, 30)
                 Me.ButtonOrderMonthF.PerformClick()
                 Exit Select
             Case 4
-                Me.DateTimePickerMonthF.Value = "5/1"
-                Me.DateTimePickerMonthF_end.Value = "5/31"
+                Me.DateTimePickerMonthF.Value = New Date(Now.Year, 5, 1)
+                Me.DateTimePickerMonthF_end.Value = New Date(Now.Year, 5, 31)
                 Me.ButtonOrderMonthF.PerformClick()
                 Exit Select
             Case 5
-                Me.DateTimePickerMonthF.Value = "6/1"
-                Me.DateTimePickerMonthF_end.Value = "6/30"
+                Me.DateTimePickerMonthF.Value = New Date(Now.Year, 6, 1)
+                Me.DateTimePickerMonthF_end.Value = New Date(Now.Year, 6, 30)
                 Me.ButtonOrderMonthF.PerformClick()
                 Exit Select
             Case 6
-                Me.DateTimePickerMonthF.Value = "7/1"
-                Me.DateTimePickerMonthF_end.Value = "7/31"
+                Me.DateTimePickerMonthF.Value = New Date(Now.Year, 7, 1)
+                Me.DateTimePickerMonthF_end.Value = New Date(Now.Year, 7, 31)
                 Me.ButtonOrderMonthF.PerformClick()
                 Exit Select
             Case 7
-                Me.DateTimePickerMonthF.Value = "8/1"
-                Me.DateTimePickerMonthF_end.Value = "8/31"
+                Me.DateTimePickerMonthF.Value = New Date(Now.Year, 8, 1)
+                Me.DateTimePickerMonthF_end.Value = New Date(Now.Year, 8, 31)
                 Me.ButtonOrderMonthF.PerformClick()
                 Exit Select
             Case 8
-                Me.DateTimePickerMonthF.Value = "9/1"
-                Me.DateTimePickerMonthF_end.Value = "9/30"
+                Me.DateTimePickerMonthF.Value = New Date(Now.Year, 9, 1)
+                Me.DateTimePickerMonthF_end.Value = New Date(Now.Year, 9, 30)
                 Me.ButtonOrderMonthF.PerformClick()
                 Exit Select
             Case 9
-                Me.DateTimePickerMonthF.Value = "10/1"
-                Me.DateTimePickerMonthF_end.Value = "10/31"
+                Me.DateTimePickerMonthF.Value = New Date(Now.Year, 10, 1)
+                Me.DateTimePickerMonthF_end.Value = New Date(Now.Year, 10, 31)
                 Me.ButtonOrderMonthF.PerformClick()
                 Exit Select
             Case 10
-                Me.DateTimePickerMonthF.Value = "11/1"
-                Me.DateTimePickerMonthF_end.Value = "11/30"
+                Me.DateTimePickerMonthF.Value = New Date(Now.Year, 11, 1)
+                Me.DateTimePickerMonthF_end.Value = New Date(Now.Year, 11, 30)
                 Me.ButtonOrderMonthF.PerformClick()
                 Exit Select
             Case 11
-                Me.DateTimePickerMonthF.Value = "12/1"
-                Me.DateTimePickerMonthF_end.Value = "12/31"
+                Me.DateTimePickerMonthF.Value = New Date(Now.Year, 12, 1)
+                Me.DateTimePickerMonthF_end.Value = New Date(Now.Year, 12, 31)
                 Me.ButtonOrderMonthF.PerformClick()
                 Exit Select
             Case 12
@@ -143,24 +143,24 @@ Public Class FormHistory
                 End Try
             Case 13
                 Try
-                    Me.DateTimePickerMonthF.Value = "#01/01/" & Now.Year & "#"
-                    Me.DateTimePickerMonthF_end.Value = "#12/31/" & Now.Year & "#"
+                    Me.DateTimePickerMonthF.Value = New Date(Now.Year, 1, 1)
+                    Me.DateTimePickerMonthF_end.Value = New Date(Now.Year, 12, 31)
                     Me.ButtonOrderMonthF.PerformClick()
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                 End Try
             Case 14
                 Try
-                    Me.DateTimePickerMonthF.Value = "#01/01/2007#"
-                    Me.DateTimePickerMonthF_end.Value = "#12/31/2007#"
+                    Me.DateTimePickerMonthF.Value = New Date(2007, 1, 1)
+                    Me.DateTimePickerMonthF_end.Value = New Date(2007, 12, 31)
                     Me.ButtonOrderMonthF.PerformClick()
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                 End Try
             Case 15
                 Try
-                    Me.DateTimePickerMonthF.Value = "#01/01/2008#"
-                    Me.DateTimePickerMonthF_end.Value = "#12/31/2008#"
+                    Me.DateTimePickerMonthF.Value = New Date(2008, 1, 1)
+                    Me.DateTimePickerMonthF_end.Value = New Date(2008, 12, 31)
                     Me.ButtonOrderMonthF.PerformClick()
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
@@ -168,8 +168,8 @@ Public Class FormHistory
 
             Case 16
                 Try
-                    Me.DateTimePickerMonthF.Value = "#01/01/2009#"
-                    Me.DateTimePickerMonthF_end.Value = "#12/31/2009#"
+                    Me.DateTimePickerMonthF.Value = New Date(2009, 1, 1)
+                    Me.DateTimePickerMonthF_end.Value = New Date(2009, 12, 31)
                     Me.ButtonOrderMonthF.PerformClick()
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
@@ -413,6 +413,7 @@ Public Class FormHistory
             If CompanyNameB <> "" Then
                 detalles = detalles & CompanyNameB & renglon
             End If
+            detalles = detalles & ESC & CIF & renglon
 
             detalles = detalles & ESC & Street & "," & City & renglon
             detalles = detalles & ESC & PostalCode & " " & Region & renglon
@@ -487,7 +488,7 @@ Public Class FormHistory
     Private Sub total()
         Dim Fila As Integer
         Dim TotalSum As String
-        Dim Cash, VISA, Others As Single
+        Dim Cash, VISA, Others As Double
         Dim Tsuma, Csuma, Vsuma, Osuma As Double
         Dim Dgv As DataGridView = Me.Orders_hitory_mounthDataGridView
         ' TotalSum is a String; each addition converts it to Double and stores the result back as

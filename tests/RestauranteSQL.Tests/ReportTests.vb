@@ -64,6 +64,17 @@ Public Class ReportTests
             f.ButtonOrderMonthF.PerformClick()
             Assert.Equal(15.5, CDbl(f.LabelTotal.Text))
             Assert.Equal(15.5, CDbl(f.LabelCash.Text))
+            ' Picked from the list on a Spanish machine, which writes the day first: every month, then this one.
+            Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
+            Try
+                f.ComboBoxMes.SelectedIndex = 12
+                Assert.Equal(FormatNumber2(115.5), f.LabelTotal.Text)
+                f.ComboBoxMes.SelectedIndex = Today.Month - 1
+                Assert.Equal(FormatNumber2(15.5), f.LabelTotal.Text)
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
         End Using
     End Sub
 End Class
