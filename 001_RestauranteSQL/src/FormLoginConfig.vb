@@ -8,6 +8,7 @@ Public Class FormLoginConfig
             Me.ConfigBindingSource.EndEdit()
             Me.ConfigTableAdapter.Update(Me.res_dataDataSet.Config)
         Catch ex As Exception
+            MessageBox.Show("保存失败：" & ex.Message, "错误", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
 
@@ -29,6 +30,7 @@ Public Class FormLoginConfig
             My.Settings.AutoLoginPW = MaskedTextBoxPW.Text
             My.Settings.Save()
         Catch ex As Exception
+            MessageBox.Show("自动登录设置保存失败：" & ex.Message, "错误", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
         
