@@ -8,12 +8,14 @@ Public Class FormOrderPayDelaySuma
     End Sub
 
     Private Sub CustomerPayDelaySumaDataGridView_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles CustomerPayDelaySumaDataGridView.CellClick
-        ' A missing current row or a non-numeric ID throws here and is swallowed, leaving the
-        ' detail grid as it was.
+        ' A missing current row or a non-numeric ID throws here; the detail grid is then emptied
+        ' and the error shown.
         Try
             Dim cid As Integer = CInt(Me.CustomerPayDelaySumaDataGridView.CurrentRow.Cells("DataGridViewTextBoxColumn1").Value)
             Me.CustomerPayDelayTableAdapter.FillBy(Me.Res_dataDataSet.CustomerPayDelay, cid)
         Catch ex As Exception
+            Me.Res_dataDataSet.CustomerPayDelay.Clear()
+            MsgBox(ex.Message)
         End Try
 
 
