@@ -40,6 +40,8 @@ Public Class FormOrderPayDelayV2
             MsgBox(ex.Message)
         End Try
 
+        sqlcmd.Dispose()
+        connection.Close()
         Me.Close()
         Me.Orders_pay_delayTableAdapter.Fill(Me.Res_dataDataSet.Orders_pay_delay)
         Me.Orders_pay_delay_DetailsTableAdapter.Fill(Me.Res_dataDataSet.Orders_pay_delay_Details)
