@@ -142,8 +142,8 @@ Public Class FormOrderPayDelay_Pay
                 ' entered over orders of 12.50 and 20.00, the first row takes 12.50 and leaves
                 ' 27.50, and the second takes 20.00 and leaves 7.50, which is printed as Cambio.
                 If pay_change > (SubTotal - OPaido) Then   '当前付款大于欠款，pay_Change
-                    CustomerPayDelayDataGridView.Rows(intRow).Cells("Paid").Value = SubTotal + OPaido
-                    pay_change = pay_change - SubTotal   ' 减去单据欠款，结余
+                    CustomerPayDelayDataGridView.Rows(intRow).Cells("Paid").Value = SubTotal
+                    pay_change = pay_change - (SubTotal - OPaido)   ' 减去单据欠款，结余
                 Else
                     CustomerPayDelayDataGridView.Rows(intRow).Cells("Paid").Value = pay_change + OPaido
                     SubTotalstr = FormatNumber2(Convert.ToDouble(pay_change)).ToString.PadLeft(12, " "c)
@@ -159,6 +159,7 @@ Public Class FormOrderPayDelay_Pay
                 ' CommandTimeout is in seconds, so this is 600000 seconds.
                 myCommand.CommandTimeout = 1000 * 60 * 10
                 myCommand.Parameters.AddWithValue("@OrderID", NumTicket)
+                Dim copyOk As Boolean = True
                 Try
                     Try
 
@@ -183,6 +184,7 @@ Public Class FormOrderPayDelay_Pay
                         myCommand.CommandText = "UPDATE [Orders] SET [OrderDate] = @OrderDate, [Status] = '" & "已结账" & "', [RequiredDate] = @RequiredDate, [PayMode] = '" & "后付" & "', [Cash] =[SubTotal] ,[Remark] =@Remark,[Employe] =@Employe WHERE ([OrderID] = @OrderID)"
                         myCommand.ExecuteNonQuery()
                     Catch ex As Exception
+                        copyOk = False
                         MsgBox("INSERT INTO Orders " & ex.Message)
                     End Try
                     Try
@@ -201,17 +203,20 @@ Public Class FormOrderPayDelay_Pay
                         myCommand.CommandText = myCommand.CommandText & " FROM Orders_pay_delay_Details WHERE (OrderID = @OrderID) GROUP BY OrderID,  UnitPrice, UserCode, ProductName, Discount"
                         myCommand.ExecuteNonQuery()
                     Catch ex As Exception
+                        copyOk = False
                         MsgBox("INSERT INTO [Order Details] " & ex.Message)
                     End Try
                 Catch ex As Exception
                 End Try
                 Try
                     ' The deferred order and its details are deleted only after both copy steps
-                    ' have run. Errors here are ignored.
-                    myCommand.CommandText = "DELETE FROM Orders_pay_delay WHERE   (OrderID = @OrderID)"
-                    myCommand.ExecuteNonQuery()
-                    myCommand.CommandText = "DELETE FROM Orders_pay_delay_Details WHERE   (OrderID = @OrderID)"
-                    myCommand.ExecuteNonQuery()
+                    ' have succeeded. Errors here are ignored.
+                    If copyOk Then
+                        myCommand.CommandText = "DELETE FROM Orders_pay_delay WHERE   (OrderID = @OrderID)"
+                        myCommand.ExecuteNonQuery()
+                        myCommand.CommandText = "DELETE FROM Orders_pay_delay_Details WHERE   (OrderID = @OrderID)"
+                        myCommand.ExecuteNonQuery()
+                    End If
                 Catch ex As Exception
                 End Try
                 myConnection.Close()
