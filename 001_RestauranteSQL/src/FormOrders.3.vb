@@ -41,7 +41,7 @@ Partial Public Class FormOrders
                     For i = 0 To Order_DetailsDataGridView.RowCount - 2
                         Dim userID = Order_DetailsDataGridView.Rows(i).Cells("UserCode_Orders").Value.ToString
                         Dim isAdmin = False
-                        If userID.Substring(0, 1) = "0" Then
+                        If userID.Length > 0 AndAlso userID.Substring(0, 1) = "0" Then
                             userID = userID.Substring(1, userID.Length - 1)
                             isAdmin = True
                         End If
@@ -223,7 +223,7 @@ Partial Public Class FormOrders
 
 
         EndOrderEdit()
-        set_log_sale(OrderIDTextBox.Text, "T:" & CustomerIDTextBox.Text & "(" & My.Computer.Name & ")" & TextBoxEmploye.Text & "  初始化单据结束,使用时间 " & Stopwatch1.Elapsed.Milliseconds & " 微秒", 0)
+        set_log_sale(OrderIDTextBox.Text, "T:" & CustomerIDTextBox.Text & "(" & My.Computer.Name & ")" & TextBoxEmploye.Text & "  初始化单据结束,使用时间 " & Stopwatch1.ElapsedMilliseconds & " 微秒", 0)
         '===========================================================
 
         Try
@@ -433,8 +433,8 @@ lb:
         CID = CustomerIDTextBox.Text
         '==================================================================
         Stopwatch1.Stop()
-        ToolStripStatusLabel5.Text = Stopwatch1.Elapsed.Milliseconds & "微秒"
-        set_log_sale(OrderIDTextBox.Text, "T:" & CustomerIDTextBox.Text & "(" & My.Computer.Name & ")" & TextBoxEmploye.Text & "  开单界面初始化完毕,使用时间 " & Stopwatch1.Elapsed.Milliseconds & " 微秒", 0)
+        ToolStripStatusLabel5.Text = Stopwatch1.ElapsedMilliseconds & "微秒"
+        set_log_sale(OrderIDTextBox.Text, "T:" & CustomerIDTextBox.Text & "(" & My.Computer.Name & ")" & TextBoxEmploye.Text & "  开单界面初始化完毕,使用时间 " & Stopwatch1.ElapsedMilliseconds & " 微秒", 0)
         '==================================================================
         Try
             LabelStatus.Text = StatusTxtFromComboBoxTEXT(StatusComboBox.Text)
