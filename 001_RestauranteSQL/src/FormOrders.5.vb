@@ -124,6 +124,7 @@ Partial Public Class FormOrders
             Catch ex1 As Exception
 
             End Try
+            Return False
         Finally
             If Not (deletedRows Is Nothing) Then deletedRows.Dispose()
             If Not (newRows Is Nothing) Then newRows.Dispose()
@@ -132,8 +133,8 @@ Partial Public Class FormOrders
             If Not (newRoworps Is Nothing) Then newRoworps.Dispose()
             If Not (modifiedRoworps Is Nothing) Then modifiedRoworps.Dispose()
         End Try
-        ' Returns True even when an update failed above. False means only that the user declined
-        ' the cancel.
+        ' Returns True when the order updates above succeeded. False means the user declined the
+        ' cancel or an order update failed.
         Return True
     End Function
 
@@ -196,7 +197,9 @@ Partial Public Class FormOrders
                         Order_DetailsDataGridView.Rows(0).Cells("UserCode_Orders").Value = id_from_nemu
                     End Try
                     Try
-                        Me.ProductsTableAdapter.FillByCategoryID(Me.Res_dataDataSet.Products, CType(CategoriesDataGridView.Rows(CategoriesDataGridView.CurrentRow.Index).Cells("CategoryID").Value, Integer?))
+                        ' A list built by a search keeps its rows in the grid, so that its indexes
+                        ' still point at them.
+                        If TextBoxSerch.Text = "" And Not CheckBoxSerchAll.Checked Then Me.ProductsTableAdapter.FillByCategoryID(Me.Res_dataDataSet.Products, CType(CategoriesDataGridView.Rows(CategoriesDataGridView.CurrentRow.Index).Cells("CategoryID").Value, Integer?))
                     Catch ex As Exception
 
                     End Try
@@ -333,6 +336,7 @@ Partial Public Class FormOrders
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
-        Me.OrdersTableAdapter.FillBy(Me.Res_dataDataSet.Orders, CInt(InputBox("")))
+        Dim orderId As Integer
+        If Integer.TryParse(InputBox(""), orderId) Then Me.OrdersTableAdapter.FillBy(Me.Res_dataDataSet.Orders, orderId)
     End Sub
 End Class
