@@ -192,18 +192,21 @@ Partial Public Class FormOrders
                             Set_log_sale(OrderIDTextBox.Text, "(" & My.Computer.Name & ")" & TextBoxEmploye.Text & " {使用重用发票号}" & ReuseFacID, Me.SubtotalLabel1.Text)
                         Else
                             Try
-                                FacturaIDTextBox.Text = OrdersTableAdapter.ScalarQueryFacturaID
+                                ' With no order numbered yet the query gives no number, and the first is 1.
+                                FacturaIDTextBox.Text = If(OrdersTableAdapter.ScalarQueryFacturaID, 1)
 
                             Catch ex As Exception
-                                ' If the next-number query fails, 1 is used.
-                                FacturaIDTextBox.Text = 1
+                                ' If the next-number query fails, the order is left unnumbered and is not saved.
+                                MessageBox.Show("发票号码／订单号码控制 " & ex.Message)
+                                Exit Sub
                             End Try
                         End If
                     Else
                         Try
-                            FacturaIDTextBox.Text = OrdersTableAdapter.ScalarQueryFacturaID
+                            FacturaIDTextBox.Text = If(OrdersTableAdapter.ScalarQueryFacturaID, 1)
                         Catch ex As Exception
-                            FacturaIDTextBox.Text = 1
+                            MessageBox.Show("发票号码／订单号码控制 " & ex.Message)
+                            Exit Sub
                         End Try
                     End If
 

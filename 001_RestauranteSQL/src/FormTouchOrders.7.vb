@@ -591,9 +591,10 @@ Partial Public Class FormTouchOrders
         Set_log_sale(OrderIDTextBox.Text, "(" & My.Computer.Name & ")" & TextBoxEmploye.Text & " {强制出发票}", SubtotalLabel1.Text)
         If Val(FacturaIDTextBox.Text) = 0 Then
             Try
-                FacturaIDTextBox.Text = OrdersTableAdapter.ScalarQueryFacturaID
+                FacturaIDTextBox.Text = If(OrdersTableAdapter.ScalarQueryFacturaID, 1)
             Catch ex As Exception
-                FacturaIDTextBox.Text = 1
+                MessageBox.Show("发票号码／订单号码控制 " & ex.Message)
+                Exit Sub
             End Try
         End If
         ButtonPrintAuto.PerformClick()
