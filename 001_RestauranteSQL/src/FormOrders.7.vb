@@ -365,7 +365,8 @@ Partial Public Class FormOrders
         Me.TimerBak.Enabled = False
         Me.ToolStripStatusLabel1.Text = "Time off"
         If Orders_type = "tel" Then
-            ButtonCustomer.PerformClick()
+            FormCustomer.Orders_Format = "Orders"
+            FormCustomer.Show()
             Exit Sub
         End If
 
