@@ -22,12 +22,12 @@ Partial Public Class FormOrders
                 Else
                 End If
                 Dim val As Object = TextBoxDiscunt.Text
-                Dim value As Integer = 0
+                Dim value As Double = 0
                 If IsNumeric(val) Then
                     ' The manager limit applies only when the setting is on and the user lacks
                     ' Authority_DelDB; otherwise any numeric value is accepted.
                     If My.Settings.GerenteDtoLimit And Not Authority_DelDB Then
-                        If CInt(val) > My.Settings.GerenteDtoLimitValue Then
+                        If CDbl(val) > My.Settings.GerenteDtoLimitValue Then
 
                             Dim textPublicar2 = ".   折扣不能大于 " & My.Settings.GerenteDtoLimitValue & " %"
                             Dim title2 = ".   Dto no permit super a " & My.Settings.GerenteDtoLimitValue & " %"
@@ -61,6 +61,8 @@ Partial Public Class FormOrders
                     ' The notice is sent only for numeric input. It goes to a fixed address when
                     ' reportEmail is empty.
                     If My.Settings.notify_dto Then SentMail("中讯餐饮系统通知-[出现打折操作] 店名 " & My.Settings.NAME, Now & "--订单号--" & Me.OrderIDTextBox.Text & " -客户号、台号- " & Me.CustomerIDTextBox.Text & "<hr>" & getHWFingerPrinter() & "<hr>" & My.Settings.REG & "<hr> ", IIf(My.Settings.reportEmail.Length = 0, "alerts@notify.example", My.Settings.reportEmail))
+                Else
+                    Return
                 End If
             Catch ex As Exception
             End Try
