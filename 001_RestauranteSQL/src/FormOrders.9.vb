@@ -136,7 +136,7 @@ Partial Public Class FormOrders
                             If My.Settings.Punto_Only1 = True Then 'Punto_Only1
                                 CustomerTotalOrder = CustomerTotalOrder + 1
                                 Try
-                                    Dim myConnectSQLserver As New SqlClient.SqlConnection(My.Settings.ConnectionString)
+                                    Using myConnectSQLserver As New SqlClient.SqlConnection(My.Settings.ConnectionString)
                                     myConnectSQLserver.Open()
                                     Dim myCommand As New SqlClient.SqlCommand()
                                     myCommand.Connection = myConnectSQLserver
@@ -159,6 +159,7 @@ Partial Public Class FormOrders
                                     myCommand.Parameters.AddWithValue("@Remark", REMARK_customers + CRLF + Now + " +1 Punto.  Ticket: " + SubtotalLabel1.Text)
                                     myCommand.ExecuteNonQuery()
                                     myConnectSQLserver.Close()
+                                    End Using
                                 Catch ex As Exception
                                 End Try
                             Else
@@ -192,7 +193,7 @@ Partial Public Class FormOrders
                                 End Try
                                 MsgBox("VIP客户升级，折扣升级为：% " + My.Settings.VIP3_dto.ToString)
                                 Try
-                                    Dim myConnectSQLserver As New SqlClient.SqlConnection(My.Settings.ConnectionString)
+                                    Using myConnectSQLserver As New SqlClient.SqlConnection(My.Settings.ConnectionString)
                                     myConnectSQLserver.Open()
                                     Dim myCommand As New SqlClient.SqlCommand()
                                     myCommand.Connection = myConnectSQLserver
@@ -209,16 +210,17 @@ Partial Public Class FormOrders
                                     myCommand.Parameters.AddWithValue("@Remark", REMARK_customers + CRLF + Now + " VIP客户升级，折扣升级为：% " + My.Settings.VIP3_dto.ToString)
                                     myCommand.ExecuteNonQuery()
                                     myConnectSQLserver.Close()
+                                    End Using
                                 Catch ex As Exception
                                 End Try
-                            ElseIf CustomerTotalOrder > My.Settings.VIP2 And Convert.ToDouble(My.Settings.VIP2_dto / 100) <> TextBox1.Text Then
+                            ElseIf CustomerTotalOrder > My.Settings.VIP2 And CustomerTotalOrder <= My.Settings.VIP3 And Convert.ToDouble(My.Settings.VIP2_dto / 100) <> TextBox1.Text Then
                                 Try
                                     Me.CustomersTableAdapter.UpdateQueryDiscount(Convert.ToSingle(My.Settings.VIP2_dto / 100), CustomerIDTextBox.Text)
                                 Catch ex As Exception
                                 End Try
                                 MsgBox("VIP客户升级，折扣升级为：% " + My.Settings.VIP2_dto.ToString)
                                 Try
-                                    Dim myConnectSQLserver As New SqlClient.SqlConnection(My.Settings.ConnectionString)
+                                    Using myConnectSQLserver As New SqlClient.SqlConnection(My.Settings.ConnectionString)
                                     myConnectSQLserver.Open()
                                     Dim myCommand As New SqlClient.SqlCommand()
                                     myCommand.Connection = myConnectSQLserver
@@ -235,16 +237,17 @@ Partial Public Class FormOrders
                                     myCommand.Parameters.AddWithValue("@Remark", REMARK_customers + CRLF + Now + " VIP客户升级，折扣升级为：% " + My.Settings.VIP2_dto.ToString)
                                     myCommand.ExecuteNonQuery()
                                     myConnectSQLserver.Close()
+                                    End Using
                                 Catch ex As Exception
                                 End Try
-                            ElseIf CustomerTotalOrder > My.Settings.VIP1 And Convert.ToDouble(My.Settings.VIP1_dto / 100) <> TextBox1.Text Then
+                            ElseIf CustomerTotalOrder > My.Settings.VIP1 And CustomerTotalOrder <= My.Settings.VIP2 And Convert.ToDouble(My.Settings.VIP1_dto / 100) <> TextBox1.Text Then
                                 Try
                                     Me.CustomersTableAdapter.UpdateQueryDiscount(Convert.ToSingle(My.Settings.VIP1_dto / 100), CustomerIDTextBox.Text)
                                 Catch ex As Exception
                                 End Try
                                 MsgBox("VIP客户升级，折扣升级为：% " + My.Settings.VIP1_dto.ToString)
                                 Try
-                                    Dim myConnectSQLserver As New SqlClient.SqlConnection(My.Settings.ConnectionString)
+                                    Using myConnectSQLserver As New SqlClient.SqlConnection(My.Settings.ConnectionString)
                                     myConnectSQLserver.Open()
                                     Dim myCommand As New SqlClient.SqlCommand()
                                     myCommand.Connection = myConnectSQLserver
@@ -261,6 +264,7 @@ Partial Public Class FormOrders
                                     myCommand.Parameters.AddWithValue("@Remark", REMARK_customers + CRLF + Now + " VIP客户升级，折扣升级为：% " + My.Settings.VIP1_dto.ToString)
                                     myCommand.ExecuteNonQuery()
                                     myConnectSQLserver.Close()
+                                    End Using
                                 Catch ex As Exception
                                 End Try
                             End If
@@ -308,8 +312,12 @@ Partial Public Class FormOrders
                         ' The form closes only after a paid settlement. If the payment dialog
                         ' returns unpaid, the order stays open.
                         Me.Close()
+                    Else
+                        ' Unpaid: the next key released starts TimerBak again.
+                        paing = False
                     End If
                 Catch ex As Exception
+                    MsgBox(ex.Message)
                 End Try
             End If
         End If
