@@ -14,7 +14,7 @@ Public Class FormOrdersDetails
             Me.Order_DetailsTableAdapter.FillByOrderID(Me.Res_dataDataSet.Order_Details, oid)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
