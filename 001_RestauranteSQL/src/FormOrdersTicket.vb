@@ -105,15 +105,15 @@ Public Class FormOrdersTicket
 
                     Catch ex As Exception
 
-                        ' Any error in a row writes the raw name and price and ends the loop, so
-                        ' later rows are left off the ticket. An error here goes to the outer
+                        ' Any error in a row writes the raw name and price, and the loop goes
+                        ' on with the next row. An error here goes to the outer
                         ' catch, and TicketNew is not assigned.
                         Dim desc As String = Order_DetailsTicketDataGridView1.Rows(i).Cells("ProductName").Value.ToString
                         Dim cant As String = Order_DetailsTicketDataGridView1.Rows(i).Cells("QuantityTotal").Value.ToString
-                        Dim price As String = Convert.ToDouble(Order_DetailsTicketDataGridView1.Rows(i).Cells("UnitPrice").Value.ToString)
+                        Dim price As String = Order_DetailsTicketDataGridView1.Rows(i).Cells("UnitPrice").Value.ToString
 
                         resultados = resultados & desc & "   " & price & vbnewline
-                        Exit For
+                        Continue For
                     End Try
 
 
@@ -308,7 +308,7 @@ Public Class FormOrdersTicket
                         Dim price As String = Order_DetailsTicketDataGridView1.Rows(i).Cells("UnitPrice").Value.ToString
 
                         resultados = resultados & desc & "   " & price & vbnewline
-                        Exit For
+                        Continue For
                     End Try
 
 
@@ -462,7 +462,7 @@ Public Class FormOrdersTicket
                         Dim price As String = Order_DetailsTicketDataGridView1.Rows(i).Cells("UnitPrice").Value.ToString
 
                         resultados = resultados & desc & "   " & price & vbnewline
-                        Exit For
+                        Continue For
                     End Try
 
 
