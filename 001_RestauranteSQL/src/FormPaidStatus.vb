@@ -44,6 +44,10 @@ Public Class FormPaidStatus
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' The title shows the seconds left, counting down from PayFormStaySec once per second.
+        If Not TimerClose.Enabled Then
+            Me.Timer1.Enabled = False
+            Exit Sub
+        End If
         Me.Text = myTxt + CStr(My.Settings.PayFormStaySec - i)
         i = i + 1
 
