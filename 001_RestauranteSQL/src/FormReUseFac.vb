@@ -26,13 +26,14 @@ Public Class FormReUseFac
     Private Sub TextBoxReUseFac_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxReUseFac.KeyDown
         If e.KeyCode = Keys.Enter And TextBoxReUseFac.Text.Length > 0 Then
             ' A value of 0 is never marked, but the box is still cleared.
-            If TextBoxReUseFac.Text <> 0 Then
+            If IsNumeric(TextBoxReUseFac.Text) AndAlso TextBoxReUseFac.Text <> 0 Then
                 Try
                     OrdersTableAdapter.UpdateQueryResUseFac(TextBoxReUseFac.Text, "ReUsar", TextBoxReUseFac.Text)
                     Save()
                     ' Refill after the update so the grid shows the newly marked number.
                     OrdersTableAdapter.FillByReUseFac(Me.Res_dataDataSet.Orders, "ReUsar")
                 Catch ex As Exception
+                    MsgBox(ex.Message)
                 End Try
             End If
             TextBoxReUseFac.Text = ""
@@ -49,12 +50,13 @@ Public Class FormReUseFac
     ''' </summary>
     Private Sub ButtonReUseFac_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonReUseFac.Click
         If TextBoxReUseFac.Text.Length > 0 Then
-            If TextBoxReUseFac.Text <> 0 Then
+            If IsNumeric(TextBoxReUseFac.Text) AndAlso TextBoxReUseFac.Text <> 0 Then
                 Try
                     OrdersTableAdapter.UpdateQueryResUseFac(TextBoxReUseFac.Text, "ReUsar", TextBoxReUseFac.Text)
                     Save()
                     OrdersTableAdapter.FillByReUseFac(Me.Res_dataDataSet.Orders, "ReUsar")
                 Catch ex As Exception
+                    MsgBox(ex.Message)
                 End Try
             End If
             TextBoxReUseFac.Text = ""
