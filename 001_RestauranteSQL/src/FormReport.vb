@@ -3,6 +3,7 @@ Imports System.Data.SqlClient
 
 Imports System.Drawing.Imaging
 Imports System.Drawing.Printing
+Imports System.Globalization
 Imports System.IO
 Imports System.Text
 
@@ -96,7 +97,15 @@ Public Class FormReport
             Print()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+        Finally
+            If m_streams IsNot Nothing Then
+                For Each pageStream As Stream In m_streams
+                    pageStream.Close()
+                    File.Delete(CType(pageStream, FileStream).Name)
+                Next
+                m_streams.Clear()
+            End If
         End Try
 
 
@@ -166,7 +175,7 @@ Public Class FormReport
         Dim deviceInfo As String = "<DeviceInfo>" & _
                         "  <OutputFormat>EMF</OutputFormat>" & _
                         "  <PageWidth>" & 21 & "cm</PageWidth>" & _
-                        "  <PageHeight>" & 29.7 & "cm</PageHeight>" & _
+                        "  <PageHeight>" & "29.7" & "cm</PageHeight>" & _
                         "  <MarginTop>" & 1 & "cm</MarginTop>" & _
                         "  <MarginLeft>" & 1 & "cm</MarginLeft>" & _
                         "  <MarginRight>" & 1 & "cm</MarginRight>" & _
@@ -179,11 +188,11 @@ Public Class FormReport
             deviceInfo = "<DeviceInfo>" & _
                          "  <OutputFormat>EMF</OutputFormat>" & _
                          "  <PageWidth>" & 21 & "cm</PageWidth>" & _
-                         "  <PageHeight>" & 29.7 & "cm</PageHeight>" & _
-                         "  <MarginTop>" & My.Settings.A4PagTop & "cm</MarginTop>" & _
-                         "  <MarginLeft>" & My.Settings.A4PagLeft & "cm</MarginLeft>" & _
-                         "  <MarginRight>" & My.Settings.A4PagRight & "cm</MarginRight>" & _
-                         "  <MarginBottom>" & My.Settings.A4PagButtom & "cm</MarginBottom>" & _
+                         "  <PageHeight>" & "29.7" & "cm</PageHeight>" & _
+                         "  <MarginTop>" & Convert.ToString(My.Settings.A4PagTop, CultureInfo.InvariantCulture) & "cm</MarginTop>" & _
+                         "  <MarginLeft>" & Convert.ToString(My.Settings.A4PagLeft, CultureInfo.InvariantCulture) & "cm</MarginLeft>" & _
+                         "  <MarginRight>" & Convert.ToString(My.Settings.A4PagRight, CultureInfo.InvariantCulture) & "cm</MarginRight>" & _
+                         "  <MarginBottom>" & Convert.ToString(My.Settings.A4PagButtom, CultureInfo.InvariantCulture) & "cm</MarginBottom>" & _
                          "</DeviceInfo>"
         End If
         Dim warnings() As Microsoft.Reporting.WinForms.Warning = Nothing
@@ -199,11 +208,12 @@ Public Class FormReport
     End Sub
 
     Private Sub PrintPage(ByVal sender As Object, ByVal ev As PrintPageEventArgs)
-        Dim pageImage As New Metafile(m_streams(m_currentPageIndex))
+        Using pageImage As New Metafile(m_streams(m_currentPageIndex))
 
-        ' The page image is stretched over the full page bounds, so the margins come from
-        ' deviceInfo, not from the printer.
-        ev.Graphics.DrawImage(pageImage, ev.PageBounds)
+            ' The page image is stretched over the full page bounds, so the margins come from
+            ' deviceInfo, not from the printer.
+            ev.Graphics.DrawImage(pageImage, ev.PageBounds)
+        End Using
 
         m_currentPageIndex += 1
         ' PrintPage runs once per page until HasMorePages is False. For example, with 3 streams
