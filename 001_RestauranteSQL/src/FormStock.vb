@@ -43,7 +43,7 @@ Public Class FormStock
             ' throws, and the outer Catch skips the save.
             ProductsTableAdapter.UpdateQueryStock(CDec(UnitsInStockTextBox.Text), CShort(UnitsOnOrderTextBox.Text), CInt(pid))
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
