@@ -14,11 +14,13 @@ Public Class FormSysLogAll_One_window
         Application.DoEvents()
         Try
             Sys_log_AllTableAdapter.FillBy(Res_dataDataSet.Sys_log_All, oid)
-            ' Set only after a successful fill; the arrows step from it, so order 42 opens 41 or
+            ' Set after the fill, and in the Catch when it fails; the arrows step from it, so order 42 opens 41 or
             ' 43.
             oid_1 = oid
             Load_Order_id = 0
         Catch ex As Exception
+            oid_1 = oid
+            MessageBox.Show(ex.Message)
         End Try
         FormLoading.Close()
     End Sub
