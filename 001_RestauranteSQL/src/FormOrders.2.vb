@@ -320,11 +320,12 @@ Partial Public Class FormOrders
         Else
 
             FormMainMenu.TimerRefresh_table.Enabled = True
-            ' Error_Save cancels the close but does not return, so the size is still stored and
-            ' the form may still be hidden below.
+            ' Error_Save cancels the close and returns, so the size is not stored and the form
+            ' is not hidden below.
             If Error_Save Then
                 MsgBox("Can't close")
                 e.Cancel = True
+                Return
             End If
 
             If My.Settings.OrderStay And Not CloseForm Then

@@ -34,11 +34,12 @@ Partial Public Class FormTouchOrders
         End If
 
         FormTouchMain.TimerRefresh_table.Enabled = True
-        ' Cancelling here does not stop the rest of the handler: the size may still be stored and
-        ' the window hidden.
+        ' Cancelling here stops the rest of the handler: the size is not stored and the window
+        ' is not hidden.
         If Error_Save = True Then
             MsgBox("不能关闭")
             e.Cancel = True
+            Exit Sub
         End If
         ' Exits without storing the window size.
         If My.Settings.OrderStay And (CloseForm = False) Then

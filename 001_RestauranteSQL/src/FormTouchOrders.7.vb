@@ -101,8 +101,8 @@ Partial Public Class FormTouchOrders
     End Function
 
     ''' <summary>
-    ''' Writes the order and then its lines through the table adapters; a failure is logged and
-    ''' leaves the changes pending for the next save.
+    ''' Writes the order and then its lines through the table adapters; a failure is logged, sets
+    ''' Error_Save, which stops the closing, and leaves the changes pending for the next save.
     ''' </summary>
     Private Sub SaveData()
         Me.Validate()
@@ -113,6 +113,7 @@ Partial Public Class FormTouchOrders
             Order_DetailsTableAdapter.Update(Res_dataDataSet.Order_Details)
             Error_Save = False
         Catch ex As Exception
+            Error_Save = True
             Set_log_sale(OrderIDTextBox.Text, "(" & My.Computer.Name & ")" & TextBoxEmploye.Text & " {数据存储出现问题} " & ex.Message, 0)
         End Try
     End Sub
