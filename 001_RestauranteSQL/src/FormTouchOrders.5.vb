@@ -77,9 +77,8 @@ Partial Public Class FormTouchOrders
                         Debug.Print("menu_id:" & menu_id)
                         Dim IsMenu As Boolean = False
                         ' A user code starting with "0" marks a menu line, and the leading zero is
-                        ' stripped: "012" becomes "12". An empty code makes Substring throw, and
-                        ' the outer Catch then skips all remaining rows.
-                        If menu_id.Substring(0, 1) = "0" Then
+                        ' stripped: "012" becomes "12". An empty code is not a menu line.
+                        If menu_id.Length > 0 AndAlso menu_id.Substring(0, 1) = "0" Then
                             menu_id = menu_id.Substring(1, menu_id.Length - 1)
                             IsMenu = True
                         End If
@@ -142,7 +141,7 @@ Partial Public Class FormTouchOrders
                 ' written.
                 LabelShipCity.Text = My.Computer.Name
 
-                Dim cnSQL As New SqlClient.SqlConnection(My.Settings.ConnectionString)
+                Using cnSQL As New SqlClient.SqlConnection(My.Settings.ConnectionString)
                 cnSQL.Open()
 
                 Dim cmSQL As New SqlClient.SqlCommand
@@ -158,6 +157,7 @@ Partial Public Class FormTouchOrders
 
                 cmSQL.ExecuteNonQuery()
                 cnSQL.Close()
+                End Using
                 ' The order is read again with the claim, so that the adapter's UPDATE, which
                 ' compares the values read, finds its row.
                 Me.OrdersTableAdapter.FillBy(Me.Res_dataDataSet.Orders, Load_Order_id)
@@ -260,7 +260,7 @@ Partial Public Class FormTouchOrders
                     LabelShipCity.Text = My.Computer.Name
 
 
-                    Dim cnSQL As New SqlClient.SqlConnection(My.Settings.ConnectionString)
+                    Using cnSQL As New SqlClient.SqlConnection(My.Settings.ConnectionString)
                     cnSQL.Open()
 
                     Dim cmSQL As New SqlClient.SqlCommand
@@ -280,6 +280,7 @@ Partial Public Class FormTouchOrders
 
                     cmSQL.ExecuteNonQuery()
                     cnSQL.Close()
+                    End Using
 
 
                     IsEdit = True
