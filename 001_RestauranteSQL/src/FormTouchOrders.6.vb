@@ -135,9 +135,9 @@ Partial Public Class FormTouchOrders
                     Ticket &= Company2 & FullLine
                 End If
                 Try
-                    ' A non-zero invoice number prints the tax ID line. An unparseable one prints
-                    ' none.
-                    If CDbl(FacturaIDTextBox.Text) <> 0 Then
+                    ' A non-zero invoice number prints the tax ID line. An unparseable one counts
+                    ' as no invoice.
+                    If IsNumeric(FacturaIDTextBox.Text) AndAlso CDbl(FacturaIDTextBox.Text) <> 0 Then
                         Ticket &= NewLine & S_TIF & FullLine
                     ElseIf My.Settings.AlwaysShowCIF Then
                         Ticket &= NewLine & S_TIF & FullLine
@@ -147,9 +147,8 @@ Partial Public Class FormTouchOrders
                 Catch ex As Exception
 
                 End Try
-                ' Or does not short-circuit, so CDbl always runs. A non-numeric invoice box skips
-                ' the rest of the header and shows "POS Ticket Head".
-                If My.Settings.noFacturaNoTitle = False Or CDbl(FacturaIDTextBox.Text) <> 0 Then
+                ' A non-numeric invoice box counts as no invoice.
+                If My.Settings.noFacturaNoTitle = False OrElse (IsNumeric(FacturaIDTextBox.Text) AndAlso CDbl(FacturaIDTextBox.Text) <> 0) Then
 
                     Ticket &= NewLine & Adress & "," & City & FullLine
                     Ticket &= NewLine & PostalCode & " " & Region & FullLine
@@ -284,10 +283,9 @@ Partial Public Class FormTouchOrders
                         End If
 
                         If discount <> 0 Then
-                            ' Remove needs product_name to be at least Int_sum characters long.
                             ' The last four columns become the discount, so 15 gives "-15%". A
-                            ' shorter name throws and falls into the row catch.
-                            product_name = product_name.Remove(Int_sum - 4, 4) & "-" & discount & "%"
+                            ' name cut to fewer than Int_sum characters loses its last four.
+                            product_name = product_name.Remove(Math.Min(Int_sum, product_name.Length) - 4, 4) & "-" & discount & "%"
                         End If
 
                         ' unit_Price now holds the line subtotal, right-aligned in six characters.
@@ -304,13 +302,13 @@ Partial Public Class FormTouchOrders
                         Ticket &= quantity & final_Price & product_name & "   " & unit_Price & FullLine
                     Catch ex As Exception
                         ' Any error in a row lands here. That row prints as name and unit price
-                        ' only, and Exit For drops every remaining row.
+                        ' only, and the loop goes on with the next row.
                         product_name_delivery = Order_DetailsDataGridView.Rows(i).Cells("ProductName_Orders").Value.ToString
                         quantity = Order_DetailsDataGridView.Rows(i).Cells("Quantity_Orders").Value.ToString
                         final_Price = Convert.ToDouble(Order_DetailsDataGridView.Rows(i).Cells("UnitPrice_Orders").Value.ToString)
 
                         Ticket &= product_name_delivery & "   " & final_Price & FullLine
-                        Exit For
+                        Continue For
 
                     End Try
 
@@ -397,22 +395,20 @@ ENDPrint:
 
             Try
                 If Not CheckBoxAttach.Checked And CDbl(FacturaIDTextBox.Text) <> 0 And My.Settings.PrintTaxDetails Then
-                    ' PadRight never shortens, so when the divider is longer than the target
-                    ' width, the whole divider forms the gap between label and amount.
-                    Dim extraTotal_txt As String = divider.PadRight(lenght - Len("Total_ticket_txt") - Len(SubtotalLabel1.Text) - 10, " "c)
+                    ' The gap between label and amount is made of spaces up to the target width.
+                    Dim extraTotal_txt As String = "".PadRight(lenght - Len("Total_ticket_txt") - Len(SubtotalLabel1.Text) - 10, " "c)
 
 
                     Ticket &= FullLine & NewLine & Total_txt & extraTotal_txt & SubtotalLabel1.Text & "                  Euros" & FullLine
-                    Dim extraTax_txt As String = divider.PadRight(lenght - Len("Tax_txt") - Len(TotalTax) - 10, " "c)
+                    Dim extraTax_txt As String = "".PadRight(lenght - Len("Tax_txt") - Len(TotalTax) - 10, " "c)
                     Ticket &= FullLine & IVA_txt & extraTax_txt & TotalTax & "                  Euros" & FullLine
 
-                    Dim extraBase_txt As String = divider.PadRight(lenght - Len("Base_txt") - Len(Base) - 10, " "c)
+                    Dim extraBase_txt As String = "".PadRight(lenght - Len("Base_txt") - Len(Base) - 10, " "c)
                     Ticket &= FullLine & Base_Txt & extraBase_txt & Base & "                  Euros" & FullLine
 
                 End If
             Catch ex As Exception
-                ' Setting the box to 0 makes the invoice line below print blank.
-                FacturaIDTextBox.Text = 0
+                ' The tax details are left off when they cannot be built.
             End Try
 
             Dim Factura_txt As String = ""
@@ -431,10 +427,10 @@ ENDPrint:
             If CheckBoxAttach.Checked = False Then
                 If My.Settings.IGIC = True Then
                     ' The argument is the total target width, not the number of spaces added.
-                    Factura_txt = Factura_txt.PadRight(lenght - Len(Factura_txt) - Len("   IGIC Incluido."), " ")
+                    Factura_txt = Factura_txt.PadRight(lenght - Len("   IGIC Incluido."), " ")
                     Factura_txt &= "   IGIC Incluido."
                 Else
-                    Factura_txt = Factura_txt.PadRight(lenght - Len(Factura_txt) - Len("   Iva Incluido."), " ")
+                    Factura_txt = Factura_txt.PadRight(lenght - Len("   Iva Incluido."), " ")
                     Factura_txt &= "   Iva Incluido."
                 End If
 
