@@ -103,7 +103,7 @@ Module ModuleMain
     End Function
 
     Public Function FormatNumber0(ByVal number As Double) As String
-        Return FormatNumber(number, 2, TriState.UseDefault, TriState.UseDefault, TriState.True)
+        Return FormatNumber(number, 0, TriState.UseDefault, TriState.UseDefault, TriState.True)
     End Function
 
     ''' <summary>
@@ -307,6 +307,7 @@ Module ModuleMain
                     Return "false"
                 End Try
             Finally
+                con.Close()
 
             End Try
         End With
@@ -938,7 +939,7 @@ Module ModuleMain
                 Return False
             End If
 
-            Dim PW2 As String = DialogBakup.TextBox1.Text
+            Dim PW2 As String = DialogBakup.MaskedTextBoxPW.Text
             DialogBakup.Close()
 
             If pworg = PW2 And pworg.Length > 0 Then
@@ -1090,7 +1091,7 @@ Module ModuleMain
 
             ' Removes the trailing comma before WHERE. "set String2=N'x', WHERE" becomes "set
             ' String2=N'x' WHERE".
-            UPDATEstring = UPDATEstring.Replace(", W", " W")
+            If sb2.EndsWith(",") Then UPDATEstring = UPDATEstring.Remove(UPDATEstring.Length - sb3.Length - 1, 1)
 
             SQL_quiry1(UPDATEstring)
             Return "ok"

@@ -49,6 +49,8 @@ Public Class ConfigTests
         Assert.Equal("Ttc", fr.Total_ticket_txt)
         Assert.Equal("Fecha", fr.Date_txt)
         Assert.Equal("Total", New ClassTicketStr(0).Total_ticket_txt)
+        ModuleMain.SetSettingsStr("FormDayReport1_txt", en:="Time, Waiter")
+        Assert.Equal("Time, Waiter", New ClassTicketStr(7).FormDayReport1_txt)
     End Sub
 
     <Fact>
