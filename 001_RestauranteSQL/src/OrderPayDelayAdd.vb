@@ -13,9 +13,9 @@ Public Class OrderPayDelayAdd
     Private Sub ButtonAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAdd.Click
 
         Dim orderid As Integer
-        ' The text must hold a whole number; an empty or non-numeric value throws here, before the
+        ' The text must hold a whole number; an empty or non-numeric value ends the add here, before the
         ' connection opens.
-        orderid = OrderIDTextBox.Text
+        If Not Integer.TryParse(OrderIDTextBox.Text, orderid) Then Exit Sub
 
 
         Dim con As New SqlClient.SqlConnection(My.Settings.ConnectionString)
@@ -43,10 +43,10 @@ Public Class OrderPayDelayAdd
                 cmd.CommandText = cmd.CommandText & " ORDER BY [Order Details].OrderID, [Order Details].ProductID"
                 cmd.ExecuteNonQuery()
             Catch ex As Exception
-
+                Exit Sub
             End Try
 
-            ' A failure on the detail insert is ignored, so the header copy still runs.
+            ' A failure on the detail insert ends the add, so the header copy does not run.
             Try
                 cmd.CommandText = "INSERT INTO Orders_pay_delay ([OrderID],[CustomerID],[OrderDate],[OrderTime],[FacturaID],[RequiredDate],[ShippedDate],[Remark],[SubTotal],[PayMode],[Cash],[VISA],[PayOthers],[Body]) " & _
                 "SELECT [OrderID],[CustomerID],[OrderDate],[OrderTime],[FacturaID],[RequiredDate],[ShippedDate],[Remark],[SubTotal],[PayMode],[Cash],[VISA],[PayOthers],[Body]   " & _
@@ -68,6 +68,8 @@ Public Class OrderPayDelayAdd
 
             End Try
         Catch ex As Exception
+        Finally
+            con.Close()
         End Try
 
 
