@@ -14,7 +14,7 @@ Public Class FormSqlServerConfig
     Dim DB_log_name As String = "C:\中讯商业管理\RennonoAlmacen\Data\ds_shop_log.ldf"
     Dim DB_name As String = "ds_shop"
     ''' <summary>
-    ''' Set to True in Load when at least one .mdf is found in the Data folder.
+    ''' Set to True in Load, and when the .mdf list is rebuilt, when at least one .mdf is found in the Data folder.
     ''' </summary>
     Dim muilDB As Boolean = False
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -300,8 +300,8 @@ Public Class FormSqlServerConfig
             Try
                 Dim connstring As String
                 ''连接系统默认库
-                connstring = "Server =(local);Database = ; Integrated Security = SSPI;"
-                Dim ConnectSql = New SqlClient.SqlConnection(connstring)
+                connstring = "Server =.\SQLEXPRESS;Database = ; Integrated Security = SSPI;"
+                Using ConnectSql As New SqlClient.SqlConnection(connstring)
                 ConnectSql.Open()
                 Dim sqlcmd = New SqlClient.SqlCommand
                 sqlcmd.Connection = ConnectSql
@@ -322,6 +322,7 @@ Public Class FormSqlServerConfig
                 Application.DoEvents()
                 sqlres = sqlcmd.ExecuteScalar()
                 ConnectSql.Close()
+                End Using
             Catch ex As Exception
                 reTEXT = "--"
                 My.Computer.FileSystem.WriteAllText(filename, Now & "  " & reTEXT & vbCrLf, True)
@@ -480,8 +481,8 @@ Public Class FormSqlServerConfig
             ListBoxLog.SelectedItem = reTEXT
             My.Computer.FileSystem.WriteAllText(filename, Now & "  " & reTEXT & vbCrLf, True)
             Application.DoEvents()
-            ConnectString = "Server =.;Database =master; Integrated Security = SSPI;"
-            Dim ConnectSql2 As New SqlClient.SqlConnection(ConnectString)
+            ConnectString = "Server =.\SQLEXPRESS;Database =master; Integrated Security = SSPI;"
+            Using ConnectSql2 As New SqlClient.SqlConnection(ConnectString)
             Dim sqlcmd As New SqlClient.SqlCommand
             sqlcmd.Connection = ConnectSql2
             sqlcmd.CommandTimeout = 10 * 60 * 1000 '10分钟
@@ -495,6 +496,7 @@ Public Class FormSqlServerConfig
             ' This fails when the name is already attached or the files are held open. The error
             ' is only logged, and the connection test below still runs.
             sqlcmd.ExecuteScalar()
+            End Using
 
         Catch exERR As Exception
             reTEXT = "--" & strSqlParam
@@ -523,6 +525,7 @@ Public Class FormSqlServerConfig
             sqlcmd.CommandTimeout = 10 * 60 * 1000 '10分钟
             ConnectSql2 = New SqlClient.SqlConnection(reConnectString)
             ConnectSql2.Open()
+            ConnectSql2.Close()
             reTEXT = vbCrLf & "测试连接" & DB_name & "成功"
             ListBoxLog.Items.Add(reTEXT)
             ListBoxLog.SelectedItem = reTEXT
@@ -599,7 +602,7 @@ Public Class FormSqlServerConfig
     ''' </summary>
     Public Shared Sub DownFile(ByVal URL As String, ByVal Filename As String, ByVal Txt As LinkLabel)
         Dim Myrq As System.Net.HttpWebRequest
-        Dim Myrp As System.Net.HttpWebResponse
+        Dim Myrp As System.Net.HttpWebResponse = Nothing
         Try
 
             ' On .NET Framework 4.5 the default protocol set lacks TLS 1.1 and 1.2. Or adds them
@@ -608,8 +611,8 @@ Public Class FormSqlServerConfig
             Myrq = System.Net.HttpWebRequest.Create(URL)
             Myrp = Myrq.GetResponse
             Dim totalBytes As Long = Myrp.ContentLength
-            Dim st As Stream = Myrp.GetResponseStream
-            Dim so As Stream = New FileStream(Filename, FileMode.Create)
+            Using st As Stream = Myrp.GetResponseStream
+            Using so As Stream = New FileStream(Filename, FileMode.Create)
             Dim totalDownloadedByte As Long = 0
             ' A VB array bound is the upper index, so this buffer holds 1025 bytes.
             Dim by As Byte() = New Byte(1024) {}
@@ -627,10 +630,14 @@ Public Class FormSqlServerConfig
             End While
             so.Close()
             st.Close()
+            End Using
+            End Using
             ' Starting an .msi path opens it with its associated installer.
             System.Diagnostics.Process.Start(Filename)
         Catch ex As Exception
             Txt.Text = ex.Message
+        Finally
+            If Myrp IsNot Nothing Then Myrp.Close()
         End Try
     End Sub
 
@@ -696,7 +703,7 @@ Public Class FormSqlServerConfig
 
     Private Sub ListBoxLog_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListBoxLog.MouseDoubleClick
         ' Opens config.log with the program associated with .log files.
-        System.Diagnostics.Process.Start(filename)
+        If My.Computer.FileSystem.FileExists(filename) Then System.Diagnostics.Process.Start(filename)
 
     End Sub
 
@@ -704,9 +711,8 @@ Public Class FormSqlServerConfig
         ' Nothing selected means there is nothing to attach.
         If Me.ListBoxAtt.SelectedItem Is Nothing Then Exit Sub
         Try
-            ' Names come from the selected file only when at least one .mdf was found at load.
-            ' Otherwise the fields set in the Load handler are attached. No code shown here sets
-            ' muilDB again, so a refresh leaves it as it was.
+            ' Names come from the selected file only when at least one .mdf was found at load or
+            ' on a later list rebuild. Otherwise the fields set in the Load handler are attached.
             If muilDB = True Then
                 DB_file_name = Application.StartupPath & "\Data\" & Me.ListBoxAtt.SelectedItem.ToString
                 ' DB_log_name briefly holds the index where the 4-character extension starts, as
@@ -772,8 +778,8 @@ Public Class FormSqlServerConfig
             ListBoxLog.Items.Add(reTEXT)
             My.Computer.FileSystem.WriteAllText(filename, Now & "  " & reTEXT & vbCrLf, True)
             Application.DoEvents()
-            ConnectString = "Server =.;Database =master; Integrated Security = SSPI;"
-            Dim ConnectSql2 As New SqlClient.SqlConnection(ConnectString)
+            ConnectString = "Server =.\SQLEXPRESS;Database =master; Integrated Security = SSPI;"
+            Using ConnectSql2 As New SqlClient.SqlConnection(ConnectString)
             Dim sqlcmd As New SqlClient.SqlCommand
             sqlcmd.Connection = ConnectSql2
             sqlcmd.CommandTimeout = 10 * 60 * 1000 '10分钟
@@ -784,6 +790,7 @@ Public Class FormSqlServerConfig
             sqlcmd.Parameters.AddWithValue("@filename1", DB_file_name)
             sqlcmd.Parameters.AddWithValue("@filename2", DB_log_name)
             sqlcmd.ExecuteScalar()
+            End Using
             reTEXT = "附加数据库成功" & DB_name
             ListBoxLog.Items.Add(reTEXT)
             My.Computer.FileSystem.WriteAllText(filename, Now & "  " & reTEXT & vbCrLf, True)
@@ -825,8 +832,8 @@ Public Class FormSqlServerConfig
             ListBoxLog.Items.Add(reTEXT)
             My.Computer.FileSystem.WriteAllText(filename, Now & "  " & reTEXT & vbCrLf, True)
             Application.DoEvents()
-            ConnectString = "Server =.;Database =master; Integrated Security = SSPI;"
-            Dim ConnectSql2 As New SqlClient.SqlConnection(ConnectString)
+            ConnectString = "Server =.\SQLEXPRESS;Database =master; Integrated Security = SSPI;"
+            Using ConnectSql2 As New SqlClient.SqlConnection(ConnectString)
             Dim sqlcmd As New SqlClient.SqlCommand
             sqlcmd.Connection = ConnectSql2
             sqlcmd.CommandTimeout = 10 * 60 * 1000 '10分钟
@@ -837,6 +844,7 @@ Public Class FormSqlServerConfig
             ' "true" makes sp_detach_db skip updating statistics before the detach.
             sqlcmd.Parameters.AddWithValue("@skipchecks", "true")
             sqlcmd.ExecuteScalar()
+            End Using
             reTEXT = "分离数据库成功  " & Me.ListBoxDBname.SelectedItem.ToString()
             ListBoxLog.Items.Add(reTEXT)
             My.Computer.FileSystem.WriteAllText(filename, Now & "  " & reTEXT & vbCrLf, True)
@@ -953,13 +961,14 @@ Public Class FormSqlServerConfig
         ListBoxDBname.Items.Clear()
         RefeshDbList()
 
-        ' Rebuilds the .mdf list in the same way as the Load handler, but leaves muilDB unchanged.
+        ' Rebuilds the .mdf list in the same way as the Load handler, setting muilDB when an .mdf is found.
         ListBoxAtt.Items.Clear()
         If My.Computer.FileSystem.DirectoryExists(Application.StartupPath & "\Data\") Then
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(Application.StartupPath & "\Data\", Microsoft.VisualBasic.FileIO.SearchOption.SearchTopLevelOnly, "*.mdf")
                 Dim abc As String = foundFile
                 Dim newA As String = abc.Remove(0, Len(Application.StartupPath & "\Data\"))
                 ListBoxAtt.Items.Add(newA)
+                muilDB = True
             Next
         End If
 
@@ -975,6 +984,7 @@ Public Class FormSqlServerConfig
                 Dim abc As String = foundFile
                 Dim newA As String = abc.Remove(0, Len(Application.StartupPath & "\Data\"))
                 ListBoxAtt.Items.Add(newA)
+                muilDB = True
             Next
         End If
     End Sub
