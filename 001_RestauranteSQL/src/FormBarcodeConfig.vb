@@ -2,7 +2,7 @@ Imports System.Drawing.Printing
 
 Public Class FormBarcodeConfig
     Dim PrinterCookName As String
-    Private Sub FormConfig_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormBarcodeConfig_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The list is filled before SelectedIndex is set, because a DropDownList combo shows only
         ' values that are in its items.
         PrintA4ComboBox.Items.Clear()

@@ -36,7 +36,7 @@ Public Class FormLoginConfig
         
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
+    Private Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
         MaskedTextBoxPW.Text = InputBox("请输入新密码：", "密码")
         ConfigBindingNavigatorSaveItem.PerformClick()
     End Sub

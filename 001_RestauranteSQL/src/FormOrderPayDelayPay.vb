@@ -20,7 +20,7 @@ Public Class FormOrderPayDelayPay
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCheckAll.Click
+    Private Sub ButtonCheckAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCheckAll.Click
         For i As Integer = 0 To Me.CustomerPayDelayDataGridView.RowCount - 1 Step 1
             Me.CustomerPayDelayDataGridView.Rows(i).Cells("Column1").Value = True
         Next

@@ -6,12 +6,12 @@ Public Class FormOrderPayDelay_Pay
     Public Sub cid_load(ByVal cid As Integer)
         Me.Orders_pay_delayTableAdapter.FillBy(Me.Res_dataDataSet.Orders_pay_delay, CStr(cid))
     End Sub
-    Private Sub FormOrderPayDelayPay_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormOrderPayDelay_Pay_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles ButtonCheckAll.Click
+    Private Sub ButtonCheckAll_Click(sender As Object, e As EventArgs) Handles ButtonCheckAll.Click
         For intRow = 0 To CustomerPayDelayDataGridView.RowCount - 1
             CustomerPayDelayDataGridView.Rows(intRow).Cells("Column1").Value = True
         Next

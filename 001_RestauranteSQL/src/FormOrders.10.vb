@@ -427,7 +427,7 @@ Partial Public Class FormOrders
         PanelSerch.Height = Order_DetailsDataGridView.Height
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPayMode4.Click
+    Private Sub ButtonPayMode4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPayMode4.Click
         Dim comment1 As String
         comment1 = "(" & My.Computer.Name & ")" & TextBoxEmploye.Text & " {代金券}"
         Set_log_sale(OrderIDTextBox.Text, (comment1), SubtotalLabel1.Text)

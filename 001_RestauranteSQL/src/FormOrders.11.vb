@@ -13,7 +13,7 @@ Partial Public Class FormOrders
     ''' Deletes the current order line only when it is not locked as printed and the user may delete
     ''' lines.
     ''' </summary>
-    Private Sub Button1_Click_2(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonDelLine.Click
+    Private Sub ButtonDelLine_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonDelLine.Click
         Try
 
             ' The empty last line stands in for the new-record row, which is no line to remove.

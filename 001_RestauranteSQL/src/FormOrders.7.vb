@@ -357,7 +357,7 @@ Partial Public Class FormOrders
 #End Region
 
 
-    Private Sub ButtonPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCustomer.Click
+    Private Sub ButtonCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCustomer.Click
         Set_log_sale(OrderIDTextBox.Text, "(" & My.Computer.Name & ")" & TextBoxEmploye.Text & " {" & "改台" & "}", SubtotalLabel1.Text)
         ' The current ID is kept in CID so that Find_customer can restore it when a new entry is
         ' rejected.

@@ -30,7 +30,7 @@ Public Class FormPaidStatus
 
     End Sub
 
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerClose.Tick
+    Private Sub TimerClose_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerClose.Tick
         TimerClose.Enabled = False
         ' The countdown timer is stopped too, so it does not keep ticking after close.
         Me.Timer1.Enabled = False

@@ -37,7 +37,7 @@ Public Class FormReport
         Button2.PerformClick()
     End Sub
 
-    Private Sub FormPrint_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Hide()
 
         PrintCookComboBox.Items.Clear()
@@ -138,7 +138,7 @@ Public Class FormReport
         AddHandler printDoc.PrintPage, AddressOf PrintPage
         printDoc.Print()
     End Sub
-    Private Sub FormOrdersFactura_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub FormReport_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.F11 Then
             ButtonPrint.PerformClick()
         End If

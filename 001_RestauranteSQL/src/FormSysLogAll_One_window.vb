@@ -26,7 +26,7 @@ Public Class FormSysLogAll_One_window
     End Sub
 
 
-    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2Left.LinkClicked
+    Private Sub LinkLabel2Left_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2Left.LinkClicked
         Try
             '载入前一条订单
             Load_Order_id = oid_1 - 1
@@ -44,7 +44,7 @@ Public Class FormSysLogAll_One_window
 
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1Right.LinkClicked
+    Private Sub LinkLabel1Right_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1Right.LinkClicked
 
         Try
             '载入下一条订单

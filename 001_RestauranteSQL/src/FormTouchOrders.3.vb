@@ -10,7 +10,7 @@ Imports DataGridViewAutoFilter
 Partial Public Class FormTouchOrders
 	Inherits System.Windows.Forms.Form
 
-	Private Sub FormOrders_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+	Private Sub FormTouchOrders_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 		TimerBak.Enabled = False
 		Dim Subtotala As Single = 0
 		Try

@@ -1,7 +1,7 @@
 Partial Public Class FormTouchOrders
     Inherits System.Windows.Forms.Form
 
-    Private Sub FormOrders_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FormTouchOrders_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         TimerBak.Enabled = False
         Try

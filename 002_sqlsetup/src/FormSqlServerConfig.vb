@@ -30,7 +30,7 @@ Public Class FormSqlServerConfig
 
     End Sub
 
-    Private Sub DialogConfigSqlServer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormSqlServerConfig_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' AMD64 and IA64 both contain "64". is64Bit is used for the registry path and to pick the
         ' management tool installer.
@@ -168,7 +168,7 @@ Public Class FormSqlServerConfig
     ''' Handles ButtonConfig, not Button1. It runs a connection test, then steps 1-3 only when that
     ''' test fails, then step 4 (attach) every time.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonConfig.Click
+    Private Sub ButtonConfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonConfig.Click
         ListBoxLog.Items.Clear()
         Dim strServiceName As String
         Dim strSqlParam As String
@@ -560,7 +560,7 @@ Public Class FormSqlServerConfig
     ''' installer, then run the 32-bit .msi from AppPath2\MSSE. If it cannot be started, offer to
     ''' download it to that path.
     ''' </summary>
-    Private Sub LinkLabel2_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelMSES.LinkClicked
+    Private Sub LinkLabelMSES_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelMSES.LinkClicked
         If My.Computer.FileSystem.FileExists("C:\Program Files (x86)\Microsoft SQL Server\90\Tools\Binn\VSShell\Common7\IDE\ssmsee.exe") Then
             System.Diagnostics.Process.Start("C:\Program Files (x86)\Microsoft SQL Server\90\Tools\Binn\VSShell\Common7\IDE\ssmsee.exe")
             Exit Sub
@@ -707,7 +707,7 @@ Public Class FormSqlServerConfig
 
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button附加.Click
+    Private Sub Button附加_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button附加.Click
         ' Nothing selected means there is nothing to attach.
         If Me.ListBoxAtt.SelectedItem Is Nothing Then Exit Sub
         Try
@@ -813,7 +813,7 @@ Public Class FormSqlServerConfig
         RefeshDbList()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button分离.Click
+    Private Sub Button分离_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button分离.Click
         If Me.ListBoxDBname.SelectedItem Is Nothing Then Exit Sub
         Me.ListBoxLog.Items.Clear()
         ' Used only as text in the failure log. The detach passes parameters at 1004-1005.
@@ -870,7 +870,7 @@ Public Class FormSqlServerConfig
     ''' The same stop-then-start sequence as step 3 of the configuration, shown in the list as well.
     ''' It then rebuilds both database lists.
     ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button重启.Click
+    Private Sub Button重启_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button重启.Click
         Dim strServiceName As String
         strServiceName = "SQL Server (SQLEXPRESS)"
         Dim vbCrLf, Content As String
