@@ -6,4 +6,6 @@ Partial Class FormTouchMain
     Private WithEvents OrdersTableAdapter As res_dataDataSetTableAdapters.OrdersTableAdapter
     Private WithEvents CustomersTableAdapter As RestauranteSQL.res_dataDataSetTableAdapters.CustomersTableAdapter
     Private WithEvents OrderingMain1TableAdapter As RestauranteSQL.res_dataDataSetTableAdapters.OrderingMain1TableAdapter
+
+    Private WithEvents CompanyName As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class

@@ -1,6 +1,58 @@
 Partial Class FormOrders
     Inherits System.Windows.Forms.Form
 
+    Friend WithEvents Res_dataDataSet As RestauranteSQL.res_dataDataSet
+    Friend WithEvents OrdersBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents OrdersBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents OrdersBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Order_DetailsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Order_DetailsDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents ProductsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents QuantityTotalLabel1 As System.Windows.Forms.Label
+    Friend WithEvents SubtotalLabel1 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PanelTitle As System.Windows.Forms.Panel
+    Friend WithEvents PanelTakeAway As System.Windows.Forms.Panel
+    Friend WithEvents TextBoxAdress As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxAddressNumber As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxEmploye As System.Windows.Forms.ComboBox
+    Friend WithEvents BodyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CompanyNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ConsumerOnOrderTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBoxDiscunt As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxDiscunt As System.Windows.Forms.TextBox
+    Friend WithEvents RequiredDateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents StatusComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents CustomerIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents OrderIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AlbaranIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FacturaIDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TimerFindCustomer As System.Windows.Forms.Timer
+    Friend WithEvents CustomersBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Discunt_totalLabel As System.Windows.Forms.Label
+    Friend WithEvents Order_Qry_TotalBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Order_Qry_TotalDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents ButtonPAY As System.Windows.Forms.Button
+    Friend WithEvents ButtonCustomer As System.Windows.Forms.Button
+    Friend WithEvents ButtonReturn As System.Windows.Forms.Button
+    Friend WithEvents ButtonPrintAuto As System.Windows.Forms.Button
+    Friend WithEvents ButtonSave As System.Windows.Forms.Button
+    Friend WithEvents ButtonPrintF As System.Windows.Forms.Button
+    Friend WithEvents ButtonRemove As System.Windows.Forms.Button
+    Friend WithEvents ButtonMenu As System.Windows.Forms.Button
+    Friend WithEvents PanelFuncion As System.Windows.Forms.Panel
+
     Friend WithEvents StatusStripOrders As System.Windows.Forms.StatusStrip
     Friend WithEvents MsgToolStripStatusLabel As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ToolStripStatusLabelOrders As System.Windows.Forms.ToolStripStatusLabel

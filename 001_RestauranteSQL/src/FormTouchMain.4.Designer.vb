@@ -1,4 +1,0 @@
-Partial Class FormTouchMain
-    Inherits System.Windows.Forms.Form
-
-End Class
