@@ -59,8 +59,8 @@ Public Class FormOrderPayDelayPay
             End If
 
         Next
-        Me.Label6.Text = FormatNumber2(total).ToString
-        Me.TextBoxPay.Text = FormatNumber2(total).ToString
+        Me.Label6.Text = FormatNumber2(total)
+        Me.TextBoxPay.Text = FormatNumber2(total)
     End Sub
 
     Private Sub CustomerPayDelayDataGridView_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles CustomerPayDelayDataGridView.CellEndEdit
@@ -170,11 +170,11 @@ Public Class FormOrderPayDelayPay
                 If (pays > (subtotal - paid)) Then
                     Me.CustomerPayDelayDataGridView.Rows(i).Cells("Paid").Value = subtotal
                     pays = pays - (subtotal - paid)
-                    ss = FormatNumber2(CDbl(subtotal)).ToString.PadLeft(12, " ")
+                    ss = FormatNumber2(CDbl(subtotal)).PadLeft(12, " ")
                     line = line + s + m + "   " + ss + chrLF
                 Else
                     Me.CustomerPayDelayDataGridView.Rows(i).Cells("Paid").Value = pays + paid
-                    ss = FormatNumber2(CDbl(pays)).ToString.PadLeft(12, " ")
+                    ss = FormatNumber2(CDbl(pays)).PadLeft(12, " ")
 
                     Me.CustomerPayDelayDataGridView.Rows(i).Cells("DataGridViewTextBoxColumn10").Value = (subtotal - pays) - paid
 

@@ -41,8 +41,8 @@ Public Class FormOrderPayDelay_Pay
                 a += total
             End If
         Next
-        Label6.Text = FormatNumber2(Convert.ToDouble(a)).ToString
-        TextBoxPay.Text = FormatNumber2(Convert.ToDouble(a)).ToString
+        Label6.Text = FormatNumber2(a)
+        TextBoxPay.Text = FormatNumber2(a)
     End Sub
 
     Private Sub CustomerPayDelayDataGridView_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles CustomerPayDelayDataGridView.CellEndEdit
@@ -133,7 +133,7 @@ Public Class FormOrderPayDelay_Pay
                 Dim OderID As String = CustomerPayDelayDataGridView.Rows(intRow).Cells("OrderID").Value.ToString().PadLeft(12, " "c)
                 SubTotal = CType(CustomerPayDelayDataGridView.Rows(intRow).Cells("DataGridViewTextBoxColumn10").Value, Decimal)
                 OPaido = CType(CustomerPayDelayDataGridView.Rows(intRow).Cells("Paid").Value, Decimal)
-                Dim SubTotalstr As String = FormatNumber2(Convert.ToDouble(SubTotal)).ToString.PadLeft(12, " "c)
+                Dim SubTotalstr As String = FormatNumber2(SubTotal).PadLeft(12, " "c)
                 ' A recorded Paid above the order's SubTotal counts as nothing paid so far.
                 If OPaido > SubTotal Then
                     OPaido = 0
@@ -146,7 +146,7 @@ Public Class FormOrderPayDelay_Pay
                     pay_change = pay_change - (SubTotal - OPaido)   ' 减去单据欠款，结余
                 Else
                     CustomerPayDelayDataGridView.Rows(intRow).Cells("Paid").Value = pay_change + OPaido
-                    SubTotalstr = FormatNumber2(Convert.ToDouble(pay_change)).ToString.PadLeft(12, " "c)
+                    SubTotalstr = FormatNumber2(pay_change).PadLeft(12, " "c)
                     pay_change = 0
                 End If
                 ticket = ticket & fechapay & OderID & "   " & SubTotalstr & vbCrLf
@@ -243,7 +243,7 @@ Public Class FormOrderPayDelay_Pay
             strtotal = "Entrada Total  " & FormatNumber2(TextBoxPay.Text)
             strtotal = strtotal.PadLeft(PrnOneLineWords, " "c)
             ticket = ticket & strtotal & vbCrLf
-            strtotal = "Cambio        " & FormatNumber2(Convert.ToDouble(pay_change))
+            strtotal = "Cambio        " & FormatNumber2(pay_change)
             strtotal = strtotal.PadLeft(PrnOneLineWords, " "c)
             ticket = ticket & strtotal & vbCrLf
             ticket = ticket & "--------PAGADO----------------PAGADO--------" & vbCrLf & vbCrLf & vbCrLf & vbCrLf & vbCrLf

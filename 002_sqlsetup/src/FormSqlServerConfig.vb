@@ -61,11 +61,10 @@ Public Class FormSqlServerConfig
 
         If My.Computer.FileSystem.DirectoryExists(Application.StartupPath & "\Data\") Then
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(Application.StartupPath & "\Data\", Microsoft.VisualBasic.FileIO.SearchOption.SearchTopLevelOnly, "*.mdf")
-                Dim abc As String = foundFile
                 ' Strips the folder prefix so only the file name is listed, for example
                 ' "C:\App\Data\ds_shop.mdf" becomes "ds_shop.mdf". The attach handler rebuilds the
                 ' full path from this name.
-                Dim newA As String = abc.Remove(0, Len(Application.StartupPath & "\Data\"))
+                Dim newA As String = foundFile.Remove(0, Len(Application.StartupPath & "\Data\"))
                 ListBoxAtt.Items.Add(newA)
                 muilDB = True
             Next
@@ -965,8 +964,7 @@ Public Class FormSqlServerConfig
         ListBoxAtt.Items.Clear()
         If My.Computer.FileSystem.DirectoryExists(Application.StartupPath & "\Data\") Then
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(Application.StartupPath & "\Data\", Microsoft.VisualBasic.FileIO.SearchOption.SearchTopLevelOnly, "*.mdf")
-                Dim abc As String = foundFile
-                Dim newA As String = abc.Remove(0, Len(Application.StartupPath & "\Data\"))
+                Dim newA As String = foundFile.Remove(0, Len(Application.StartupPath & "\Data\"))
                 ListBoxAtt.Items.Add(newA)
                 muilDB = True
             Next
@@ -981,8 +979,7 @@ Public Class FormSqlServerConfig
         ListBoxAtt.Items.Clear()
         If My.Computer.FileSystem.DirectoryExists(Application.StartupPath & "\Data\") Then
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(Application.StartupPath & "\Data\", Microsoft.VisualBasic.FileIO.SearchOption.SearchTopLevelOnly, "*.mdf")
-                Dim abc As String = foundFile
-                Dim newA As String = abc.Remove(0, Len(Application.StartupPath & "\Data\"))
+                Dim newA As String = foundFile.Remove(0, Len(Application.StartupPath & "\Data\"))
                 ListBoxAtt.Items.Add(newA)
                 muilDB = True
             Next
