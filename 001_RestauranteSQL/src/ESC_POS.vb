@@ -525,7 +525,7 @@ Module ESC_POS
 
         If fontsize <> 0 Then
             ' GS ! n takes width from the high nibble and height from the low nibble. For example,
-            ' 18 (&H12) prints triple width and double height. When fontsize is 0, str1 is
+            ' 18 (&H12) prints double width and triple height. When fontsize is 0, str1 is
             ' printed at normal size.
             tStr &= GS & "!" & Chr(fontsize) & str1 & GS & "!" & Chr(0)
         Else

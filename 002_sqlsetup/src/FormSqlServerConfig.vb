@@ -71,8 +71,8 @@ Public Class FormSqlServerConfig
         End If
 
 
-        ' ds_shop.mdf takes precedence over res_data.mdf. If neither exists, the field defaults at
-        ' 289-291 stay in use.
+        ' ds_shop.mdf takes precedence over res_data.mdf. If neither exists, the fields' starting
+        ' values stay in use.
         If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Data\ds_shop.mdf") Then
             DB_file_name = Application.StartupPath & "\Data\ds_shop.mdf"
             DB_log_name = Application.StartupPath & "\Data\ds_shop_log.ldf"
@@ -472,7 +472,7 @@ Public Class FormSqlServerConfig
 
 
         ' strSqlParam is used only as text in the failure log. The attach itself passes DB_name
-        ' and both paths as parameters at 703-705.
+        ' and both paths as parameters below.
         strSqlParam = "exec sp_attach_db   '" & DB_name & "', '" & DB_file_name & " ', '" & DB_log_name & " '"
         Try
             reTEXT = "附加数据库" & DB_name
@@ -515,7 +515,7 @@ Public Class FormSqlServerConfig
         Try
             ''测试一下连接.
             Threading.Thread.Sleep(1000)
-            ' This uses DB_name after any rename at 461/463, so it tests the name that was just
+            ' This uses DB_name after any rename above, so it tests the name that was just
             ' attached.
             reConnectString = "Data Source=.\SQLEXPRESS," & My.Settings.port & ";Initial Catalog=" & DB_name & ";Persist Security Info=True;User ID=sa;Password=YOUR_SA_PASSWORD"
             Dim ConnectSql2 As New SqlClient.SqlConnection(reConnectString)
@@ -728,7 +728,7 @@ Public Class FormSqlServerConfig
         End Try
 
         Me.ListBoxLog.Items.Clear()
-        ' Used only as text in the failure log. The attach passes parameters at 953-955.
+        ' Used only as text in the failure log. The attach below passes parameters.
         Dim strSqlParam As String = "exec sp_attach_db   '" & DB_name & "', '" & DB_file_name & " ', '" & DB_log_name & " '"
 
 
@@ -815,7 +815,7 @@ Public Class FormSqlServerConfig
     Private Sub Button分离_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button分离.Click
         If Me.ListBoxDBname.SelectedItem Is Nothing Then Exit Sub
         Me.ListBoxLog.Items.Clear()
-        ' Used only as text in the failure log. The detach passes parameters at 1004-1005.
+        ' Used only as text in the failure log. The detach below passes parameters.
         Dim strSqlParam As String = "exec sp_detach_db   '" & Me.ListBoxDBname.SelectedItem.ToString() & "',  'true '"
         Dim vbCrLf, Content, ConnectString, reTEXT As String
         vbCrLf = Chr(13) & Chr(10) ''回车换行符 
