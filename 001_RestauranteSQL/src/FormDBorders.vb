@@ -49,9 +49,9 @@ Public Class FormDBorders
 
     Private Sub ToolStripButtonDEL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonDEL.Click
         ' Cancel or non-numeric input ends the button here.
-        Dim PencentText As String = InputBox("百分比%", , "30")
-        If Not IsNumeric(PencentText) Then Exit Sub
-        Dim Pencent As Integer = PencentText
+        Dim PercentText As String = InputBox("百分比%", , "30")
+        If Not IsNumeric(PercentText) Then Exit Sub
+        Dim Percent As Integer = PercentText
         Dim DateS, DateE As Date
         Dim DateText As String = InputBox("开始日期", , "2008-4-1")
         If Not IsDate(DateText) Then Exit Sub
@@ -60,13 +60,13 @@ Public Class FormDBorders
         If Not IsDate(DateText) Then Exit Sub
         DateE = DateText
         ' Only loads the matching share into the grid; nothing is deleted.
-        Me.OrdersTableAdapter.FillByPencent(Me.Res_dataDataSet.Orders, Pencent, DateS, DateE)
+        Me.OrdersTableAdapter.FillByPencent(Me.Res_dataDataSet.Orders, Percent, DateS, DateE)
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
-        Dim PencentText As String = InputBox("百分比%", , "30")
-        If Not IsNumeric(PencentText) Then Exit Sub
-        Dim Pencent As Integer = PencentText
+        Dim PercentText As String = InputBox("百分比%", , "30")
+        If Not IsNumeric(PercentText) Then Exit Sub
+        Dim Percent As Integer = PercentText
         Dim DateS, DateE As Date
         Dim DateText As String = InputBox("开始日期", , "2008-4-1")
         If Not IsDate(DateText) Then Exit Sub
@@ -80,7 +80,7 @@ Public Class FormDBorders
         ' date deletes nothing.
         For i As Integer = 0 To (DateE.Date - DateS.Date).Days
             DF = DateS.Date.AddDays(i)
-            Me.OrdersTableAdapter.DeleteQueryPercent(Pencent, DF, DF)
+            Me.OrdersTableAdapter.DeleteQueryPercent(Percent, DF, DF)
         Next
         MsgBox("Done")
     End Sub

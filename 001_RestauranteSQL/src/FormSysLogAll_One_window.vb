@@ -31,12 +31,12 @@ Public Class FormSysLogAll_One_window
             '载入前一条订单
             Load_Order_id = oid_1 - 1
             ' Each click opens a new window and leaves this one open.
-            Dim kitchen As New FormSysLogAll_One_window
-            kitchen.Show()
+            Dim logWindow As New FormSysLogAll_One_window
+            logWindow.Show()
 
-            kitchen.Text = kitchen.Text & "  " & Load_Order_id
+            logWindow.Text = logWindow.Text & "  " & Load_Order_id
 
-            kitchen.lOID(Load_Order_id)
+            logWindow.lOID(Load_Order_id)
         Catch ex As Exception
 
         End Try
@@ -49,12 +49,12 @@ Public Class FormSysLogAll_One_window
         Try
             '载入下一条订单
             Load_Order_id = oid_1 + 1
-            Dim kitchen As New FormSysLogAll_One_window
-            kitchen.Show()
+            Dim logWindow As New FormSysLogAll_One_window
+            logWindow.Show()
 
-            kitchen.Text = kitchen.Text & "  " & Load_Order_id
+            logWindow.Text = logWindow.Text & "  " & Load_Order_id
 
-            kitchen.lOID(Load_Order_id)
+            logWindow.lOID(Load_Order_id)
         Catch ex As Exception
 
         End Try
