@@ -47,33 +47,35 @@ Public Class FormDBorders
 
     End Sub
 
-    Private Sub ToolStripButtonDEL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonDEL.Click
-        ' Cancel or non-numeric input ends the button here.
+    ''' <summary>
+    ''' Asks for the percent and the start and end dates. Cancel or input that is not a number or a
+    ''' date gives False.
+    ''' </summary>
+    Private Function AskPercentAndDates(ByRef Percent As Integer, ByRef DateS As Date, ByRef DateE As Date) As Boolean
         Dim PercentText As String = InputBox("百分比%", , "30")
-        If Not IsNumeric(PercentText) Then Exit Sub
-        Dim Percent As Integer = PercentText
-        Dim DateS, DateE As Date
+        If Not IsNumeric(PercentText) Then Return False
+        Percent = PercentText
         Dim DateText As String = InputBox("开始日期", , "2008-4-1")
-        If Not IsDate(DateText) Then Exit Sub
+        If Not IsDate(DateText) Then Return False
         DateS = DateText
         DateText = InputBox("结束日期", , "2008-4-30")
-        If Not IsDate(DateText) Then Exit Sub
+        If Not IsDate(DateText) Then Return False
         DateE = DateText
+        Return True
+    End Function
+
+    Private Sub ToolStripButtonDEL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButtonDEL.Click
+        Dim Percent As Integer
+        Dim DateS, DateE As Date
+        If Not AskPercentAndDates(Percent, DateS, DateE) Then Exit Sub
         ' Only loads the matching share into the grid; nothing is deleted.
         Me.OrdersTableAdapter.FillByPencent(Me.Res_dataDataSet.Orders, Percent, DateS, DateE)
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
-        Dim PercentText As String = InputBox("百分比%", , "30")
-        If Not IsNumeric(PercentText) Then Exit Sub
-        Dim Percent As Integer = PercentText
+        Dim Percent As Integer
         Dim DateS, DateE As Date
-        Dim DateText As String = InputBox("开始日期", , "2008-4-1")
-        If Not IsDate(DateText) Then Exit Sub
-        DateS = DateText
-        DateText = InputBox("结束日期", , "2008-4-30")
-        If Not IsDate(DateText) Then Exit Sub
-        DateE = DateText
+        If Not AskPercentAndDates(Percent, DateS, DateE) Then Exit Sub
         Dim DF As Date
         ' One delete per calendar day from start date to end date.
         ' Days 5 to 7 give three calls. An end date before the start
