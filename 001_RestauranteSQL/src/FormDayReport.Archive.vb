@@ -196,27 +196,23 @@ Partial Public Class FormDayReport
                             command.Connection = connection
                             command.CommandTimeout = 600000
                             Try
-                                Try
-                                    ' The history detail rows store Orders.FacturaID in their
-                                    ' OrderID column, so archived details are keyed by invoice
-                                    ' number. Lines are merged per order, product, price, user
-                                    ' code, name and discount: two lines of one product with
-                                    ' quantities 2 and 1 become one row with quantity 3. A failure
-                                    ' here skips the header copy and the reset.
-                                    command.CommandText = "INSERT INTO Orders_hitory_Details ([OrderID],[UserCode],	[UnitPrice],[Quantity],[ProductName],[Discount]) "
-                                    command.CommandText = command.CommandText & " SELECT TOP (100) PERCENT Orders.FacturaID, [Order Details].UserCode, [Order Details].UnitPrice, " & _
-                                                            " SUM([Order Details].Quantity) AS Quantity, [Order Details].ProductName, [Order Details].Discount "
-                                    command.CommandText = command.CommandText & " FROM [Order Details] INNER JOIN " & _
-                                                            " Orders ON [Order Details].OrderID = Orders.OrderID "
-                                    command.CommandText = command.CommandText & " WHERE (Orders.FacturaID <> 0) AND (Orders.CustomerID IS NOT NULL) "
-                                    command.CommandText = command.CommandText & " GROUP BY [Order Details].OrderID, [Order Details].ProductID, [Order Details].UnitPrice, " & _
-                                                            " [Order Details].UserCode, [Order Details].ProductName, [Order Details].Discount, " & _
-                                                            " Orders.FacturaID "
-                                    command.CommandText = command.CommandText & " ORDER BY [Order Details].OrderID, [Order Details].ProductID "
-                                    command.ExecuteNonQuery()
-                                Catch ex As Exception
-                                    Throw
-                                End Try
+                                ' The history detail rows store Orders.FacturaID in their
+                                ' OrderID column, so archived details are keyed by invoice
+                                ' number. Lines are merged per order, product, price, user
+                                ' code, name and discount: two lines of one product with
+                                ' quantities 2 and 1 become one row with quantity 3. A failure
+                                ' here skips the header copy and the reset.
+                                command.CommandText = "INSERT INTO Orders_hitory_Details ([OrderID],[UserCode],	[UnitPrice],[Quantity],[ProductName],[Discount]) "
+                                command.CommandText = command.CommandText & " SELECT TOP (100) PERCENT Orders.FacturaID, [Order Details].UserCode, [Order Details].UnitPrice, " & _
+                                                        " SUM([Order Details].Quantity) AS Quantity, [Order Details].ProductName, [Order Details].Discount "
+                                command.CommandText = command.CommandText & " FROM [Order Details] INNER JOIN " & _
+                                                        " Orders ON [Order Details].OrderID = Orders.OrderID "
+                                command.CommandText = command.CommandText & " WHERE (Orders.FacturaID <> 0) AND (Orders.CustomerID IS NOT NULL) "
+                                command.CommandText = command.CommandText & " GROUP BY [Order Details].OrderID, [Order Details].ProductID, [Order Details].UnitPrice, " & _
+                                                        " [Order Details].UserCode, [Order Details].ProductName, [Order Details].Discount, " & _
+                                                        " Orders.FacturaID "
+                                command.CommandText = command.CommandText & " ORDER BY [Order Details].OrderID, [Order Details].ProductID "
+                                command.ExecuteNonQuery()
 
 
                                 ' Only orders with a customer and a FacturaID above zero are
@@ -296,21 +292,17 @@ Partial Public Class FormDayReport
                             command.Connection = connection
                             command.CommandTimeout = 600000
                             Try
-                                Try
-                                    command.CommandText = "INSERT INTO Orders_hitory_Details ([OrderID],[UserCode],	[UnitPrice],[Quantity],[ProductName],[Discount]) "
-                                    command.CommandText = command.CommandText & " SELECT TOP (100) PERCENT Orders.FacturaID, [Order Details].UserCode, [Order Details].UnitPrice, " & _
-                                                            " SUM([Order Details].Quantity) AS Quantity, [Order Details].ProductName, [Order Details].Discount "
-                                    command.CommandText = command.CommandText & " FROM [Order Details] INNER JOIN " & _
-                                                            " Orders ON [Order Details].OrderID = Orders.OrderID "
-                                    command.CommandText = command.CommandText & " WHERE (Orders.FacturaID <> 0) AND (Orders.CustomerID IS NOT NULL) "
-                                    command.CommandText = command.CommandText & " GROUP BY [Order Details].OrderID, [Order Details].ProductID, [Order Details].UnitPrice, " & _
-                                                            " [Order Details].UserCode, [Order Details].ProductName, [Order Details].Discount, " & _
-                                                            " Orders.FacturaID "
-                                    command.CommandText = command.CommandText & " ORDER BY [Order Details].OrderID, [Order Details].ProductID "
-                                    command.ExecuteNonQuery()
-                                Catch ex As Exception
-                                    Throw
-                                End Try
+                                command.CommandText = "INSERT INTO Orders_hitory_Details ([OrderID],[UserCode],	[UnitPrice],[Quantity],[ProductName],[Discount]) "
+                                command.CommandText = command.CommandText & " SELECT TOP (100) PERCENT Orders.FacturaID, [Order Details].UserCode, [Order Details].UnitPrice, " & _
+                                                        " SUM([Order Details].Quantity) AS Quantity, [Order Details].ProductName, [Order Details].Discount "
+                                command.CommandText = command.CommandText & " FROM [Order Details] INNER JOIN " & _
+                                                        " Orders ON [Order Details].OrderID = Orders.OrderID "
+                                command.CommandText = command.CommandText & " WHERE (Orders.FacturaID <> 0) AND (Orders.CustomerID IS NOT NULL) "
+                                command.CommandText = command.CommandText & " GROUP BY [Order Details].OrderID, [Order Details].ProductID, [Order Details].UnitPrice, " & _
+                                                        " [Order Details].UserCode, [Order Details].ProductName, [Order Details].Discount, " & _
+                                                        " Orders.FacturaID "
+                                command.CommandText = command.CommandText & " ORDER BY [Order Details].OrderID, [Order Details].ProductID "
+                                command.ExecuteNonQuery()
 
 
                                 Try
