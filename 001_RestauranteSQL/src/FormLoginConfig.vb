@@ -27,7 +27,9 @@ Public Class FormLoginConfig
     Private Sub ButtonAutologin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAutologin.Click
         Try
             My.Settings.AutoLoginID = ComboBoxAutologin.Text
-            My.Settings.AutoLoginPW = MaskedTextBoxPW.Text
+            ' The password is kept encrypted for this Windows user, not as plain text in the
+            ' settings file.
+            My.Settings.AutoLoginPW = Convert.ToBase64String(Security.Cryptography.ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(MaskedTextBoxPW.Text), Nothing, Security.Cryptography.DataProtectionScope.CurrentUser))
             My.Settings.Save()
         Catch ex As Exception
             MessageBox.Show("自动登录设置保存失败：" & ex.Message, "错误", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -23,7 +23,12 @@ Public Class FormTouchLogin
         ' Only the start logs in by itself; a login from the menus is there to change the user.
         If LoginOK Or My.Settings.AutoLoginID = "" Then Exit Sub
         UserID.Text = My.Settings.AutoLoginID
-        UserPW.Text = My.Settings.AutoLoginPW
+        Try
+            UserPW.Text = System.Text.Encoding.UTF8.GetString(Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(My.Settings.AutoLoginPW), Nothing, Security.Cryptography.DataProtectionScope.CurrentUser))
+        Catch ex As Exception
+            ' A password saved before it was kept encrypted.
+            UserPW.Text = My.Settings.AutoLoginPW
+        End Try
         If Login() Then Close()
     End Sub
 

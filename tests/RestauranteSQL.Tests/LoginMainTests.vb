@@ -46,6 +46,33 @@ Public Class LoginMainTests
         Assert.Equal("before", EmployeName)
     End Sub
 
+    ' The user picked in the users' form logs in by himself at the start; the settings file keeps
+    ' no plain password.
+    <Fact>
+    Public Sub AutoLoginSetInTheUsersForm()
+        Dim s As RestauranteSQL.My.MySettings = RestauranteSQL.My.MySettings.Default
+        Try
+            Using c As New FormLoginConfig
+                c.Show()
+                c.ConfigBindingSource.Position = c.ConfigBindingSource.Find("UserID", "admin")
+                c.ComboBoxAutologin.Text = "admin"
+                c.ButtonAutologin.PerformClick()
+            End Using
+            Assert.DoesNotContain("1234", s.AutoLoginPW)
+            LoginOK = False
+            EmployeName = ""
+            Using f As New FormTouchLogin
+                f.Show()
+                Pump(Function() LoginOK)
+            End Using
+            Assert.Equal("admin", EmployeName)
+        Finally
+            s.AutoLoginID = ""
+            s.AutoLoginPW = ""
+            s.Save()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub RefreshTableListsAnOpenOrder()
         Const sql As String = "INSERT INTO Orders (OrderID, CustomerID, Status, TaxInclude) VALUES (@p0, @p1, @p2, 0)"
