@@ -14,6 +14,9 @@ Public Class FormDayTable
 #End Region
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        ' The list holds the days of the month: the grid shows the day picked, in this month.
+        Me.date1 = Today.AddDays(ComboBox1.SelectedIndex + 1 - Today.Day)
+        Me.date2 = Me.date1
         Order_Subtotals_Day1TableAdapter.Fill(Res_dataDataSet.Order_Subtotals_Day1, Me.date1, Me.date2)
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

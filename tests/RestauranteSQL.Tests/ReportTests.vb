@@ -37,6 +37,15 @@ Public Class ReportTests
             Assert.Equal(39.5, CDbl(f.LabelTotal.Text))
             Assert.Equal("6", f.LabelPer.Text)
         End Using
+        ' The day table (LabelTotal's double click) lists today's sales, none for another day picked.
+        Using t As New FormDayTable
+            t.Show()
+            Assert.NotEqual(0, t.Res_dataDataSet.Order_Subtotals_Day1.Count)
+            t.ComboBox1.SelectedIndex = Today.Day Mod 28
+            Assert.Equal(0, t.Res_dataDataSet.Order_Subtotals_Day1.Count)
+            t.ComboBox1.SelectedIndex = Today.Day - 1
+            Assert.NotEqual(0, t.Res_dataDataSet.Order_Subtotals_Day1.Count)
+        End Using
     End Sub
 
     <Fact>
