@@ -172,7 +172,7 @@ first:
 
             Next
             ProgressBar1.Maximum = j
-            For i = 0 To j
+            For i = 0 To j - 1
                 Application.DoEvents()
 
                 ProgressBar1.Value = i
