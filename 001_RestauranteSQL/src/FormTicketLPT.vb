@@ -84,7 +84,7 @@ Public Class FormTicketLPT
                 ' falls through to the direct port.
                 If My.Settings.CashDraerCom.IndexOf("\\") <> -1 Then
                     My.Computer.FileSystem.WriteAllText(AppTempPath & "\prnfile.txt", Str_Pulse_Retard_numLines, False, System.Text.Encoding.GetEncoding("GB2312"))
-                    Dim ShellStr As String = "print /D:" + My.Settings.PrinterForNetwork + " C:\prnfile.txt"
+                    Dim ShellStr As String = "print /D:" + My.Settings.PrinterForNetwork + " """ + AppTempPath + "\prnfile.txt"""
                     Dim pid1 As String = Shell(ShellStr, AppWinStyle.Hide)
                     Exit Sub
                 End If
@@ -302,7 +302,7 @@ Public Class FormTicketLPT
                 Try
                     If My.Settings.DirectPrint_Port.IndexOf("\\") <> -1 Then
                         My.Computer.FileSystem.WriteAllText(AppTempPath & "\prnfile.txt", strAll, False, System.Text.Encoding.GetEncoding("GB2312"))
-                        Dim ShellStr As String = "print /D:" + My.Settings.PrinterForNetwork + " C:\prnfile.txt"
+                        Dim ShellStr As String = "print /D:" + My.Settings.PrinterForNetwork + " """ + AppTempPath + "\prnfile.txt"""
                         Dim pid1 As String = Shell(ShellStr, AppWinStyle.Hide)
                         Exit Sub
                     End If
