@@ -161,8 +161,9 @@ Partial Public Class FormOrders
             Me.Order_DetailsTableAdapter.Update(Res_dataDataSet.Order_Details)
             Error_Save = False
         Catch ex As Exception
-            ' Save failures are silent unless Debug is on. Error_Save then keeps its previous
-            ' value.
+            ' A failed save sets Error_Save, which stops the closing; the message shows only with
+            ' Debug on.
+            Error_Save = True
             If My.Settings.Debug Then
                 MsgBox("更新记录失败 " & ex.Message, MsgBoxStyle.OkOnly, "数据存储出现问题")
             End If
