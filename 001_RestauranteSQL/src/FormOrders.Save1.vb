@@ -52,8 +52,8 @@ Partial Public Class FormOrders
                 End If
 
 
-                ' A line failure is caught here and execution still reaches AcceptChanges, so
-                ' those line changes stop being pending and survive only in the logs.
+                ' A line failure is logged and the order is written again through saveSQL, as
+                ' Save does, before AcceptChanges.
                 Try
 
 
@@ -82,6 +82,7 @@ Partial Public Class FormOrders
                     Catch ex As Exception
 
                     End Try
+                    saveSQL()
                 End Try
 
                 ' Marks every row unchanged so the next save does not resend them. This only runs
