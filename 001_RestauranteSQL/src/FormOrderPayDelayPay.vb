@@ -86,6 +86,8 @@ Public Class FormOrderPayDelayPay
 
     Private Sub ButtonPayOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPayOk.Click
 
+        ' An amount that is not a number is refused, as a payment with no ticket ticked is below.
+        If Not IsNumeric(Me.TextBoxPay.Text) Then MsgBox("请输入付款金额！", MsgBoxStyle.Exclamation) : Exit Sub
         Dim pay As Decimal = CDec(Me.TextBoxPay.Text)
         Dim maxpay As Decimal = CDec(Me.Label6.Text)
         ' Label6 holds the ticked total, so 0 means no ticket is ticked: the payment is refused.

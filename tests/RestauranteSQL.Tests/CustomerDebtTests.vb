@@ -66,6 +66,8 @@ Public Class CustomerDebtTests
         AddDebt(6, 21, 20D, 0D)
         Using Answer(DialogResult.Yes)
             Pay(6, "5", False)
+            ' With the ticket ticked but no amount typed.
+            Pay(6, "")
         End Using
         Assert.Equal(20D, Debt(6))
     End Sub
