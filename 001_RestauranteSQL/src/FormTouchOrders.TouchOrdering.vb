@@ -255,6 +255,7 @@ Partial Public Class FormTouchOrders
             If PanelTakeAway.Visible And My.Settings.TakeAwayNOAttach Then CheckBoxAttach.Checked = False
 
 
+Lock:
             Try
                 If My.Settings.OrderMultiAntiLock Then
                     LabelShipCity.Text = My.Computer.Name
@@ -284,9 +285,19 @@ Partial Public Class FormTouchOrders
 
 
                     IsEdit = True
-
+                    ' The lock row is the order's row in the database: read back as the row's
+                    ' original values, so that the save updates it instead of inserting it again.
+                    EndOrderEdit(OrdersBindingSource)
+                    Dim lockRow As New res_dataDataSet.OrdersDataTable
+                    OrdersTableAdapter.FillBy(lockRow, CInt(OrderIDTextBox.Text))
+                    Res_dataDataSet.Orders.Merge(lockRow, True)
 
                 End If
+            Catch ex As SqlClient.SqlException When ex.Number = 2627
+                ' Another terminal took this number for its order first: the order takes the next
+                ' one and locks that.
+                OrderIDTextBox.Text = SQL_quiry1("SELECT max(OrderID)+1 FROM Orders", True)
+                GoTo Lock
             Catch ex As Exception
 
             End Try

@@ -56,8 +56,12 @@ Public Class TouchOrdersTests
 
     <Fact>
     Public Sub OrderBuiltByTapsAndKeypadHasItsTotal()
+        ' With the lock for several terminals, whose row for the new order is written at once.
+        RestauranteSQL.My.MySettings.Default.OrderMultiAntiLock = True
         Dim f As FormTouchOrders = OpenTable()
+        RestauranteSQL.My.MySettings.Default.OrderMultiAntiLock = False
         Dim id As String = f.OrderIDTextBox.Text
+        Assert.Equal(Environment.MachineName, Exec("SELECT ShipCity FROM Orders WHERE OrderID = " & id))
         Tap(f.TabControl_Categories, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
         Dim agua As ListViewItem = f.ListViewTable.Items(0)
         Assert.Equal("11", agua.ToolTipText)
